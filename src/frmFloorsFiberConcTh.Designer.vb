@@ -1,0 +1,431 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmFloorsFiberConcTh
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFloorsFiberConcTh))
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReferenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConversionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CalculatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
+        Me.dlgOpen = New System.Windows.Forms.OpenFileDialog()
+        Me.dlgSave = New System.Windows.Forms.SaveFileDialog()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.lblOutputt = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txtbxTitle = New System.Windows.Forms.TextBox()
+        Me.txtbxk = New System.Windows.Forms.TextBox()
+        Me.txtbxSc = New System.Windows.Forms.TextBox()
+        Me.btnCalculate = New System.Windows.Forms.Button()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.btnClear = New System.Windows.Forms.Button()
+        Me.cbxMetric = New System.Windows.Forms.CheckBox()
+        Me.rbtn1 = New System.Windows.Forms.RadioButton()
+        Me.rbtn2 = New System.Windows.Forms.RadioButton()
+        Me.rbtn3 = New System.Windows.Forms.RadioButton()
+        Me.rbtn4 = New System.Windows.Forms.RadioButton()
+        Me.rbtn5 = New System.Windows.Forms.RadioButton()
+        Me.rbtn10 = New System.Windows.Forms.RadioButton()
+        Me.rbtn9 = New System.Windows.Forms.RadioButton()
+        Me.rbtn8 = New System.Windows.Forms.RadioButton()
+        Me.rbtn7 = New System.Windows.Forms.RadioButton()
+        Me.rbtn6 = New System.Windows.Forms.RadioButton()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ReferenceToolStripMenuItem, Me.ConversionsToolStripMenuItem, Me.CalculatorToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(454, 24)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'FileToolStripMenuItem
+        '
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = "File"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(103, 22)
+        Me.ToolStripMenuItem1.Text = "Open"
+        '
+        'ToolStripMenuItem2
+        '
+        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
+        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(103, 22)
+        Me.ToolStripMenuItem2.Text = "Close"
+        '
+        'ToolStripMenuItem3
+        '
+        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
+        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(103, 22)
+        Me.ToolStripMenuItem3.Text = "Save"
+        '
+        'ToolStripMenuItem4
+        '
+        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
+        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(103, 22)
+        Me.ToolStripMenuItem4.Text = "Print"
+        '
+        'ReferenceToolStripMenuItem
+        '
+        Me.ReferenceToolStripMenuItem.Name = "ReferenceToolStripMenuItem"
+        Me.ReferenceToolStripMenuItem.Size = New System.Drawing.Size(76, 20)
+        Me.ReferenceToolStripMenuItem.Text = "References"
+        '
+        'ConversionsToolStripMenuItem
+        '
+        Me.ConversionsToolStripMenuItem.Name = "ConversionsToolStripMenuItem"
+        Me.ConversionsToolStripMenuItem.Size = New System.Drawing.Size(84, 20)
+        Me.ConversionsToolStripMenuItem.Text = "Conversions"
+        '
+        'CalculatorToolStripMenuItem
+        '
+        Me.CalculatorToolStripMenuItem.Name = "CalculatorToolStripMenuItem"
+        Me.CalculatorToolStripMenuItem.Size = New System.Drawing.Size(73, 20)
+        Me.CalculatorToolStripMenuItem.Text = "Calculator"
+        '
+        'PrintForm1
+        '
+        Me.PrintForm1.Form = Me
+        Me.PrintForm1.PrintAction = System.Drawing.Printing.PrintAction.PrintToPrinter
+        Me.PrintForm1.PrinterSettings = CType(resources.GetObject("PrintForm1.PrinterSettings"), System.Drawing.Printing.PrinterSettings)
+        Me.PrintForm1.PrintFileName = Nothing
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(394, 394)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(46, 13)
+        Me.Label14.TabIndex = 147
+        Me.Label14.Text = "in or mm"
+        '
+        'lblOutputt
+        '
+        Me.lblOutputt.BackColor = System.Drawing.SystemColors.Window
+        Me.lblOutputt.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblOutputt.Location = New System.Drawing.Point(264, 387)
+        Me.lblOutputt.Name = "lblOutputt"
+        Me.lblOutputt.Size = New System.Drawing.Size(127, 20)
+        Me.lblOutputt.TabIndex = 146
+        Me.lblOutputt.TextAlign = System.Drawing.ContentAlignment.BottomRight
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(27, 394)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(211, 13)
+        Me.Label20.TabIndex = 145
+        Me.Label20.Text = "Figure 5-15, Required Floor Thickness (t) = "
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(24, 213)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(119, 15)
+        Me.Label3.TabIndex = 143
+        Me.Label3.Text = "Design Index (DI)"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(24, 36)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(85, 13)
+        Me.Label2.TabIndex = 142
+        Me.Label2.Text = "Calculation Title:"
+        '
+        'txtbxTitle
+        '
+        Me.txtbxTitle.Location = New System.Drawing.Point(129, 29)
+        Me.txtbxTitle.Name = "txtbxTitle"
+        Me.txtbxTitle.Size = New System.Drawing.Size(259, 20)
+        Me.txtbxTitle.TabIndex = 141
+        '
+        'txtbxk
+        '
+        Me.txtbxk.Location = New System.Drawing.Point(288, 162)
+        Me.txtbxk.Name = "txtbxk"
+        Me.txtbxk.Size = New System.Drawing.Size(100, 20)
+        Me.txtbxk.TabIndex = 139
+        Me.txtbxk.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'txtbxSc
+        '
+        Me.txtbxSc.Location = New System.Drawing.Point(288, 117)
+        Me.txtbxSc.Name = "txtbxSc"
+        Me.txtbxSc.Size = New System.Drawing.Size(100, 20)
+        Me.txtbxSc.TabIndex = 138
+        Me.txtbxSc.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'btnCalculate
+        '
+        Me.btnCalculate.Location = New System.Drawing.Point(27, 338)
+        Me.btnCalculate.Name = "btnCalculate"
+        Me.btnCalculate.Size = New System.Drawing.Size(75, 23)
+        Me.btnCalculate.TabIndex = 137
+        Me.btnCalculate.Text = "Calculate"
+        Me.btnCalculate.UseVisualStyleBackColor = True
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(24, 169)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(235, 13)
+        Me.Label5.TabIndex = 136
+        Me.Label5.Text = "Modulus of subgrade reaction (k - pci or MPa/m)"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(24, 124)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(221, 13)
+        Me.Label4.TabIndex = 135
+        Me.Label4.Text = "Flexural Strength of Concrete (S'c -psi or kPa)"
+        '
+        'btnClear
+        '
+        Me.btnClear.Location = New System.Drawing.Point(316, 338)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Size = New System.Drawing.Size(75, 23)
+        Me.btnClear.TabIndex = 303
+        Me.btnClear.Text = "Clear"
+        Me.btnClear.UseVisualStyleBackColor = True
+        '
+        'cbxMetric
+        '
+        Me.cbxMetric.AutoSize = True
+        Me.cbxMetric.Location = New System.Drawing.Point(27, 77)
+        Me.cbxMetric.Name = "cbxMetric"
+        Me.cbxMetric.Size = New System.Drawing.Size(80, 17)
+        Me.cbxMetric.TabIndex = 324
+        Me.cbxMetric.Text = "Metric units"
+        Me.cbxMetric.UseVisualStyleBackColor = True
+        '
+        'rbtn1
+        '
+        Me.rbtn1.AutoSize = True
+        Me.rbtn1.Location = New System.Drawing.Point(27, 244)
+        Me.rbtn1.Name = "rbtn1"
+        Me.rbtn1.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn1.TabIndex = 325
+        Me.rbtn1.TabStop = True
+        Me.rbtn1.Text = "DI = 1"
+        Me.rbtn1.UseVisualStyleBackColor = True
+        '
+        'rbtn2
+        '
+        Me.rbtn2.AutoSize = True
+        Me.rbtn2.Location = New System.Drawing.Point(104, 244)
+        Me.rbtn2.Name = "rbtn2"
+        Me.rbtn2.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn2.TabIndex = 326
+        Me.rbtn2.TabStop = True
+        Me.rbtn2.Text = "DI = 2"
+        Me.rbtn2.UseVisualStyleBackColor = True
+        '
+        'rbtn3
+        '
+        Me.rbtn3.AutoSize = True
+        Me.rbtn3.Location = New System.Drawing.Point(181, 244)
+        Me.rbtn3.Name = "rbtn3"
+        Me.rbtn3.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn3.TabIndex = 327
+        Me.rbtn3.TabStop = True
+        Me.rbtn3.Text = "DI = 3"
+        Me.rbtn3.UseVisualStyleBackColor = True
+        '
+        'rbtn4
+        '
+        Me.rbtn4.AutoSize = True
+        Me.rbtn4.Location = New System.Drawing.Point(258, 244)
+        Me.rbtn4.Name = "rbtn4"
+        Me.rbtn4.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn4.TabIndex = 328
+        Me.rbtn4.TabStop = True
+        Me.rbtn4.Text = "DI = 4"
+        Me.rbtn4.UseVisualStyleBackColor = True
+        '
+        'rbtn5
+        '
+        Me.rbtn5.AutoSize = True
+        Me.rbtn5.Location = New System.Drawing.Point(335, 244)
+        Me.rbtn5.Name = "rbtn5"
+        Me.rbtn5.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn5.TabIndex = 329
+        Me.rbtn5.TabStop = True
+        Me.rbtn5.Text = "DI = 5"
+        Me.rbtn5.UseVisualStyleBackColor = True
+        '
+        'rbtn10
+        '
+        Me.rbtn10.AutoSize = True
+        Me.rbtn10.Location = New System.Drawing.Point(335, 285)
+        Me.rbtn10.Name = "rbtn10"
+        Me.rbtn10.Size = New System.Drawing.Size(60, 17)
+        Me.rbtn10.TabIndex = 334
+        Me.rbtn10.TabStop = True
+        Me.rbtn10.Text = "DI = 10"
+        Me.rbtn10.UseVisualStyleBackColor = True
+        '
+        'rbtn9
+        '
+        Me.rbtn9.AutoSize = True
+        Me.rbtn9.Location = New System.Drawing.Point(258, 285)
+        Me.rbtn9.Name = "rbtn9"
+        Me.rbtn9.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn9.TabIndex = 333
+        Me.rbtn9.TabStop = True
+        Me.rbtn9.Text = "DI = 9"
+        Me.rbtn9.UseVisualStyleBackColor = True
+        '
+        'rbtn8
+        '
+        Me.rbtn8.AutoSize = True
+        Me.rbtn8.Location = New System.Drawing.Point(181, 285)
+        Me.rbtn8.Name = "rbtn8"
+        Me.rbtn8.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn8.TabIndex = 332
+        Me.rbtn8.TabStop = True
+        Me.rbtn8.Text = "DI = 8"
+        Me.rbtn8.UseVisualStyleBackColor = True
+        '
+        'rbtn7
+        '
+        Me.rbtn7.AutoSize = True
+        Me.rbtn7.Location = New System.Drawing.Point(104, 285)
+        Me.rbtn7.Name = "rbtn7"
+        Me.rbtn7.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn7.TabIndex = 331
+        Me.rbtn7.TabStop = True
+        Me.rbtn7.Text = "DI = 7"
+        Me.rbtn7.UseVisualStyleBackColor = True
+        '
+        'rbtn6
+        '
+        Me.rbtn6.AutoSize = True
+        Me.rbtn6.Location = New System.Drawing.Point(27, 285)
+        Me.rbtn6.Name = "rbtn6"
+        Me.rbtn6.Size = New System.Drawing.Size(54, 17)
+        Me.rbtn6.TabIndex = 330
+        Me.rbtn6.TabStop = True
+        Me.rbtn6.Text = "DI = 6"
+        Me.rbtn6.UseVisualStyleBackColor = True
+        '
+        'frmFloorsFiberConcTh
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(454, 434)
+        Me.Controls.Add(Me.rbtn10)
+        Me.Controls.Add(Me.rbtn9)
+        Me.Controls.Add(Me.rbtn8)
+        Me.Controls.Add(Me.rbtn7)
+        Me.Controls.Add(Me.rbtn6)
+        Me.Controls.Add(Me.rbtn5)
+        Me.Controls.Add(Me.rbtn4)
+        Me.Controls.Add(Me.rbtn3)
+        Me.Controls.Add(Me.rbtn2)
+        Me.Controls.Add(Me.rbtn1)
+        Me.Controls.Add(Me.cbxMetric)
+        Me.Controls.Add(Me.btnClear)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.lblOutputt)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.txtbxTitle)
+        Me.Controls.Add(Me.txtbxk)
+        Me.Controls.Add(Me.txtbxSc)
+        Me.Controls.Add(Me.btnCalculate)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "frmFloorsFiberConcTh"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "CE CALC - Concrete Floor Design - Fiber - Traffic Thickness"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+    Friend WithEvents dlgOpen As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents dlgSave As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lblOutputt As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtbxTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtbxk As System.Windows.Forms.TextBox
+    Friend WithEvents txtbxSc As System.Windows.Forms.TextBox
+    Friend WithEvents btnCalculate As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ReferenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConversionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnClear As System.Windows.Forms.Button
+    Friend WithEvents cbxMetric As System.Windows.Forms.CheckBox
+    Friend WithEvents rbtn10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn9 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn8 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn7 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn6 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn5 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn1 As System.Windows.Forms.RadioButton
+End Class
