@@ -56,7 +56,7 @@ Partial Class frmPurchaseKey
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmPurchaseKey"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - Evaluation Copy"
+        Me.Text = "Evaluation Copy"
         Me.ResumeLayout(False)
 
     End Sub

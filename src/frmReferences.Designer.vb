@@ -93,7 +93,7 @@ Partial Class frmReferences
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmReferences"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "CE CALC - References"
+        Me.Text = "References"
         Me.ResumeLayout(False)
 
     End Sub
