@@ -15,11 +15,11 @@ Partial Public Class frmSurveyTanOff
             ' 0.01745329252 is pi/180 and turns degrees into radians. For R = 100 and A = 30, this
             ' gives 100 × (1 − 0.8660) = 13.40.
             dblOutput1 = dblInputR * (1 - System.Math.Cos(dblInputI * 0.01745329252))
-            lblOutput1.Text = FormatNumber(dblOutput1.ToString, 2)
+            lblOutput2.Text = FormatNumber(dblOutput1.ToString, 2)
 
             ' For R = 100 and A = 30, this gives 100 × 0.5 = 50.00.
             dblOutput2 = dblInputR * System.Math.Sin(dblInputI * 0.01745329252)
-            lblOutput2.Text = FormatNumber(dblOutput2.ToString, 2)
+            lblOutput1.Text = FormatNumber(dblOutput2.ToString, 2)
         End If
     End Sub
 
