@@ -69,8 +69,10 @@ Public Class frmFloorsFiberConcDefl
             ' lower edge with no interpolation: 5.9 in uses the same values as 5.5 in.
             If dblInputT > 10 Or dblInputT < 5 Then
                 lblOutput.Text = "Invalid T"
+                Exit Sub
             ElseIf dblInputk > 500 Or dblInputk < 25 Then
                 lblOutput.Text = "Invalid k"
+                Exit Sub
 
             ElseIf dblInputT >= 5 And dblInputT < 5.5 Then 'Start of big If
                 ' The earlier tests have already failed by the time each ElseIf is reached, so
@@ -120,9 +122,8 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.04
                     If IntInputL = 120 Then dblOutput = 0.045
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
-                    ' The range check rejects k above 500, so this row is reached only at exactly
-                    ' k = 500 pci.
+                ElseIf dblInputk <= 500 Then
+                    ' This row covers k above 400 up to 500 pci, the top of the accepted range.
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.0175
                     If IntInputL = 75 Then dblOutput = 0.025
@@ -173,7 +174,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.035
                     If IntInputL = 120 Then dblOutput = 0.04
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.015
                     If IntInputL = 75 Then dblOutput = 0.0225
@@ -225,7 +226,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.029
                     If IntInputL = 120 Then dblOutput = 0.036
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.012
                     If IntInputL = 75 Then dblOutput = 0.019
@@ -277,7 +278,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.027
                     If IntInputL = 120 Then dblOutput = 0.032
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.012
                     If IntInputL = 75 Then dblOutput = 0.018
@@ -329,7 +330,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.023
                     If IntInputL = 120 Then dblOutput = 0.029
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
@@ -381,7 +382,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.023
                     If IntInputL = 120 Then dblOutput = 0.029
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
@@ -433,7 +434,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.02
                     If IntInputL = 120 Then dblOutput = 0.025
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.003
                     If IntInputL = 50 Then dblOutput = 0.008
                     If IntInputL = 75 Then dblOutput = 0.014
@@ -485,7 +486,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.02
                     If IntInputL = 120 Then dblOutput = 0.023
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.004
                     If IntInputL = 50 Then dblOutput = 0.007
                     If IntInputL = 75 Then dblOutput = 0.013
@@ -537,7 +538,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.019
                     If IntInputL = 120 Then dblOutput = 0.023
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.003
                     If IntInputL = 50 Then dblOutput = 0.0075
                     If IntInputL = 75 Then dblOutput = 0.011
@@ -589,7 +590,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.017
                     If IntInputL = 120 Then dblOutput = 0.021
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.0025
                     If IntInputL = 50 Then dblOutput = 0.007
                     If IntInputL = 75 Then dblOutput = 0.011
@@ -643,7 +644,7 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.012
                     If IntInputL = 120 Then dblOutput = 0.016
                     'End of k<400
-                ElseIf dblInputk >= 500 Then
+                ElseIf dblInputk <= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.0015
                     If IntInputL = 50 Then dblOutput = 0.004
                     If IntInputL = 75 Then dblOutput = 0.007

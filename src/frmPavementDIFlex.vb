@@ -79,7 +79,7 @@ Public Class frmPavementDIFlex
 
             ElseIf IntInputDI = 3 Then
                 If dblInputCBR >= 2 And dblInputCBR <= 2.5 Then dblOutputt = 37 - dblInputCBR * 6
-                If dblInputCBR > 2.5 And dblInputCBR <= 3 Then dblOutputt = 24.5 - dblInputCBR * 5
+                If dblInputCBR > 2.5 And dblInputCBR <= 3 Then dblOutputt = 34.5 - dblInputCBR * 5
                 If dblInputCBR > 3 And dblInputCBR <= 5 Then dblOutputt = 27 - dblInputCBR * 2.5
                 If dblInputCBR > 5 And dblInputCBR <= 6 Then dblOutputt = 24.5 - dblInputCBR * 2
                 If dblInputCBR > 6 And dblInputCBR <= 8 Then dblOutputt = 20 - dblInputCBR * 1.25

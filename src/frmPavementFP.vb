@@ -15,7 +15,7 @@ Public Class frmPavementFP
     Private dblInputDFI As Double
 
     ''' <summary>
-    ''' Holds inches from the curve fit, then mm after the metric step.
+    ''' Holds inches from the curve fit; the metric step converts only the shown value.
     ''' </summary>
     Private dblOutputFP As Double
 
@@ -129,12 +129,13 @@ Public Class frmPavementFP
                 End If
             End If
         End If
-        ' Converts at 25.4 mm per inch, so 58 in becomes 1473.2 mm.
+        ' Converts for display at 25.4 mm per inch, so 58 in shows as 1473.2 mm.
+        Dim dblFP As Double = dblOutputFP
         If cbxMetric.Checked = True Then
-            dblOutputFP = dblOutputFP * 25.4
+            dblFP = dblOutputFP * 25.4
         End If
         ' The result is shown with two decimals.
-        lblOutputFP.Text = FormatNumber(dblOutputFP.ToString, 2)
+        lblOutputFP.Text = FormatNumber(dblFP.ToString, 2)
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click

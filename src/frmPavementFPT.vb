@@ -87,19 +87,18 @@ Public Class frmPavementFPT
                 dblOutputs = 0.1425 * dblOutputc
                 dblOutputb = 0.5625 * dblOutputc
             End If
-
-            If cbxMetric.Checked = True Then
-                dblOutputc = dblOutputc * 25.4
-                dblOutputb = dblOutputb * 25.4
-                dblOutputs = dblOutputs * 25.4
-            End If
         End If
 
+        ' The results stay in inches and are converted for display only.
+        Dim dblUnit As Double = 1
+        If cbxMetric.Checked = True Then
+            dblUnit = 25.4
+        End If
         ' Values go through a string and are shown with two decimals, so a saved file holds
         ' rounded results.
-        lblOutputc.Text = FormatNumber(dblOutputc.ToString, 2)
-        lblOutputb.Text = FormatNumber(dblOutputb.ToString, 2)
-        lblOutputs.Text = FormatNumber(dblOutputs.ToString, 2)
+        lblOutputc.Text = FormatNumber((dblOutputc * dblUnit).ToString, 2)
+        lblOutputb.Text = FormatNumber((dblOutputb * dblUnit).ToString, 2)
+        lblOutputs.Text = FormatNumber((dblOutputs * dblUnit).ToString, 2)
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click

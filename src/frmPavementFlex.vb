@@ -43,7 +43,7 @@ Public Class frmPavementFlex
             End If
             ' SN must be above -1, and dPSI and MR must be above zero. Otherwise Math.Log10
             ' returns NaN or negative infinity instead of raising an error.
-            dblOutputESAL = 10 ^ ((dblInputZR * dblInputSo) + 9.36 * Math.Log10(dblInputSN + 1) + Math.Log10(dblInputdPSI / 2.7 / (0.4 + 1094 / (dblInputSN + 1) ^ 5.19)) + (2.32 * Math.Log10(dblMR) - 7.87))
+            dblOutputESAL = 10 ^ ((dblInputZR * dblInputSo) + 9.36 * Math.Log10(dblInputSN + 1) + Math.Log10(dblInputdPSI / 2.7) / (0.4 + 1094 / (dblInputSN + 1) ^ 5.19) + (2.32 * Math.Log10(dblMR) - 7.87))
             lblOutput.Text = FormatNumber(dblOutputESAL.ToString, 2)
             ' A capacity exactly equal to the required loads counts as valid.
             If dblInputESALr <= dblOutputESAL Then

@@ -179,6 +179,7 @@ Public Class frmPavementRigid
             swFileOut.WriteLine(txtbxpt.Text)
             swFileOut.WriteLine(txtbxdPSI.Text)
             swFileOut.WriteLine(txtbxSc.Text)
+            swFileOut.WriteLine(txtbxCd.Text)
             swFileOut.WriteLine(txtbxJ.Text)
             swFileOut.WriteLine(txtbxEc.Text)
             swFileOut.WriteLine(txtbxk.Text)
@@ -213,6 +214,7 @@ Public Class frmPavementRigid
             txtbxpt.Text = srFileIn.ReadLine
             txtbxdPSI.Text = srFileIn.ReadLine
             txtbxSc.Text = srFileIn.ReadLine
+            txtbxCd.Text = srFileIn.ReadLine
             txtbxJ.Text = srFileIn.ReadLine
             txtbxEc.Text = srFileIn.ReadLine
             txtbxk.Text = srFileIn.ReadLine

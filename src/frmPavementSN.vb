@@ -29,11 +29,11 @@ Public Class frmPavementSN
     Private dblInputa3 As Double
 
     Private strInputtad As String
-    Private blnInputtad As Boolean
+    Private blnInputtad As Boolean = True
     Private dblInputtad As Double
 
     Private strInputa4 As String
-    Private blnInputa4 As Boolean
+    Private blnInputa4 As Boolean = True
     Private dblInputa4 As Double
 
 
@@ -44,7 +44,7 @@ Public Class frmPavementSN
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
         ' All eight flags must be True, or nothing happens and the label keeps its old result. The
-        ' flags start False, so every box must have been edited or loaded first.
+        ' flags of the first three layers start False, so those six boxes must be set first.
         If blnInputta = True And blnInputtb = True And blnInputtsb = True And blnInputtad = True And _
             blnInputa1 = True And blnInputa2 = True And blnInputa3 = True And blnInputa4 = True Then
             Dim dblta As Double = dblInputta

@@ -19,19 +19,19 @@ Public Class CalculatorTests
     Public Sub CalculatorMenuStartsCalculator()
         Dim frm As New AlvoNo.frmSurveyArcL()
         frm.Show()
-        Dim before As Integer = Calculators().Count
+        Dim before As List(Of Integer) = Calculators().ConvertAll(Function(p) p.Id)
         frm.CalculatorToolStripMenuItem.PerformClick()
-        Dim started As List(Of Diagnostics.Process) = Calculators()
+        Dim started As New List(Of Diagnostics.Process)
         For i As Integer = 1 To 50
-            If started.Count > before Then Exit For
+            started = Calculators().FindAll(Function(p) Not before.Contains(p.Id))
+            If started.Count > 0 Then Exit For
             Threading.Thread.Sleep(100)
-            started = Calculators()
         Next
         For Each p As Diagnostics.Process In started
             p.Kill()
         Next
         frm.Close()
-        Assert.True(started.Count > before)
+        Assert.NotEmpty(started)
     End Sub
 
 End Class

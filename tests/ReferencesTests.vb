@@ -6,18 +6,7 @@ Public Class ReferencesTests
     <Fact>
     Public Sub ReferencesButtonListsReferences()
         ' The licence dialog shown in Load is closed, which leaves the start screen open.
-        Dim timer As New Timer() With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    If TypeOf f Is QlmLicenseFrm Then
-                        timer.Stop()
-                        f.Close()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        timer.Start()
+        AnswerLicenceDialog(Sub(f) f.Close())
         Dim start As New AlvoNo.frmZalviTor()
         start.Show()
         start.btnReferences.PerformClick()
