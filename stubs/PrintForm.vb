@@ -1,6 +1,6 @@
 ' Stand-in for PrintForm of the Visual Basic Power Packs (Microsoft.VisualBasic.PowerPacks.Printing),
-' which is not to be had here. It draws the form, its client area or its whole window, to a bitmap
-' and prints that one page through System.Drawing.Printing.PrintDocument.
+' which is not to be had here. It copies the form, its client area or its whole window, from the
+' screen to a bitmap and prints that one page through System.Drawing.Printing.PrintDocument.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -27,10 +27,17 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
-            Using page As Bitmap = DrawPage(printForm, printFormOption), document As New PrintDocument()
+            Using page As Bitmap = CopyPage(printForm, printFormOption), document As New PrintDocument()
                 If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
                 document.DocumentName = printForm.Text
-                AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) e.Graphics.DrawImage(page, e.MarginBounds.Location)
+                AddHandler document.PrintPage,
+                    Sub(sender As Object, e As PrintPageEventArgs)
+                        ' At 96 pixels an inch, made smaller where it is larger than the margins.
+                        Dim width As Single = page.Width * 100.0F / 96
+                        Dim height As Single = page.Height * 100.0F / 96
+                        Dim scale As Single = Math.Min(1.0F, Math.Min(e.MarginBounds.Width / width, e.MarginBounds.Height / height))
+                        e.Graphics.DrawImage(page, e.MarginBounds.X, e.MarginBounds.Y, width * scale, height * scale)
+                    End Sub
                 Select Case PrintAction
                     Case PrintAction.PrintToPreview
                         Using preview As New PrintPreviewDialog()
@@ -47,17 +54,18 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             End Using
         End Sub
 
-        ' The whole window is drawn first; the client area is then cut out of it where asked.
-        Private Shared Function DrawPage(ByVal printForm As Form, ByVal printFormOption As PrintOption) As Bitmap
-            Dim window As New Bitmap(printForm.Width, printForm.Height)
-            printForm.DrawToBitmap(window, New Rectangle(Point.Empty, printForm.Size))
-            If printFormOption <> PrintOption.ClientAreaOnly Then Return window
-            Dim clientOrigin As Point = printForm.PointToScreen(Point.Empty)
-            Dim clientArea As New Rectangle(clientOrigin.X - printForm.Left, clientOrigin.Y - printForm.Top, printForm.ClientSize.Width, printForm.ClientSize.Height)
-            clientArea.Intersect(New Rectangle(Point.Empty, window.Size))
-            Using window
-                Return window.Clone(clientArea, window.PixelFormat)
+        ' The form is copied from the screen as it shows once it has repainted: its whole window, or
+        ' only its client area.
+        Private Shared Function CopyPage(ByVal printForm As Form, ByVal printFormOption As PrintOption) As Bitmap
+            printForm.Refresh()
+            Application.DoEvents()
+            Dim area As Rectangle = printForm.Bounds
+            If printFormOption = PrintOption.ClientAreaOnly Then area = printForm.RectangleToScreen(printForm.ClientRectangle)
+            Dim page As New Bitmap(area.Width, area.Height)
+            Using g As Graphics = Graphics.FromImage(page)
+                g.CopyFromScreen(area.Location, Point.Empty, area.Size)
             End Using
+            Return page
         End Function
 
     End Class
