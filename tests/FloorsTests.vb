@@ -6,9 +6,7 @@ Public Class FloorsTests
 
     ''' <summary>Sets text boxes by name (name, text, name, text, ...) and clicks Calculate.</summary>
     Private Shared Sub Calc(f As Form, ParamArray pairs() As String)
-        For i As Integer = 0 To pairs.Length - 1 Step 2
-            f.Controls.Find(pairs(i), True)(0).Text = pairs(i + 1)
-        Next
+        Fill(f, pairs)
         CType(f.Controls.Find("btnCalculate", True)(0), Button).PerformClick()
     End Sub
 

@@ -4,13 +4,6 @@
 ''' </summary>
 Public Class PavementTests
 
-    ''' <summary>Sets text boxes by name: name, text, name, text, ...</summary>
-    Private Shared Sub Fill(f As Form, ParamArray pairs() As String)
-        For i As Integer = 0 To pairs.Length - 1 Step 2
-            f.Controls.Find(pairs(i), True)(0).Text = pairs(i + 1)
-        Next
-    End Sub
-
     ' ----- AASHTO 1993 sections -----
 
     ''' <summary>Label11: log10(dPSI/2.7) is divided by (0.4+1094/(SN+1)^5.19); metric MR is in kPa.</summary>
