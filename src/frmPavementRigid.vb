@@ -257,6 +257,7 @@ Public Class frmPavementRigid
         txtbxpt.Text = ""
         txtbxdPSI.Text = ""
         txtbxSc.Text = ""
+        txtbxCd.Text = ""
         txtbxJ.Text = ""
         txtbxEc.Text = ""
         txtbxk.Text = ""
