@@ -14,9 +14,13 @@ Public Class frmConcreteFlexStrength
 
         'ACI method - concrete flexural strength
         If blnInputfc Then
-            ' Same formula for psi and kPa, since cbxMetric is not read here. Example: fc = 4000
+            ' Formula is in psi; metric fc (kPa) is converted to psi and the result back to kPa. Example: fc = 4000
             ' gives 2.3 × 4000^0.667 ≈ 2.3 × 252.7 ≈ 581.
-            dblOutputSc = 2.3 * dblInputfc ^ 0.667
+            If cbxMetric.Checked Then
+                dblOutputSc = 2.3 * (dblInputfc / 6.894757) ^ 0.667 * 6.894757
+            Else
+                dblOutputSc = 2.3 * dblInputfc ^ 0.667
+            End If
 
             'display results
             'use FormatNumber statement to set number of decimal places to 2
