@@ -57,9 +57,8 @@ Public Class frmFloorsFiberConcTh                                       'Declare
                 dblInputk *= 3.7037
             End If
 
-            ' A design index must be checked before calculating. If none is checked, IntInputDI
-            ' keeps the value from the previous click, or 0 before the first one. With 0, none of
-            ' the tables below assigns dblOutputt.
+            ' A design index must be checked before calculating. If none is checked, the output
+            ' reports it and the click stops before any table lookup.
             If rbtn1.Checked = True Then
                 IntInputDI = 1
             ElseIf rbtn2.Checked = True Then
@@ -80,6 +79,9 @@ Public Class frmFloorsFiberConcTh                                       'Declare
                 IntInputDI = 9
             ElseIf rbtn10.Checked = True Then
                 IntInputDI = 10
+            Else
+                lblOutputt.Text = "Invalid DI"
+                Exit Sub
             End If
 
             ' This check runs after the unit conversion, so the limits are in psi. Accepted S'c
@@ -1972,8 +1974,8 @@ Public Class frmFloorsFiberConcTh                                       'Declare
             objStreamWriter.WriteLine(txtbxk.Text)                  'Modulus of subgrade reaction 
 
             ' The design index is written as the text "1" to "10", which is what Open compares
-            ' against. If no button is checked, no line is written here. The file then holds five
-            ' lines, and the output text lands where Open expects the design index.
+            ' against. If no button is checked, an empty line is written here, so the output text
+            ' still lands on the line after it.
             If rbtn1.Checked = True Then
                 objStreamWriter.WriteLine("1")
             ElseIf rbtn2.Checked = True Then
@@ -1994,6 +1996,8 @@ Public Class frmFloorsFiberConcTh                                       'Declare
                 objStreamWriter.WriteLine("9")
             ElseIf rbtn10.Checked = True Then
                 objStreamWriter.WriteLine("10")
+            Else
+                objStreamWriter.WriteLine("")
             End If
 
             ' This writes the label text as displayed. The file keeps the three-decimal result in
