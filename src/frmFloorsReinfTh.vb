@@ -46,6 +46,8 @@ Public Class frmFloorsReinfTh
                 sw.WriteLine("One")
             ElseIf btnTwo.Checked = True Then
                 sw.WriteLine("Two")
+            Else
+                sw.WriteLine("")
             End If
 
             sw.WriteLine(txtbxh.Text)
@@ -128,9 +130,8 @@ Public Class frmFloorsReinfTh
                     lblOutput.Text = FormatNumber(dblOutputS.ToString, 2)
                 End If
             End If
-            ' Between 7 and 8 in with the two-inch option, no branch writes, so the label keeps
-            ' its previous text.
-            If dblh > 13 Or dblh < 7 Then
+            ' Below 8 in, the two-inch option is also reported as out of range.
+            If dblh > 13 Or dblh < 7 Or (btnTwo.Checked = True And dblh < 8) Then
                 lblOutput.Text = "h value out of range"
             End If
 
