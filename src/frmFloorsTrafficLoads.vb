@@ -76,7 +76,7 @@ Public Class frmFloorsTrafficLoads
             End If
 
             ' All ten buttons sit directly on the form, so at most one can be checked and the
-            ' first checked one is used. If none is checked, IntInputDI is left as it was.
+            ' first checked one is used. If none is checked, no result is calculated.
             If rbtn1.Checked Then
                 IntInputDI = 1
             ElseIf rbtn2.Checked Then
@@ -97,6 +97,9 @@ Public Class frmFloorsTrafficLoads
                 IntInputDI = 9
             ElseIf rbtn10.Checked Then
                 IntInputDI = 10
+            Else
+                lblOutputt.Text = "Invalid DI"
+                Exit Sub
             End If
 
             'First we see if Sc or k is out of the bounds
@@ -2112,7 +2115,7 @@ Public Class frmFloorsTrafficLoads
     ''' Save writes a plain text file, one value per line, in this order: title, "Metric" or
     ''' "English", the S'c text, the k text, the design index as "1" to "10", and the result text.
     ''' Open reads the lines back in the same order, so any change to the format must be made in
-    ''' both places. A design index line is written only when one of the buttons is checked.
+    ''' both places. The design index line is left empty when none of the buttons is checked.
     ''' </summary>
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Dim result As DialogResult = dlgSave.ShowDialog
@@ -2158,6 +2161,8 @@ Public Class frmFloorsTrafficLoads
                 Writer.WriteLine("9")
             ElseIf rbtn10.Checked = True Then
                 Writer.WriteLine("10")
+            Else
+                Writer.WriteLine("")
             End If
 
 
