@@ -15,7 +15,7 @@ Public Class frmPavementFP
     Private dblInputDFI As Double
 
     ''' <summary>
-    ''' Holds inches from the curve fit; the metric step converts only the shown value.
+    ''' Holds inches from the curve fit, then mm after the metric step.
     ''' </summary>
     Private dblOutputFP As Double
 
@@ -23,6 +23,7 @@ Public Class frmPavementFP
 
     Private Sub btnCalculate_Click(sender As System.Object, e As System.EventArgs) Handles btnCalculate.Click
         'Calcuates the frost penetration depth based on the inputs of frost index and soil density
+        dblOutputFP = 0
         If blnInputDFI = True Then
             ' The radio buttons all sit directly on the form, so at most one is checked and at
             ' most one of these blocks runs.
@@ -129,13 +130,12 @@ Public Class frmPavementFP
                 End If
             End If
         End If
-        ' Converts for display at 25.4 mm per inch, so 58 in shows as 1473.2 mm.
-        Dim dblFP As Double = dblOutputFP
+        ' Converts at 25.4 mm per inch, so 58 in becomes 1473.2 mm.
         If cbxMetric.Checked = True Then
-            dblFP = dblOutputFP * 25.4
+            dblOutputFP = dblOutputFP * 25.4
         End If
         ' The result is shown with two decimals.
-        lblOutputFP.Text = FormatNumber(dblFP.ToString, 2)
+        lblOutputFP.Text = FormatNumber(dblOutputFP.ToString, 2)
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click
@@ -161,6 +161,7 @@ Public Class frmPavementFP
             Else
                 objOutputFile.WriteLine("English")
             End If
+            strInputrbtn = ""
             If rbtn5per100.Checked = True Then
                 strInputrbtn = "5per100"
             End If

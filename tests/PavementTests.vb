@@ -137,7 +137,7 @@ Public Class PavementTests
         End Using
     End Sub
 
-    ''' <summary>DFI 1500, 5% - 100 pcf: (1500-1000)*0.026+45 = 58 in; an empty DFI keeps the shown result.</summary>
+    ''' <summary>DFI 1500, 5% - 100 pcf: (1500-1000)*0.026+45 = 58 in; an empty DFI shows no depth.</summary>
     <Fact>
     Public Sub FPCalculateConvertsOnlyForDisplay()
         Using f As New frmPavementFP()
@@ -151,7 +151,7 @@ Public Class PavementTests
             Assert.Equal("1,473.20", f.lblOutputFP.Text)
             Fill(f, "txtbxDFI", "")
             f.btnCalculate.PerformClick()
-            Assert.Equal("1,473.20", f.lblOutputFP.Text)
+            Assert.Equal("0.00", f.lblOutputFP.Text)
         End Using
     End Sub
 
