@@ -25,8 +25,8 @@ Public Class frmPavementParkingLots
     Dim strInputDI As String
     Dim blnInputDI As Boolean
     ''' <summary>
-    ''' The design index, 1 to 10. As a form field it keeps its value between clicks, so it is 0
-    ''' only until the first calculation that has a button checked.
+    ''' The design index, 1 to 10. It is set to 0 when a calculation runs with no button
+    ''' checked.
     ''' </summary>
     Dim IntInputDI As Integer
 
@@ -86,10 +86,8 @@ Public Class frmPavementParkingLots
 
             ' Maps the checked radio button to the design index 1 to 10. The ten buttons sit
             ' directly on the form, so they form one group and at most one is checked. When none
-            ' is checked, for example after Clear or on a fresh form, IntInputDI keeps its value
-            ' from the previous click, or 0 before any calculation. With 0 no DI branch below
-            ' assigns a thickness, so dblOutputt keeps whatever it held before and that value is
-            ' what gets displayed.
+            ' is checked, for example after Clear or on a fresh form, IntInputDI is set to 0 and
+            ' "Invalid DI" is shown instead of a thickness.
             If rbtn1.Checked = True Then
                 IntInputDI = 1
             ElseIf rbtn2.Checked = True Then
@@ -110,6 +108,8 @@ Public Class frmPavementParkingLots
                 IntInputDI = 9
             ElseIf rbtn10.Checked = True Then
                 IntInputDI = 10
+            Else
+                IntInputDI = 0
             End If
 
 
@@ -127,6 +127,8 @@ Public Class frmPavementParkingLots
                 ' ends are inclusive: 25 and 500 are accepted, unlike the strength range, which
                 ' excludes its upper end.
                 lblOutputt.Text = "Invalid k"
+            ElseIf IntInputDI = 0 Then
+                lblOutputt.Text = "Invalid DI"
             Else
 
                 ' Strength is split into 50 psi bands from 400 to 900, each including its lower
@@ -930,7 +932,7 @@ Public Class frmPavementParkingLots
                         End If
                     End If
                     ' Example lookup in the 600 to 650 psi band with k 100-200 pci: DI 4 through
-                    ' DI 9 all give 7 in and only DI 10 steps up to 8 in. Entries repeat across
+                    ' DI 7 all give 7 in and DI 8 to DI 10 give 8 in. Entries repeat across
                     ' neighbouring indices, so each DI needs its own branch rather than a formula.
                     If dblInputk >= 100 And dblInputk < 200 Then
 
@@ -950,9 +952,9 @@ Public Class frmPavementParkingLots
                         ElseIf IntInputDI = 7 Then
                             dblOutputt = 7
                         ElseIf IntInputDI = 8 Then
-                            dblOutputt = 7
+                            dblOutputt = 8
                         ElseIf IntInputDI = 9 Then
-                            dblOutputt = 7
+                            dblOutputt = 8
                         ElseIf IntInputDI = 10 Then
                             dblOutputt = 8
                         End If
@@ -2017,9 +2019,8 @@ Public Class frmPavementParkingLots
             ' which units these numbers are in.
             objWriter.WriteLine(txtbxSc.Text)
             objWriter.WriteLine(txtbxk.Text)
-            ' Writes the design index as "1" to "10". When no radio button is checked, no line is
-            ' written, so the file has five lines and the result text moves up into the DI
-            ' position.
+            ' Writes the design index as "1" to "10". When no radio button is checked, an empty
+            ' line is written, so the file always has six lines.
             If rbtn1.Checked = True Then
                 objWriter.WriteLine("1")
             ElseIf rbtn2.Checked = True Then
@@ -2040,6 +2041,8 @@ Public Class frmPavementParkingLots
                 objWriter.WriteLine("9")
             ElseIf rbtn10.Checked = True Then
                 objWriter.WriteLine("10")
+            Else
+                objWriter.WriteLine("")
             End If
 
             ' Saves the result label's text as displayed. This may be a formatted thickness, one
@@ -2168,7 +2171,7 @@ Public Class frmPavementParkingLots
         txtbxSc.Text = ""
         txtbxk.Text = ""
         ' Unchecking every button leaves the group with no selection. That is the state in which
-        ' Calculate reuses the previous IntInputDI and Save writes no DI line.
+        ' Calculate shows "Invalid DI" and Save writes an empty DI line.
         rbtn1.Checked = False
         rbtn2.Checked = False
         rbtn3.Checked = False
