@@ -20,7 +20,8 @@ Public Class frmSurveyTraverseLegL
             ' Dep 3 and Lat 4 give 5.00.
             dblOutput = ((dblInputDep ^ 2) + (dblInputLat ^ 2)) ^ 0.5
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
-
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

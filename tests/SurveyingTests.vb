@@ -161,7 +161,7 @@ Public Class SurveyingTests
     End Sub
 
     <Fact>
-    Public Sub InputThatDoesNotParseKeepsPreviousResult()
+    Public Sub InputThatDoesNotParseClearsPreviousResult()
         Using f As New AlvoNo.frmSurveyTraverseLegL()
             f.Show()
             f.txtbxDep.Text = "5"
@@ -169,7 +169,7 @@ Public Class SurveyingTests
             f.btnCalculate.PerformClick()
             f.txtbxDep.Text = "5x"
             f.btnCalculate.PerformClick()
-            Assert.Equal("13.00", f.lblOutput.Text)
+            Assert.Equal("", f.lblOutput.Text)
         End Using
     End Sub
 
