@@ -34,7 +34,7 @@ Public Class frmSurveyVertCrvMidOrdDist
     Private Sub txtbxG1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG1.TextChanged
         strInputG1 = txtbxG1.Text
         blnInputG1 = Double.TryParse(strInputG1, dblInputG1)
-        If dblInputG1 <= 0 Then
+        If blnInputG1 And dblInputG1 <= 0 Then
             blnInputG1 = True
         End If
     End Sub
@@ -42,7 +42,7 @@ Public Class frmSurveyVertCrvMidOrdDist
     Private Sub txtbxG2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG2.TextChanged
         strInputG2 = txtbxG2.Text
         blnInputG2 = Double.TryParse(strInputG2, dblInputG2)
-        If dblInputG2 <= 0 Then
+        If blnInputG2 And dblInputG2 <= 0 Then
             blnInputG2 = True
         End If
     End Sub
