@@ -42,7 +42,7 @@ Public Class frmSurveyVertCrvPntEl
         ' TryParse uses the current culture's number format.
         blnInputR = Double.TryParse(strInputR, dblInputR)
 
-        If dblInputR <= 0 Then
+        If blnInputR AndAlso dblInputR <= 0 Then
             blnInputR = True
         End If
     End Sub
@@ -59,7 +59,7 @@ Public Class frmSurveyVertCrvPntEl
         strInputG1 = txtbxG1.Text
         blnInputG1 = Double.TryParse(strInputG1, dblInputG1)
 
-        If dblInputG1 <= 0 Then
+        If blnInputG1 AndAlso dblInputG1 <= 0 Then
             blnInputG1 = True
         End If
 
