@@ -43,9 +43,8 @@ Public Class frmTrafficCrstVrtCrvPass
     Private Sub txtbxG2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG2.TextChanged
         strInputG2 = txtbxG2.Text
         blnInputG2 = Double.TryParse(strInputG2, dblInputG2)
-        ' Any value at or below zero is accepted, including the zero left behind when the text
-        ' does not parse.
-        If dblInputG2 <= 0 Then blnInputG2 = True
+        ' Any value at or below zero is accepted, but only when the text parses.
+        If blnInputG2 AndAlso dblInputG2 <= 0 Then blnInputG2 = True
         Exit Sub
     End Sub
     Private Sub txtbxS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxS.TextChanged
@@ -123,7 +122,7 @@ Public Class frmTrafficCrstVrtCrvPass
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' The cleared texts fire TextChanged, which marks G1 and S as not parsed. The Metric box
+        ' The cleared texts fire TextChanged, which marks G1, G2 and S as not parsed. The Metric box
         ' is left as it was.
         txtbxG1.Text = ""
         txtbxG2.Text = ""
