@@ -29,10 +29,13 @@ Public Class frmTrafficCrstVrtCrvStop
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         'Double check that input exists--------------------------
         If blnInputG1 And blnInputG2 And blnInputS Then
+            lblOutputLC.Text = ""
+            lblOutput.Text = ""
             'Calculate-------------------------------
             dblOutputLC1 = (dblInputG1 - dblInputG2) * dblInputS ^ 2 / 1329
             ' When G1 equals G2 this divides by zero, which for Double gives infinity rather than
-            ' an exception. cbxMetric does not enter either formula.
+            ' an exception, so the LC < S check below leaves that case out. cbxMetric does not
+            ' enter either formula.
             dblOutputLC2 = 2 * dblInputS - 1329 / (dblInputG1 - dblInputG2)
             'Labeling and Rounding-------------------------------
             If dblOutputLC1 > dblInputS Then
@@ -40,8 +43,8 @@ Public Class frmTrafficCrstVrtCrvStop
                 lblOutput.Text = FormatNumber(dblOutputLC1.ToString, 2)
             End If
             ' This runs after the LC1 check, so when both conditions hold it overwrites the
-            ' output. When neither holds, the labels keep what they showed before.
-            If dblOutputLC2 <= dblInputS Then
+            ' output. When neither holds, the labels stay cleared.
+            If dblInputG1 <> dblInputG2 AndAlso dblOutputLC2 <= dblInputS Then
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
@@ -58,9 +61,9 @@ Public Class frmTrafficCrstVrtCrvStop
         'Input G2-------------------------------
         strInputG2 = txtbxG2.Text
         blnInputG2 = Double.TryParse(strInputG2, dblInputG2)
-        ' TryParse leaves 0 when parsing fails, so empty or non-numeric G2 text counts as valid
-        ' input with a grade of 0.
-        If dblInputG2 <= 0 Then
+        ' TryParse leaves 0 when parsing fails, so only G2 text that parses counts as valid
+        ' input.
+        If blnInputG2 AndAlso dblInputG2 <= 0 Then
             blnInputG2 = True
         End If 'dblInputG2 <= 0
     End Sub
@@ -104,6 +107,7 @@ Public Class frmTrafficCrstVrtCrvStop
         If rslt = Windows.Forms.DialogResult.OK Then
             Dim reader As IO.StreamReader
             reader = New System.IO.StreamReader(dlgOpen.FileName)
+            Try
             txtbxTitle.Text = reader.ReadLine()
             strMetric = reader.ReadLine()
             ' Any unit line other than exactly "Metric" unchecks the box.
@@ -119,7 +123,9 @@ Public Class frmTrafficCrstVrtCrvStop
             lblOutputLC.Text = reader.ReadLine()
             lblOutput.Text = reader.ReadLine()
 
-            reader.Close()
+            Finally
+                reader.Close()
+            End Try
         End If
     End Sub
 
