@@ -7,7 +7,8 @@ Public Class frmTrafficSkiddingDist
         ' Nothing is computed and the last output stays shown until all three inputs parse.
         If blnInputMPH = True And _
                 blnInputf = True And _
-                blnInputG = True Then
+                blnInputG = True And _
+                dblInputf + dblInputG > 0 Then
             Dim dblSpeed As Double = dblInputMPH
             ' The formula works only in mph and feet, so metric speed is converted from km/h to
             ' mph first and the result from feet to metres after.
