@@ -53,7 +53,7 @@ Public Class frmTrafficVrtCrvSagStop
             End If
             ' Both tests always run. If both hold, this branch overwrites the "LC > S" result. If
             ' neither holds, the labels keep their earlier text.
-            If dblOutputLC2 <= dblInputS Then
+            If dblInputG2 <> dblInputG1 AndAlso dblOutputLC2 <= dblInputS Then
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
