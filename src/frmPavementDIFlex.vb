@@ -19,8 +19,7 @@ Public Class frmPavementDIFlex
                 lblOutputt.Text = "Invalid CBR"
                 Exit Sub
             End If
-            ' If no button is checked, IntInputDI keeps its value from the previous click, which
-            ' is 0 before any DI has been picked. With 0, none of the branches below run.
+            ' If no button is checked, "Invalid DI" is shown and nothing is calculated.
             If rbtn1.Checked Then
                 IntInputDI = 1
             ElseIf rbtn2.Checked Then
@@ -41,7 +40,9 @@ Public Class frmPavementDIFlex
                 IntInputDI = 9
             ElseIf rbtn10.Checked Then
                 IntInputDI = 10
-
+            Else
+                lblOutputt.Text = "Invalid DI"
+                Exit Sub
             End If
 
             ' Each DI branch is a piecewise-linear fit in inches over CBR 2 to 50. Every range is
@@ -229,7 +230,7 @@ Public Class frmPavementDIFlex
             End If
 
             swSaveData.WriteLine(txtbxCBR.Text)
-            ' If no DI button is checked, no DI line is written.
+            ' If no DI button is checked, an empty DI line is written.
             If rbtn1.Checked Then
                 swSaveData.WriteLine("1")
             ElseIf rbtn2.Checked Then
@@ -250,6 +251,8 @@ Public Class frmPavementDIFlex
                 swSaveData.WriteLine("9")
             ElseIf rbtn10.Checked Then
                 swSaveData.WriteLine("10")
+            Else
+                swSaveData.WriteLine("")
             End If
 
             ' The stored result is in whichever unit was active when it was calculated.
