@@ -55,13 +55,14 @@ Public Class frmFloorsFiberConcDefl
 
 
             'The values for axle load are set to match the options for the user for rbtns in the form
+            IntInputL = 0
             If rbtn25.Checked = True Then IntInputL = 25
             If rbtn50.Checked = True Then IntInputL = 50
             If rbtn75.Checked = True Then IntInputL = 75
             If rbtn100.Checked = True Then IntInputL = 100
             ' All load buttons sit directly on the form, so checking one unchecks the others and
-            ' at most one of these lines applies. With none checked, IntInputL keeps its value
-            ' from the previous click, which is 0 on the first.
+            ' at most one of these lines applies. With none checked, IntInputL stays 0 and
+            ' "Invalid L" is shown.
             If rbtn120.Checked = True Then IntInputL = 120
 
             ' Limits are checked after conversion, so in metric the accepted ranges are 127 to 254
@@ -72,6 +73,9 @@ Public Class frmFloorsFiberConcDefl
                 Exit Sub
             ElseIf dblInputk > 500 Or dblInputk < 25 Then
                 lblOutput.Text = "Invalid k"
+                Exit Sub
+            ElseIf IntInputL = 0 Then
+                lblOutput.Text = "Invalid L"
                 Exit Sub
 
             ElseIf dblInputT >= 5 And dblInputT < 5.5 Then 'Start of big If
@@ -701,13 +705,14 @@ New System.IO.StreamWriter(dlgSave.FileName, False)
             writer.WriteLine(txtbxk.Text)
 
             ' These tokens are matched literally when a file is opened, so changing their spelling
-            ' stops older files from restoring the load. A load line is written only when a button
-            ' is checked, and Open expects that line to be fifth.
+            ' stops older files from restoring the load. With no button checked an empty load line
+            ' is written, since Open expects that line to be fifth.
             If rbtn25.Checked = True Then writer.WriteLine("25")
             If rbtn50.Checked = True Then writer.WriteLine("Fifty")
             If rbtn75.Checked = True Then writer.WriteLine("SevenFive")
             If rbtn100.Checked = True Then writer.WriteLine("100")
             If rbtn120.Checked = True Then writer.WriteLine("onetwenty")
+            If Not (rbtn25.Checked Or rbtn50.Checked Or rbtn75.Checked Or rbtn100.Checked Or rbtn120.Checked) Then writer.WriteLine("")
 
 
             ' The result is saved as the label's display text, not as a number.
