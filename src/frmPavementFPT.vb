@@ -17,8 +17,10 @@ Public Class frmPavementFPT
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
-        ' Results are only recomputed when both inputs parse. Otherwise the labels below are
-        ' rewritten with the last computed values, which are zero before the first calculation.
+        ' Results are only computed when both inputs parse. Otherwise the labels below show zero.
+        dblOutputc = 0
+        dblOutputs = 0
+        dblOutputb = 0
         If blnInputFP = True And blnInputt = True Then
             Dim dblFP As Double = dblInputFP
             Dim dblT As Double = dblInputt
@@ -36,8 +38,8 @@ Public Class frmPavementFPT
             dblOutputc = dblFP - dblT
 
             ' Each r button sets s and b as fixed fractions of c. For example, r = 1.0 with c = 42
-            ' gives s = 8.4 and b = 33.6. If no button is checked, s and b keep their previous
-            ' values while c is updated.
+            ' gives s = 8.4 and b = 33.6. If no button is checked, s and b stay zero while c is
+            ' updated.
             If rbtnr06.Checked = True Then
                 dblOutputs = 0.215 * dblOutputc
                 dblOutputb = 0.8625 * dblOutputc
@@ -87,18 +89,19 @@ Public Class frmPavementFPT
                 dblOutputs = 0.1425 * dblOutputc
                 dblOutputb = 0.5625 * dblOutputc
             End If
+
+            If cbxMetric.Checked = True Then
+                dblOutputc = dblOutputc * 25.4
+                dblOutputb = dblOutputb * 25.4
+                dblOutputs = dblOutputs * 25.4
+            End If
         End If
 
-        ' The results stay in inches and are converted for display only.
-        Dim dblUnit As Double = 1
-        If cbxMetric.Checked = True Then
-            dblUnit = 25.4
-        End If
         ' Values go through a string and are shown with two decimals, so a saved file holds
         ' rounded results.
-        lblOutputc.Text = FormatNumber((dblOutputc * dblUnit).ToString, 2)
-        lblOutputb.Text = FormatNumber((dblOutputb * dblUnit).ToString, 2)
-        lblOutputs.Text = FormatNumber((dblOutputs * dblUnit).ToString, 2)
+        lblOutputc.Text = FormatNumber(dblOutputc.ToString, 2)
+        lblOutputb.Text = FormatNumber(dblOutputb.ToString, 2)
+        lblOutputs.Text = FormatNumber(dblOutputs.ToString, 2)
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click

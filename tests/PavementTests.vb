@@ -155,7 +155,7 @@ Public Class PavementTests
         End Using
     End Sub
 
-    ''' <summary>FP 48, t 6, r 1.4: c = 42, s = 0.185c = 7.77, b = 0.725c = 30.45 in; no r picked keeps s and b.</summary>
+    ''' <summary>FP 48, t 6, r 1.4: c = 42, s = 0.185c = 7.77, b = 0.725c = 30.45 in; no r picked gives no s and b.</summary>
     <Fact>
     Public Sub FPTCalculateConvertsOnlyForDisplay()
         Using f As New frmPavementFPT()
@@ -170,7 +170,7 @@ Public Class PavementTests
             Assert.Equal({"1,066.80", "773.43", "197.36"}, {f.lblOutputc.Text, f.lblOutputb.Text, f.lblOutputs.Text})
             f.rbtnr14.Checked = False
             f.btnCalculate.PerformClick()
-            Assert.Equal({"1,066.80", "773.43", "197.36"}, {f.lblOutputc.Text, f.lblOutputb.Text, f.lblOutputs.Text})
+            Assert.Equal({"1,066.80", "0.00", "0.00"}, {f.lblOutputc.Text, f.lblOutputb.Text, f.lblOutputs.Text})
         End Using
     End Sub
 
