@@ -35,9 +35,9 @@ Public Class frmTrafficSkiddingDist
     Private Sub txtbxG_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG.TextChanged
         strInputG = txtbxG.Text
         blnInputG = Double.TryParse(strInputG, dblInputG)
-        ' A failed parse leaves dblInputG at 0, so an empty or unreadable grade still counts as
-        ' valid and is used as a level road.
-        If dblInputG <= 0 Then blnInputG = True
+        ' A failed parse leaves dblInputG at 0, so only a grade that parses counts as valid; a
+        ' level road is entered as 0.
+        If blnInputG AndAlso dblInputG <= 0 Then blnInputG = True
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
@@ -114,7 +114,7 @@ Public Class frmTrafficSkiddingDist
     End Sub
 
     ''' <summary>
-    ''' Clearing the boxes makes speed and f invalid until re-entered.
+    ''' Clearing the boxes makes speed, f and G invalid until re-entered.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""

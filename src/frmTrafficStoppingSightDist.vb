@@ -60,9 +60,9 @@ Public Class frmTrafficStoppingSightDist
     Private Sub txtbxG_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG.TextChanged
         strInputG = txtbxG.Text
         blnInputG = Double.TryParse(strInputG, dblInputG)
-        ' A failed parse leaves dblInputG at 0, so a blank or unreadable grade is taken as a level
-        ' road. Any value at or below zero is accepted.
-        If dblInputG <= 0 Then
+        ' A failed parse leaves dblInputG at 0, so only a grade that parses counts as valid; a
+        ' level road is entered as 0. Any value at or below zero is accepted.
+        If blnInputG AndAlso dblInputG <= 0 Then
             blnInputG = True
         End If
     End Sub
@@ -162,7 +162,7 @@ Public Class frmTrafficStoppingSightDist
         ' This procedure clears the text and output boxes of data
         Me.txtbxTitle.Text = ""
 
-        ' The handlers mark these inputs invalid, except grade, which still counts as 0.
+        ' The handlers mark these inputs invalid.
         Me.txtbxMPH.Text = ""
         Me.txtbxtp.Text = ""
         Me.txtbxf.Text = ""

@@ -71,9 +71,9 @@ Public Class frmTrafficVrtCrvSagStop
         strInputG1 = txtbxG1.Text
         ' TryParse uses the current culture and sets dblInputG1 to 0 when it fails.
         blnInputG1 = Double.TryParse(strInputG1, dblInputG1)
-        ' A failed parse leaves 0 here, so empty or non-numeric text is also accepted as G1 = 0.
-        ' Positive values keep the TryParse flag, so the sign is not enforced.
-        If dblInputG1 <= 0.0 Then
+        ' Only text that parses is accepted. Positive values keep the TryParse flag, so the sign
+        ' is not enforced.
+        If blnInputG1 AndAlso dblInputG1 <= 0.0 Then
             blnInputG1 = True
         End If
     End Sub
@@ -249,7 +249,7 @@ Public Class frmTrafficVrtCrvSagStop
         'Description:   This procedure clears all text fields and outputs.
         '*****************************************************************************************
         txtbxTitle.Text = ""
-        ' Clearing raises TextChanged: G2 and S become invalid, but G1 is still accepted as 0.
+        ' Clearing raises TextChanged, so G1, G2 and S become invalid.
         txtbxG1.Text = ""
         txtbxG2.Text = ""
         txtbxS.Text = ""
