@@ -17,6 +17,8 @@ Public Class frmTrafficCrstVrtCrvPass
         ' Nothing is calculated or changed unless all three inputs parsed; the labels keep their
         ' last text.
         If blnInputG1 And blnInputG2 And blnInputS Then
+            lblOutputLC.Text = ""
+            lblOutput.Text = ""
             ' For example, G1 = 3, G2 = -3 and S = 1000 give LC1 = 6 × 1,000,000 / 3093 ≈ 1939.86,
             ' which exceeds S and is shown, while LC2 = 2000 - 515.5 = 1484.5 is above S and is
             ' not.
@@ -27,8 +29,8 @@ Public Class frmTrafficCrstVrtCrvPass
                 lblOutput.Text = FormatNumber(dblOutputLC1.ToString, 2)
             End If
             ' This check runs after the first one, so when both cases hold, LC2 replaces LC1. When
-            ' neither holds, the labels keep their previous text.
-            If dblOutputLC2 <= dblInputS Then
+            ' neither holds, the labels stay cleared. G1 equal to G2 would divide by zero above.
+            If dblInputG1 <> dblInputG2 AndAlso dblOutputLC2 <= dblInputS Then
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If

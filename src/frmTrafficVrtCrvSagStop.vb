@@ -31,6 +31,8 @@ Public Class frmTrafficVrtCrvSagStop
         'Description:   This procedure gets the information needed and calculates the Sag vertical curve length.
         '*****************************************************************************************
         If blnInputG1 = True And blnInputG2 = True And blnInputS = True Then
+            lblOutputLC.Text = ""
+            lblOutput.Text = ""
             Dim dblS As Double = dblInputS            'Sight distance in feet used in the formulas
             If cbxMetric.Checked = True Then
                 ' Metres to feet (3.280839895 ft per m), so the same feet-based constants serve
@@ -52,7 +54,7 @@ Public Class frmTrafficVrtCrvSagStop
                 lblOutput.Text = FormatNumber(dblOutputLC1.ToString, 2)
             End If
             ' Both tests always run. If both hold, this branch overwrites the "LC > S" result. If
-            ' neither holds, the labels keep their earlier text.
+            ' neither holds, the labels stay cleared.
             If dblInputG2 <> dblInputG1 AndAlso dblOutputLC2 <= dblInputS Then
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
