@@ -108,6 +108,8 @@ Public Class frmFloorsReinfTh
         ' When the entry does not parse as a number, nothing is calculated and the last result
         ' stays shown.
         If blnInputh = True Then
+            ' With neither option checked no branch below writes, so the label is left empty.
+            lblOutput.Text = ""
             Dim dblh As Double = dblInputh
             If cbxMetric.Checked = True Then
                 ' Millimetres are converted by 1/25.4, so the range checks and formulas below
