@@ -19,6 +19,10 @@ Public Class FloorsTests
             ' 4000^0.667 = 252.68; * 2.3 = 581.17 psi.
             Calc(f, "txtbxfc", "4000")
             Assert.Equal("581.17", f.lblOutput.Text)
+            ' 27579 kPa is 4000 psi; 581.17 psi is 4007.01 kPa.
+            f.cbxMetric.Checked = True
+            Calc(f, "txtbxfc", "27579")
+            Assert.Equal("4,007.01", f.lblOutput.Text)
         End Using
     End Sub
 
@@ -167,6 +171,10 @@ Public Class FloorsTests
             f.btnOne.Checked = True
             Calc(f, "txtbxh", "254")
             Assert.Equal("0.38", f.lblOutput.Text)
+            ' The two-inch curve starts at 8 in, so 190.5 mm (7.5 in) is out of its range.
+            f.btnTwo.Checked = True
+            Calc(f, "txtbxh", "190.5")
+            Assert.Equal("h value out of range", f.lblOutput.Text)
         End Using
     End Sub
 
@@ -198,6 +206,10 @@ Public Class FloorsTests
             f.rbtn3.Checked = True
             Calc(f, "txtbxSc", "3500", "txtbxk", "50")
             Assert.Equal("152.40", f.lblOutputt.Text)
+            ' With no design index checked there is no thickness to show.
+            f.rbtn3.Checked = False
+            Calc(f, "txtbxSc", "3500", "txtbxk", "50")
+            Assert.Equal("Invalid DI", f.lblOutputt.Text)
         End Using
     End Sub
 

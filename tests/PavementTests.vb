@@ -82,6 +82,10 @@ Public Class PavementTests
             Fill(f, "txtbxESALy1", "100000", "txtbxi", "0.04", "txtbxx", "3")
             f.btnCalculate.PerformClick()
             Assert.Equal("312,160.00", f.lblOutput.Text)
+            ' No growth: three years of 100,000.
+            Fill(f, "txtbxi", "0")
+            f.btnCalculate.PerformClick()
+            Assert.Equal("300,000.00", f.lblOutput.Text)
         End Using
     End Sub
 
@@ -174,20 +178,37 @@ Public Class PavementTests
         End Using
     End Sub
 
-    ''' <summary>S'c 650-700 psi, k 100-200 pci, DI 7 gives 7 in.</summary>
+    ''' <summary>S'c 650-700 psi, k 100-200 pci, DI 7 gives 7 in; 600-650 psi with DI 8 gives 8 in. Saved with no
+    ''' DI checked, the result comes back.</summary>
     <Fact>
     Public Sub ParkingLotsCalculate()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         Using f As New frmPavementParkingLots()
             f.Show()
             f.rbtn7.Checked = True
             Fill(f, "txtbxSc", "650", "txtbxk", "150")
             f.btnCalculate.PerformClick()
             Assert.Equal("7.00", f.lblOutputt.Text)
+            f.rbtn8.Checked = True
+            Fill(f, "txtbxSc", "620")
+            f.btnCalculate.PerformClick()
+            Assert.Equal("8.00", f.lblOutputt.Text)
+            f.rbtn7.Checked = True
             f.cbxMetric.Checked = True
             Fill(f, "txtbxSc", "4600", "txtbxk", "40")
             f.btnCalculate.PerformClick()
             Assert.Equal("177.80", f.lblOutputt.Text)
+            f.rbtn7.Checked = False
+            AnswerFileDialog(f.dlgSave, path)
+            f.ToolStripMenuItem3.PerformClick()
         End Using
+        Using f As New frmPavementParkingLots()
+            f.Show()
+            AnswerFileDialog(f.dlgOpen, path)
+            f.ToolStripMenuItem1.PerformClick()
+            Assert.Equal("177.80", f.lblOutputt.Text)
+        End Using
+        IO.File.Delete(path)
     End Sub
 
     ''' <summary>S'c 450 and k 100 open their bands: 450-500 psi, 100-200 pci, DI 5 gives 8 in (the lower bands give 9).</summary>

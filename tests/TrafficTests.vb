@@ -38,6 +38,9 @@ Public Class TrafficTests
             Calc(f.btnCalculate, f.txtbxG1, "1", f.txtbxG2, "-1", f.txtbxS, "500")
             Assert.Equal("LC < S", f.lblOutputLC.Text)
             Assert.Equal("335.50", f.lblOutput.Text)
+            ' Equal grades need no curve: nothing is shown.
+            Calc(f.btnCalculate, f.txtbxG1, "-1")
+            Assert.Equal({"", ""}, {f.lblOutputLC.Text, f.lblOutput.Text})
         End Using
     End Sub
 
