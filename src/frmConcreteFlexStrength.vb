@@ -77,19 +77,22 @@ Public Class frmConcreteFlexStrength
         dlgResult = dlgOpen.ShowDialog()
         If dlgResult = Windows.Forms.DialogResult.OK Then
             Dim sr As StreamReader = New StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = sr.ReadLine
-            strMetric = sr.ReadLine
-            ' Any other value, including a missing line, loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text fires txtbxfc_TextChanged, so the loaded fc is reparsed. The loaded
-            ' result is shown as saved, not recomputed.
-            txtbxfc.Text = sr.ReadLine
-            lblOutput.Text = sr.ReadLine
-            sr.Close()
+            Try
+                txtbxTitle.Text = sr.ReadLine
+                strMetric = sr.ReadLine
+                ' Any other value, including a missing line, loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text fires txtbxfc_TextChanged, so the loaded fc is reparsed. The loaded
+                ' result is shown as saved, not recomputed.
+                txtbxfc.Text = sr.ReadLine
+                lblOutput.Text = sr.ReadLine
+            Finally
+                sr.Close()
+            End Try
 
         End If
 

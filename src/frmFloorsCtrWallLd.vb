@@ -117,31 +117,34 @@ Public Class frmFloorsCtrWallLd
         If strDialogResult = Windows.Forms.DialogResult.OK Then
             'Open file.
             reader = New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            'Read input and output items.  Each is on the next line.
-            'Read calculation title.
-            txtbxTitle.Text = reader.ReadLine()
+                'Read input and output items.  Each is on the next line.
+                'Read calculation title.
+                txtbxTitle.Text = reader.ReadLine()
 
-            'Read and compare metric/english unit input, then check
-            '"Metric units" checkbox accordingly.
-            strMetric = reader.ReadLine()
-            ' Any line other than exactly "Metric" loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                'Read and compare metric/english unit input, then check
+                '"Metric units" checkbox accordingly.
+                strMetric = reader.ReadLine()
+                ' Any line other than exactly "Metric" loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            'Read and save inputs.
-            txtbxfc.Text = reader.ReadLine()
-            txtbxk.Text = reader.ReadLine()
-            txtbxte.Text = reader.ReadLine()
-            ' The saved output is shown as stored and is not recalculated.
-            lblOutput.Text = reader.ReadLine()
+                'Read and save inputs.
+                txtbxfc.Text = reader.ReadLine()
+                txtbxk.Text = reader.ReadLine()
+                txtbxte.Text = reader.ReadLine()
+                ' The saved output is shown as stored and is not recalculated.
+                lblOutput.Text = reader.ReadLine()
 
 
-            'Close file.
-            reader.Close()
+            Finally
+                'Close file.
+                reader.Close()
+            End Try
         End If
     End Sub
 

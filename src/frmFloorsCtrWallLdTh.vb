@@ -99,27 +99,30 @@ Public Class frmFloorsCtrWallLdTh
         If dlgReult = Windows.Forms.DialogResult.OK Then
             strFilename = dlgOpen.FileName
             Dim objInputFile As New System.IO.StreamReader(strFilename)
+            Try
 
-            txtbxTitle.Text = objInputFile.ReadLine
+                txtbxTitle.Text = objInputFile.ReadLine
 
-            strMetric = objInputFile.ReadLine
-            ' Any other text, including a missing line, loads as English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else : cbxMetric.Checked = False
-            End If
+                strMetric = objInputFile.ReadLine
+                ' Any other text, including a missing line, loads as English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else : cbxMetric.Checked = False
+                End If
 
-            ' Setting Text fires the TextChanged handlers, which reparse the loaded values.
-            txtbxfc.Text = objInputFile.ReadLine
+                ' Setting Text fires the TextChanged handlers, which reparse the loaded values.
+                txtbxfc.Text = objInputFile.ReadLine
 
-            txtbxk.Text = objInputFile.ReadLine
+                txtbxk.Text = objInputFile.ReadLine
 
-            txtbxP.Text = objInputFile.ReadLine
+                txtbxP.Text = objInputFile.ReadLine
 
-            ' The saved result is shown as stored, not recalculated.
-            lblOutput.Text = objInputFile.ReadLine
+                ' The saved result is shown as stored, not recalculated.
+                lblOutput.Text = objInputFile.ReadLine
 
-            objInputFile.Close()
+            Finally
+                objInputFile.Close()
+            End Try
 
         End If
     End Sub

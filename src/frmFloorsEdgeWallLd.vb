@@ -118,25 +118,28 @@ Public Class frmFloorsEdgeWallLd
         If dresult = Windows.Forms.DialogResult.OK Then
             'Read input and output values from save file 
             objReader = New IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objReader.ReadLine
-            ' Any line other than "Metric", including a missing line, loads as English units.
-            strMetric = objReader.ReadLine()
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting these texts fires the TextChanged handlers, which re-parse the values and
-            ' update the valid-input flags.
-            txtbxfc.Text = objReader.ReadLine
-            txtbxk.Text = objReader.ReadLine
-            txtbxte.Text = objReader.ReadLine
-            ' The saved output is shown as it was stored and is not recalculated, so it may not
-            ' match the inputs until Calculate is pressed.
-            lblOutput.Text = objReader.ReadLine
+            Try
+                txtbxTitle.Text = objReader.ReadLine
+                ' Any line other than "Metric", including a missing line, loads as English units.
+                strMetric = objReader.ReadLine()
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting these texts fires the TextChanged handlers, which re-parse the values and
+                ' update the valid-input flags.
+                txtbxfc.Text = objReader.ReadLine
+                txtbxk.Text = objReader.ReadLine
+                txtbxte.Text = objReader.ReadLine
+                ' The saved output is shown as it was stored and is not recalculated, so it may not
+                ' match the inputs until Calculate is pressed.
+                lblOutput.Text = objReader.ReadLine
 
-            'Clean up resources
-            objReader.Close()
+            Finally
+                'Clean up resources
+                objReader.Close()
+            End Try
 
         End If
 

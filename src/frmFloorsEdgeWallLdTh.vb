@@ -88,20 +88,23 @@ Public Class frmFloorsEdgeWallLdTh
         Dim strmReader As IO.StreamReader
         If dlgOpen.ShowDialog() = Windows.Forms.DialogResult.OK Then
             strmReader = New IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = strmReader.ReadLine
-            strMetric = strmReader.ReadLine
-            ' Any second line other than "Metric" loads as US units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxfc.Text = strmReader.ReadLine
-            txtbxk.Text = strmReader.ReadLine
-            txtbxP.Text = strmReader.ReadLine
-            ' The saved output is shown as stored, not recalculated.
-            lblOutput.Text = strmReader.ReadLine
-            strmReader.Close()
+            Try
+                txtbxTitle.Text = strmReader.ReadLine
+                strMetric = strmReader.ReadLine
+                ' Any second line other than "Metric" loads as US units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxfc.Text = strmReader.ReadLine
+                txtbxk.Text = strmReader.ReadLine
+                txtbxP.Text = strmReader.ReadLine
+                ' The saved output is shown as stored, not recalculated.
+                lblOutput.Text = strmReader.ReadLine
+            Finally
+                strmReader.Close()
+            End Try
         End If
     End Sub
 

@@ -78,18 +78,21 @@ Public Class frmFloorsFiberAllDefl
         dlgResult = dlgOpen.ShowDialog()
         If dlgResult = Windows.Forms.DialogResult.OK Then
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objReader.ReadLine
-            strMetric = objReader.ReadLine
-            ' Any line other than exactly "Metric" loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxTP.Text = objReader.ReadLine
-            ' The saved result is shown as it was and is not recalculated.
-            lblOutput.Text = objReader.ReadLine
-            objReader.Close()
+            Try
+                txtbxTitle.Text = objReader.ReadLine
+                strMetric = objReader.ReadLine
+                ' Any line other than exactly "Metric" loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxTP.Text = objReader.ReadLine
+                ' The saved result is shown as it was and is not recalculated.
+                lblOutput.Text = objReader.ReadLine
+            Finally
+                objReader.Close()
+            End Try
         End If
     End Sub
 

@@ -730,34 +730,37 @@ New System.IO.StreamWriter(dlgSave.FileName, False)
 
 
             Dim reader As New IO.StreamReader(dlgOpen.FileName)
+            Try
 
 
-            txtbxTitle.Text = reader.ReadLine()
-            strMetric = reader.ReadLine()
-            ' Only the exact text "Metric" selects metric units. Any other line, including a
-            ' missing one (ReadLine returns Nothing at end of file), selects English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the box text raises TextChanged, which refreshes the stored string, so a
-            ' Calculate after Open uses the loaded values.
-            txtbxT.Text = reader.ReadLine()
-            txtbxk.Text = reader.ReadLine()
-            strbutton = reader.ReadLine()
+                txtbxTitle.Text = reader.ReadLine()
+                strMetric = reader.ReadLine()
+                ' Only the exact text "Metric" selects metric units. Any other line, including a
+                ' missing one (ReadLine returns Nothing at end of file), selects English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the box text raises TextChanged, which refreshes the stored string, so a
+                ' Calculate after Open uses the loaded values.
+                txtbxT.Text = reader.ReadLine()
+                txtbxk.Text = reader.ReadLine()
+                strbutton = reader.ReadLine()
 
-            ' If the token matches none of these, the current selection is left as it was.
-            If strbutton = "25" Then rbtn25.Checked = True
-            If strbutton = "Fifty" Then rbtn50.Checked = True
-            If strbutton = "SevenFive" Then rbtn75.Checked = True
-            If strbutton = "100" Then rbtn100.Checked = True
-            If strbutton = "onetwenty" Then rbtn120.Checked = True
+                ' If the token matches none of these, the current selection is left as it was.
+                If strbutton = "25" Then rbtn25.Checked = True
+                If strbutton = "Fifty" Then rbtn50.Checked = True
+                If strbutton = "SevenFive" Then rbtn75.Checked = True
+                If strbutton = "100" Then rbtn100.Checked = True
+                If strbutton = "onetwenty" Then rbtn120.Checked = True
 
-            ' Shows the saved result as written, even if it no longer matches the inputs under the
-            ' current code.
-            lblOutput.Text = reader.ReadLine()
-            reader.Close()
+                ' Shows the saved result as written, even if it no longer matches the inputs under the
+                ' current code.
+                lblOutput.Text = reader.ReadLine()
+            Finally
+                reader.Close()
+            End Try
         End If
     End Sub
 

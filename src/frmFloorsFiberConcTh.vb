@@ -2019,61 +2019,64 @@ Public Class frmFloorsFiberConcTh                                       'Declare
             ' Lines are read in the order Save writes them: title, units, S'c, k, design index,
             ' result. The order here and in Save must change together.
             Dim objStreamReader As New StreamReader(dlgOpen.FileName)    'Create new streamreader object named ObjStreamReader
+            Try
 
-            ' ReadLine returns Nothing past the end of the file, and assigning Nothing to Text
-            ' leaves the control empty. A short file therefore loads without an error.
-            txtbxTitle.Text = objStreamReader.ReadLine()            'Title of calculation
+                ' ReadLine returns Nothing past the end of the file, and assigning Nothing to Text
+                ' leaves the control empty. A short file therefore loads without an error.
+                txtbxTitle.Text = objStreamReader.ReadLine()            'Title of calculation
 
-            strMetric = objStreamReader.ReadLine()                  'Whether metric units are used
-            ' Only the exact text "Metric" turns metric units on. Anything else, including a
-            ' missing line, selects English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                strMetric = objStreamReader.ReadLine()                  'Whether metric units are used
+                ' Only the exact text "Metric" turns metric units on. Anything else, including a
+                ' missing line, selects English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Setting Text raises TextChanged when the text differs. That handler re-runs TryParse
-            ' and sets blnInputSc and blnInputk, so Calculate works on the opened values without
-            ' retyping. These lines are read after the units line, so the checkbox already matches
-            ' the units the values were saved in.
-            txtbxSc.Text = objStreamReader.ReadLine()               'Flexural Strength of Concrete
-            txtbxk.Text = objStreamReader.ReadLine()                'Modulus of subgrade reaction
+                ' Setting Text raises TextChanged when the text differs. That handler re-runs TryParse
+                ' and sets blnInputSc and blnInputk, so Calculate works on the opened values without
+                ' retyping. These lines are read after the units line, so the checkbox already matches
+                ' the units the values were saved in.
+                txtbxSc.Text = objStreamReader.ReadLine()               'Flexural Strength of Concrete
+                txtbxk.Text = objStreamReader.ReadLine()                'Modulus of subgrade reaction
 
-            strbutton = objStreamReader.ReadLine()                  'Which radiobutton is checked
+                strbutton = objStreamReader.ReadLine()                  'Which radiobutton is checked
 
-            ' Setting Checked to True on one button unchecks the others, because all ten sit
-            ' directly on the form. A value that matches none of "1" to "10", including a missing
-            ' line, leaves the buttons as they were before Open.
-            If strbutton = "1" Then
-                rbtn1.Checked = True
-            ElseIf strbutton = "2" Then
-                rbtn2.Checked = True
-            ElseIf strbutton = "3" Then
-                rbtn3.Checked = True
-            ElseIf strbutton = "4" Then
-                rbtn4.Checked = True
-            ElseIf strbutton = "5" Then
-                rbtn5.Checked = True
-            ElseIf strbutton = "6" Then
-                rbtn6.Checked = True
-            ElseIf strbutton = "7" Then
-                rbtn7.Checked = True
-            ElseIf strbutton = "8" Then
-                rbtn8.Checked = True
-            ElseIf strbutton = "9" Then
-                rbtn9.Checked = True
-            ElseIf strbutton = "10" Then
-                rbtn10.Checked = True
-            End If
+                ' Setting Checked to True on one button unchecks the others, because all ten sit
+                ' directly on the form. A value that matches none of "1" to "10", including a missing
+                ' line, leaves the buttons as they were before Open.
+                If strbutton = "1" Then
+                    rbtn1.Checked = True
+                ElseIf strbutton = "2" Then
+                    rbtn2.Checked = True
+                ElseIf strbutton = "3" Then
+                    rbtn3.Checked = True
+                ElseIf strbutton = "4" Then
+                    rbtn4.Checked = True
+                ElseIf strbutton = "5" Then
+                    rbtn5.Checked = True
+                ElseIf strbutton = "6" Then
+                    rbtn6.Checked = True
+                ElseIf strbutton = "7" Then
+                    rbtn7.Checked = True
+                ElseIf strbutton = "8" Then
+                    rbtn8.Checked = True
+                ElseIf strbutton = "9" Then
+                    rbtn9.Checked = True
+                ElseIf strbutton = "10" Then
+                    rbtn10.Checked = True
+                End If
 
-            ' The result is restored as saved text and is not recalculated. It may read "Invalid
-            ' S'c" or "Invalid k", or be empty, and it matches the inputs only as they were when
-            ' saved.
-            lblOutputt.Text = objStreamReader.ReadLine()            'Output summary
+                ' The result is restored as saved text and is not recalculated. It may read "Invalid
+                ' S'c" or "Invalid k", or be empty, and it matches the inputs only as they were when
+                ' saved.
+                lblOutputt.Text = objStreamReader.ReadLine()            'Output summary
 
-            ' This releases the file so it can be saved over or opened again.
-            objStreamReader.Close()                                 'Close streamreader object
+            Finally
+                ' This releases the file so it can be saved over or opened again.
+                objStreamReader.Close()                                 'Close streamreader object
+            End Try
         End If
     End Sub
 

@@ -109,24 +109,27 @@ Public Class frmFloorsModSoil
         Dim sReadData As System.IO.StreamReader
         If result = Windows.Forms.DialogResult.OK Then
             sReadData = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = sReadData.ReadLine()
+            Try
+                txtbxTitle.Text = sReadData.ReadLine()
 
-            strMetric = sReadData.ReadLine()
-            ' Any unit line other than "Metric", including a missing one, loads as imperial.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                strMetric = sReadData.ReadLine()
+                ' Any unit line other than "Metric", including a missing one, loads as imperial.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Setting the text raises TextChanged, which refreshes the parsed values used by
-            ' Calculate.
-            txtbxh.Text = sReadData.ReadLine()
-            txtbxhs.Text = sReadData.ReadLine()
-            txtbxEf.Text = sReadData.ReadLine()
-            lblOutput.Text = sReadData.ReadLine()
+                ' Setting the text raises TextChanged, which refreshes the parsed values used by
+                ' Calculate.
+                txtbxh.Text = sReadData.ReadLine()
+                txtbxhs.Text = sReadData.ReadLine()
+                txtbxEf.Text = sReadData.ReadLine()
+                lblOutput.Text = sReadData.ReadLine()
 
-            sReadData.Close()
+            Finally
+                sReadData.Close()
+            End Try
         End If
     End Sub
 

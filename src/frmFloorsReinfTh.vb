@@ -70,32 +70,35 @@ Public Class frmFloorsReinfTh
 
         If dlgResults = Windows.Forms.DialogResult.OK Then
             sr = New IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = sr.ReadLine
+                txtbxTitle.Text = sr.ReadLine
 
-            strMetric = sr.ReadLine()
+                strMetric = sr.ReadLine()
 
-            ' Any value other than "Metric" opens in inch units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                ' Any value other than "Metric" opens in inch units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            strInputFromFile = sr.ReadLine()
-            If strInputFromFile = "One" Then
-                btnOne.Checked = True
-            ElseIf strInputFromFile = "Two" Then
-                btnTwo.Checked = True
-            End If
+                strInputFromFile = sr.ReadLine()
+                If strInputFromFile = "One" Then
+                    btnOne.Checked = True
+                ElseIf strInputFromFile = "Two" Then
+                    btnTwo.Checked = True
+                End If
 
-            txtbxh.Text = sr.ReadLine
+                txtbxh.Text = sr.ReadLine
 
-            ' The saved result is shown as stored, not recalculated.
-            lblOutput.Text = sr.ReadLine
+                ' The saved result is shown as stored, not recalculated.
+                lblOutput.Text = sr.ReadLine
 
-            ' Close the file
-            sr.Close()
+            Finally
+                ' Close the file
+                sr.Close()
+            End Try
         End If
     End Sub
 

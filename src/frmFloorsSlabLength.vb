@@ -88,21 +88,24 @@ Public Class frmFloorsSlabLength
         Dim objFile As System.IO.StreamReader
         If dlgOpen.ShowDialog = Windows.Forms.DialogResult.OK Then
             objFile = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objFile.ReadLine
-            strMetric = objFile.ReadLine
-            ' Any other unit line, including a missing one, loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting these texts fires the TextChanged handlers, which re-parse the inputs.
-            txtbxhr.Text = objFile.ReadLine
-            txtbxfs.Text = objFile.ReadLine
-            txtbxS.Text = objFile.ReadLine
-            ' The saved result is shown as stored, not recalculated.
-            lblOutput.Text = objFile.ReadLine
-            objFile.Close()
+            Try
+                txtbxTitle.Text = objFile.ReadLine
+                strMetric = objFile.ReadLine
+                ' Any other unit line, including a missing one, loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting these texts fires the TextChanged handlers, which re-parse the inputs.
+                txtbxhr.Text = objFile.ReadLine
+                txtbxfs.Text = objFile.ReadLine
+                txtbxS.Text = objFile.ReadLine
+                ' The saved result is shown as stored, not recalculated.
+                lblOutput.Text = objFile.ReadLine
+            Finally
+                objFile.Close()
+            End Try
         End If
     End Sub
 

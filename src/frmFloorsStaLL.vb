@@ -137,21 +137,24 @@ Public Class frmFloorsStaLL
             ' Each assignment fires TextChanged, so the parse flags are refreshed. Missing lines
             ' leave fields blank.
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName)
-            Me.txtbxTitle.Text = CStr(objReader.ReadLine())
-            strMetric = CStr(objReader.ReadLine())
-            ' Only an exact, case-sensitive "Metric" selects metric units.
-            If strMetric = "Metric" Then
-                Me.cbxMetric.Checked = True
-            Else
-                Me.cbxMetric.Checked = False
-            End If
-            Me.txtbxs.Text = CStr(objReader.ReadLine())
-            Me.txtbxk.Text = CStr(objReader.ReadLine())
-            Me.txtbxh.Text = CStr(objReader.ReadLine())
-            Me.txtbxE.Text = CStr(objReader.ReadLine())
-            ' The saved output is shown as it was stored, not recomputed.
-            Me.lblOutput.Text = CStr(objReader.ReadLine())
-            objReader.Close()
+            Try
+                Me.txtbxTitle.Text = CStr(objReader.ReadLine())
+                strMetric = CStr(objReader.ReadLine())
+                ' Only an exact, case-sensitive "Metric" selects metric units.
+                If strMetric = "Metric" Then
+                    Me.cbxMetric.Checked = True
+                Else
+                    Me.cbxMetric.Checked = False
+                End If
+                Me.txtbxs.Text = CStr(objReader.ReadLine())
+                Me.txtbxk.Text = CStr(objReader.ReadLine())
+                Me.txtbxh.Text = CStr(objReader.ReadLine())
+                Me.txtbxE.Text = CStr(objReader.ReadLine())
+                ' The saved output is shown as it was stored, not recomputed.
+                Me.lblOutput.Text = CStr(objReader.ReadLine())
+            Finally
+                objReader.Close()
+            End Try
         End If
 
     End Sub

@@ -100,20 +100,23 @@ Public Class frmFloorsStaLLthickness
 
         If (DialogueResult = Windows.Forms.DialogResult.OK) Then
             objreader = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objreader.ReadLine()
-            strMetric = objreader.ReadLine()
-            ' Any flag other than exactly "Metric" loads as English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxs.Text = objreader.ReadLine()
-            txtbxk.Text = objreader.ReadLine()
-            txtbxw.Text = objreader.ReadLine()
-            txtbxE.Text = objreader.ReadLine()
-            lblOutput.Text = objreader.ReadLine()
-            objreader.Close()
+            Try
+                txtbxTitle.Text = objreader.ReadLine()
+                strMetric = objreader.ReadLine()
+                ' Any flag other than exactly "Metric" loads as English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxs.Text = objreader.ReadLine()
+                txtbxk.Text = objreader.ReadLine()
+                txtbxw.Text = objreader.ReadLine()
+                txtbxE.Text = objreader.ReadLine()
+                lblOutput.Text = objreader.ReadLine()
+            Finally
+                objreader.Close()
+            End Try
         End If
 
     End Sub

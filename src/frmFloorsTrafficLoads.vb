@@ -2185,54 +2185,57 @@ Public Class frmFloorsTrafficLoads
         If result = Windows.Forms.DialogResult.OK Then
             Dim Reader As StreamReader
             Reader = New StreamReader(dlgOpen.FileName)
-            ' ReadLine returns Nothing at the end of the file, and assigning that to Text leaves
-            ' the box empty, so a short file clears the fields that follow.
-            txtbxTitle.Text = Reader.ReadLine
+            Try
+                ' ReadLine returns Nothing at the end of the file, and assigning that to Text leaves
+                ' the box empty, so a short file clears the fields that follow.
+                txtbxTitle.Text = Reader.ReadLine
 
-            strMetric = Reader.ReadLine
-            ' A missing unit line also makes this English, which clears the checkbox.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                strMetric = Reader.ReadLine
+                ' A missing unit line also makes this English, which clears the checkbox.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Assigning Text raises txtbxSc_TextChanged, which parses the loaded value.
-            txtbxSc.Text = Reader.ReadLine
+                ' Assigning Text raises txtbxSc_TextChanged, which parses the loaded value.
+                txtbxSc.Text = Reader.ReadLine
 
-            txtbxk.Text = Reader.ReadLine
+                txtbxk.Text = Reader.ReadLine
 
-            strbutton = Reader.ReadLine
+                strbutton = Reader.ReadLine
 
-            ' A line outside "1" to "10", or a missing one, leaves the radio buttons as they were.
-            If strbutton = "1" Then
-                rbtn1.Checked = True
-            ElseIf strbutton = "2" Then
-                rbtn2.Checked = True
-            ElseIf strbutton = "3" Then
-                rbtn3.Checked = True
-            ElseIf strbutton = "4" Then
-                rbtn4.Checked = True
-            ElseIf strbutton = "5" Then
-                rbtn5.Checked = True
-            ElseIf strbutton = "6" Then
-                rbtn6.Checked = True
-            ElseIf strbutton = "7" Then
-                rbtn7.Checked = True
-            ElseIf strbutton = "8" Then
-                rbtn8.Checked = True
-            ElseIf strbutton = "9" Then
-                rbtn9.Checked = True
-            ElseIf strbutton = "10" Then
-                rbtn10.Checked = True
-            End If
+                ' A line outside "1" to "10", or a missing one, leaves the radio buttons as they were.
+                If strbutton = "1" Then
+                    rbtn1.Checked = True
+                ElseIf strbutton = "2" Then
+                    rbtn2.Checked = True
+                ElseIf strbutton = "3" Then
+                    rbtn3.Checked = True
+                ElseIf strbutton = "4" Then
+                    rbtn4.Checked = True
+                ElseIf strbutton = "5" Then
+                    rbtn5.Checked = True
+                ElseIf strbutton = "6" Then
+                    rbtn6.Checked = True
+                ElseIf strbutton = "7" Then
+                    rbtn7.Checked = True
+                ElseIf strbutton = "8" Then
+                    rbtn8.Checked = True
+                ElseIf strbutton = "9" Then
+                    rbtn9.Checked = True
+                ElseIf strbutton = "10" Then
+                    rbtn10.Checked = True
+                End If
 
-            ' The saved result text is shown as it is; it is not recomputed from the loaded
-            ' inputs.
-            lblOutputt.Text = Reader.ReadLine
+                ' The saved result text is shown as it is; it is not recomputed from the loaded
+                ' inputs.
+                lblOutputt.Text = Reader.ReadLine
 
-            ' Closing the reader releases the file so that it can be saved over later.
-            Reader.Close()
+            Finally
+                ' Closing the reader releases the file so that it can be saved over later.
+                Reader.Close()
+            End Try
 
         End If
 

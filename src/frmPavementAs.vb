@@ -100,23 +100,26 @@ Public Class frmPavementAs
         dlgResult = dlgOpen.ShowDialog
         If dlgResult = Windows.Forms.DialogResult.OK Then
             Dim StreamReader As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = StreamReader.ReadLine
-            strMetric = StreamReader.ReadLine
-            ' Any second line other than "Metric", including a missing one, selects English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting each Text fires its TextChanged handler, which re-parses the value and sets
-            ' the flag Calculate checks.
-            txtbxF.Text = StreamReader.ReadLine
-            txtbxL.Text = StreamReader.ReadLine()
-            txtbxw.Text = StreamReader.ReadLine()
-            txtbxFs.Text = StreamReader.ReadLine()
-            ' The result is shown as it was saved, not recomputed.
-            lblOutput.Text = StreamReader.ReadLine
-            StreamReader.Close()
+            Try
+                txtbxTitle.Text = StreamReader.ReadLine
+                strMetric = StreamReader.ReadLine
+                ' Any second line other than "Metric", including a missing one, selects English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting each Text fires its TextChanged handler, which re-parses the value and sets
+                ' the flag Calculate checks.
+                txtbxF.Text = StreamReader.ReadLine
+                txtbxL.Text = StreamReader.ReadLine()
+                txtbxw.Text = StreamReader.ReadLine()
+                txtbxFs.Text = StreamReader.ReadLine()
+                ' The result is shown as it was saved, not recomputed.
+                lblOutput.Text = StreamReader.ReadLine
+            Finally
+                StreamReader.Close()
+            End Try
         End If
     End Sub
 

@@ -268,44 +268,47 @@ Public Class frmPavementDIFlex
         If fileok = Windows.Forms.DialogResult.OK Then
 
             Dim rwReadData As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = rwReadData.ReadLine
-            strMetric = rwReadData.ReadLine
-            ' Any line other than exactly "Metric" counts as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text raises txtbxCBR_TextChanged, which refreshes dblInputCBR and
-            ' blnInputCBR. This lets Calculate work on loaded data without retyping.
-            txtbxCBR.Text = rwReadData.ReadLine
-            strbutton = rwReadData.ReadLine
-            ' A value outside "1" to "10" leaves the DI buttons as they were.
-            If strbutton = "1" Then
-                rbtn1.Checked = True
-            ElseIf strbutton = "2" Then
-                rbtn2.Checked = True
-            ElseIf strbutton = "3" Then
-                rbtn3.Checked = True
-            ElseIf strbutton = "4" Then
-                rbtn4.Checked = True
-            ElseIf strbutton = "5" Then
-                rbtn5.Checked = True
-            ElseIf strbutton = "6" Then
-                rbtn6.Checked = True
-            ElseIf strbutton = "7" Then
-                rbtn7.Checked = True
-            ElseIf strbutton = "8" Then
-                rbtn8.Checked = True
-            ElseIf strbutton = "9" Then
-                rbtn9.Checked = True
-            ElseIf strbutton = "10" Then
-                rbtn10.Checked = True
-            End If
-            ' The result is restored as saved, not recalculated. If the unit or inputs change
-            ' afterwards, it can disagree with them until Calculate is pressed.
-            lblOutputt.Text = rwReadData.ReadLine
-            rwReadData.Close()
+            Try
+                txtbxTitle.Text = rwReadData.ReadLine
+                strMetric = rwReadData.ReadLine
+                ' Any line other than exactly "Metric" counts as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text raises txtbxCBR_TextChanged, which refreshes dblInputCBR and
+                ' blnInputCBR. This lets Calculate work on loaded data without retyping.
+                txtbxCBR.Text = rwReadData.ReadLine
+                strbutton = rwReadData.ReadLine
+                ' A value outside "1" to "10" leaves the DI buttons as they were.
+                If strbutton = "1" Then
+                    rbtn1.Checked = True
+                ElseIf strbutton = "2" Then
+                    rbtn2.Checked = True
+                ElseIf strbutton = "3" Then
+                    rbtn3.Checked = True
+                ElseIf strbutton = "4" Then
+                    rbtn4.Checked = True
+                ElseIf strbutton = "5" Then
+                    rbtn5.Checked = True
+                ElseIf strbutton = "6" Then
+                    rbtn6.Checked = True
+                ElseIf strbutton = "7" Then
+                    rbtn7.Checked = True
+                ElseIf strbutton = "8" Then
+                    rbtn8.Checked = True
+                ElseIf strbutton = "9" Then
+                    rbtn9.Checked = True
+                ElseIf strbutton = "10" Then
+                    rbtn10.Checked = True
+                End If
+                ' The result is restored as saved, not recalculated. If the unit or inputs change
+                ' afterwards, it can disagree with them until Calculate is pressed.
+                lblOutputt.Text = rwReadData.ReadLine
+            Finally
+                rwReadData.Close()
+            End Try
         End If
     End Sub
     

@@ -94,22 +94,25 @@ Public Class frmPavementESAL
         'If the user selects open then the file selected will be opened
         If result = System.Windows.Forms.DialogResult.OK Then
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objReader.ReadLine
-            strMetric = objReader.ReadLine
-            ' Any line other than exactly "Metric" counts as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Assigning Text raises TextChanged, so the parse flags and values match the loaded
-            ' file. The results are shown as saved, not recalculated.
-            txtbxW.Text = objReader.ReadLine
-            txtbxn.Text = objReader.ReadLine
-            lblOutputLEF.Text = objReader.ReadLine
-            lblOutputESAL.Text = objReader.ReadLine
-            'This closes the file
-            objReader.Close()
+            Try
+                txtbxTitle.Text = objReader.ReadLine
+                strMetric = objReader.ReadLine
+                ' Any line other than exactly "Metric" counts as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Assigning Text raises TextChanged, so the parse flags and values match the loaded
+                ' file. The results are shown as saved, not recalculated.
+                txtbxW.Text = objReader.ReadLine
+                txtbxn.Text = objReader.ReadLine
+                lblOutputLEF.Text = objReader.ReadLine
+                lblOutputESAL.Text = objReader.ReadLine
+            Finally
+                'This closes the file
+                objReader.Close()
+            End Try
         End If
     End Sub
 

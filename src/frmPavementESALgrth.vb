@@ -132,17 +132,20 @@ Public Class frmPavementESALgrth
 
             ' ReadLine returns Nothing past the end of a short file, which leaves that box empty.
             newStreamReader = New StreamReader(dlgOpen.FileName)
+            Try
 
-            'Read values.
+                'Read values.
 
-            txtbxTitle.Text = (newStreamReader.ReadLine)
-            txtbxESALy1.Text = (newStreamReader.ReadLine)
-            txtbxx.Text = (newStreamReader.ReadLine)
-            txtbxi.Text = (newStreamReader.ReadLine)
-            ' The result is shown as saved, not recalculated.
-            lblOutput.Text = (newStreamReader.ReadLine)
+                txtbxTitle.Text = (newStreamReader.ReadLine)
+                txtbxESALy1.Text = (newStreamReader.ReadLine)
+                txtbxx.Text = (newStreamReader.ReadLine)
+                txtbxi.Text = (newStreamReader.ReadLine)
+                ' The result is shown as saved, not recalculated.
+                lblOutput.Text = (newStreamReader.ReadLine)
 
-            newStreamReader.Close()
+            Finally
+                newStreamReader.Close()
+            End Try
 
         End If
 

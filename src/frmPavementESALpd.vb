@@ -94,17 +94,20 @@ Public Class frmPavementESALpd
         'If the user selects open then the file selected will be opened
         If result = System.Windows.Forms.DialogResult.OK Then
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName)
-            'These lines of code open the calculation routine enabling the data to be viewed
-            txtbxTitle.Text = objReader.ReadLine
-            ' Assigning Text raises TextChanged, so the parse flags and values match the loaded
-            ' file. The lines must be read in the same order Save writes them. A file with fewer
-            ' lines makes ReadLine return Nothing, which leaves the box empty.
-            txtbxESALn.Text = objReader.ReadLine
-            txtbxn.Text = objReader.ReadLine
-            txtbxx.Text = objReader.ReadLine
-            lblOutput.Text = objReader.ReadLine
-            'This closes the file
-            objReader.Close()
+            Try
+                'These lines of code open the calculation routine enabling the data to be viewed
+                txtbxTitle.Text = objReader.ReadLine
+                ' Assigning Text raises TextChanged, so the parse flags and values match the loaded
+                ' file. The lines must be read in the same order Save writes them. A file with fewer
+                ' lines makes ReadLine return Nothing, which leaves the box empty.
+                txtbxESALn.Text = objReader.ReadLine
+                txtbxn.Text = objReader.ReadLine
+                txtbxx.Text = objReader.ReadLine
+                lblOutput.Text = objReader.ReadLine
+            Finally
+                'This closes the file
+                objReader.Close()
+            End Try
         End If
     End Sub
 

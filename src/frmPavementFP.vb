@@ -198,50 +198,53 @@ Public Class frmPavementFP
         Dim Result As DialogResult = dlgOpen.ShowDialog()
         If Result = System.Windows.Forms.DialogResult.OK Then
             Dim objInputFile As New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = objInputFile.ReadLine
-            strMetric = objInputFile.ReadLine
-            ' Any other value, including a missing line, leaves metric off.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                txtbxTitle.Text = objInputFile.ReadLine
+                strMetric = objInputFile.ReadLine
+                ' Any other value, including a missing line, leaves metric off.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' A key not in this list leaves the current radio selection unchanged.
-            strInputrbtn = objInputFile.ReadLine
-            If strInputrbtn = "5per100" Then
-                rbtn5per100.Checked = True
-            End If
-            If strInputrbtn = "20per100" Then
-                rbtn20per100.Checked = True
-            End If
-            If strInputrbtn = "5per115" Then
-                rbtn5per115.Checked = True
-            End If
-            If strInputrbtn = "15per115" Then
-                rbtn15per115.Checked = True
-            End If
-            If strInputrbtn = "2per135" Then
-                rbtn2per135.Checked = True
-            End If
-            If strInputrbtn = "7per135" Then
-                rbtn7per135.Checked = True
-            End If
-            If strInputrbtn = "2per150" Then
-                rbtn2per150.Checked = True
-            End If
-            If strInputrbtn = "5per150" Then
-                rbtn5per150.Checked = True
-            End If
+                ' A key not in this list leaves the current radio selection unchanged.
+                strInputrbtn = objInputFile.ReadLine
+                If strInputrbtn = "5per100" Then
+                    rbtn5per100.Checked = True
+                End If
+                If strInputrbtn = "20per100" Then
+                    rbtn20per100.Checked = True
+                End If
+                If strInputrbtn = "5per115" Then
+                    rbtn5per115.Checked = True
+                End If
+                If strInputrbtn = "15per115" Then
+                    rbtn15per115.Checked = True
+                End If
+                If strInputrbtn = "2per135" Then
+                    rbtn2per135.Checked = True
+                End If
+                If strInputrbtn = "7per135" Then
+                    rbtn7per135.Checked = True
+                End If
+                If strInputrbtn = "2per150" Then
+                    rbtn2per150.Checked = True
+                End If
+                If strInputrbtn = "5per150" Then
+                    rbtn5per150.Checked = True
+                End If
 
-            ' Assigning the text raises TextChanged, which re-parses the DFI so Calculate works
-            ' without retyping.
-            txtbxDFI.Text = objInputFile.ReadLine
-            ' The result is restored from the saved text, not recomputed.
-            lblOutputFP.Text = objInputFile.ReadLine
+                ' Assigning the text raises TextChanged, which re-parses the DFI so Calculate works
+                ' without retyping.
+                txtbxDFI.Text = objInputFile.ReadLine
+                ' The result is restored from the saved text, not recomputed.
+                lblOutputFP.Text = objInputFile.ReadLine
 
-            objInputFile.Close()
+            Finally
+                objInputFile.Close()
+            End Try
         End If
     End Sub
 

@@ -188,72 +188,75 @@ Public Class frmPavementFPT
 
         If objResult = Windows.Forms.DialogResult.OK Then
             Dim objReader As New StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = objReader.ReadLine()
+                txtbxTitle.Text = objReader.ReadLine()
 
-            strMetric = objReader.ReadLine
+                strMetric = objReader.ReadLine
 
-            ' Any line other than exactly "Metric", including a missing one, selects English
-            ' units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked() = True
-            Else
-                cbxMetric.Checked() = False
-            End If
+                ' Any line other than exactly "Metric", including a missing one, selects English
+                ' units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked() = True
+                Else
+                    cbxMetric.Checked() = False
+                End If
 
-            ' An unrecognised code leaves the current r selection unchanged.
-            strInputrbtn = objReader.ReadLine()
+                ' An unrecognised code leaves the current r selection unchanged.
+                strInputrbtn = objReader.ReadLine()
 
-            If strInputrbtn = "r06" Then
-                rbtnr06.Checked = True
-            End If
+                If strInputrbtn = "r06" Then
+                    rbtnr06.Checked = True
+                End If
 
-            If strInputrbtn = "r08" Then
-                rbtnr08.Checked = True
-            End If
+                If strInputrbtn = "r08" Then
+                    rbtnr08.Checked = True
+                End If
 
-            If strInputrbtn = "r10" Then
-                rbtnr10.Checked = True
-            End If
+                If strInputrbtn = "r10" Then
+                    rbtnr10.Checked = True
+                End If
 
-            If strInputrbtn = "r12" Then
-                rbtnr12.Checked = True
-            End If
+                If strInputrbtn = "r12" Then
+                    rbtnr12.Checked = True
+                End If
 
-            If strInputrbtn = "r14" Then
-                rbtnr14.Checked = True
-            End If
+                If strInputrbtn = "r14" Then
+                    rbtnr14.Checked = True
+                End If
 
-            If strInputrbtn = "r16" Then
-                rbtnr16.Checked = True
-            End If
+                If strInputrbtn = "r16" Then
+                    rbtnr16.Checked = True
+                End If
 
-            If strInputrbtn = "r18" Then
-                rbtnr18.Checked = True
-            End If
+                If strInputrbtn = "r18" Then
+                    rbtnr18.Checked = True
+                End If
 
-            If strInputrbtn = "r20" Then
-                rbtnr20.Checked = True
-            End If
+                If strInputrbtn = "r20" Then
+                    rbtnr20.Checked = True
+                End If
 
-            If strInputrbtn = "r25" Then
-                rbtnr25.Checked = True
-            End If
+                If strInputrbtn = "r25" Then
+                    rbtnr25.Checked = True
+                End If
 
-            If strInputrbtn = "r30" Then
-                rbtnr30.Checked = True
-            End If
+                If strInputrbtn = "r30" Then
+                    rbtnr30.Checked = True
+                End If
 
-            txtbxFP.Text = objReader.ReadLine()
-            txtbxt.Text = objReader.ReadLine()
+                txtbxFP.Text = objReader.ReadLine()
+                txtbxt.Text = objReader.ReadLine()
 
-            ' Loaded results are shown as stored and are not recalculated. The inputs are
-            ' re-parsed through their TextChanged handlers.
-            lblOutputc.Text = objReader.ReadLine()
-            lblOutputb.Text = objReader.ReadLine()
-            lblOutputs.Text = objReader.ReadLine()
+                ' Loaded results are shown as stored and are not recalculated. The inputs are
+                ' re-parsed through their TextChanged handlers.
+                lblOutputc.Text = objReader.ReadLine()
+                lblOutputb.Text = objReader.ReadLine()
+                lblOutputs.Text = objReader.ReadLine()
 
-            objReader.Close()
+            Finally
+                objReader.Close()
+            End Try
         End If
     End Sub
 

@@ -128,27 +128,30 @@ Public Class frmPavementFlex
         drOpen = dlgOpen.ShowDialog()
         If drOpen = Windows.Forms.DialogResult.OK Then
             objStreamReader = New StreamReader(dlgOpen.FileName)
-            ' Setting each text box fires its TextChanged handler, which parses the loaded values
-            ' as if they were typed.
-            txtbxTitle.Text = objStreamReader.ReadLine()
-            strMetric = objStreamReader.ReadLine()
-            ' Any text other than "Metric", including a missing line, loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxESALr.Text = objStreamReader.ReadLine()
-            txtbxZR.Text = objStreamReader.ReadLine()
-            txtbxSo.Text = objStreamReader.ReadLine()
-            txtbxSN.Text = objStreamReader.ReadLine()
-            txtbxdPSI.Text = objStreamReader.ReadLine()
-            txtbxMR.Text = objStreamReader.ReadLine()
-            ' The results are restored from the file, not recalculated, so they can differ from
-            ' the loaded inputs.
-            lblOutput.Text = objStreamReader.ReadLine()
-            lblOutput2.Text = objStreamReader.ReadLine()
-            objStreamReader.Close()
+            Try
+                ' Setting each text box fires its TextChanged handler, which parses the loaded values
+                ' as if they were typed.
+                txtbxTitle.Text = objStreamReader.ReadLine()
+                strMetric = objStreamReader.ReadLine()
+                ' Any text other than "Metric", including a missing line, loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxESALr.Text = objStreamReader.ReadLine()
+                txtbxZR.Text = objStreamReader.ReadLine()
+                txtbxSo.Text = objStreamReader.ReadLine()
+                txtbxSN.Text = objStreamReader.ReadLine()
+                txtbxdPSI.Text = objStreamReader.ReadLine()
+                txtbxMR.Text = objStreamReader.ReadLine()
+                ' The results are restored from the file, not recalculated, so they can differ from
+                ' the loaded inputs.
+                lblOutput.Text = objStreamReader.ReadLine()
+                lblOutput2.Text = objStreamReader.ReadLine()
+            Finally
+                objStreamReader.Close()
+            End Try
         End If
     End Sub
 

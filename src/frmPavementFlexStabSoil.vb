@@ -66,20 +66,23 @@ Public Class frmPavementFlexStabSoil
         If fileok = Windows.Forms.DialogResult.OK Then
 
             Dim rwReadData As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = rwReadData.ReadLine
-            strMetric = rwReadData.ReadLine
-            ' Any line other than exactly "Metric" counts as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text raises the TextChanged handlers, which refresh the parsed values.
-            txtbxt.Text = rwReadData.ReadLine
-            txtbxEF.Text = rwReadData.ReadLine
-            ' The result is restored as saved, not recalculated.
-            lblOutputts.Text = rwReadData.ReadLine
-            rwReadData.Close()
+            Try
+                txtbxTitle.Text = rwReadData.ReadLine
+                strMetric = rwReadData.ReadLine
+                ' Any line other than exactly "Metric" counts as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text raises the TextChanged handlers, which refresh the parsed values.
+                txtbxt.Text = rwReadData.ReadLine
+                txtbxEF.Text = rwReadData.ReadLine
+                ' The result is restored as saved, not recalculated.
+                lblOutputts.Text = rwReadData.ReadLine
+            Finally
+                rwReadData.Close()
+            End Try
         End If
     End Sub
 

@@ -2065,54 +2065,57 @@ Public Class frmPavementParkingLots
             ' The file is read as text with the reader's default encoding detection, which matches
             ' what the save handler's StreamWriter produces by default.
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
 
-            ' Reads the lines in the same order the save handler writes them. If the file ends
-            ' early, ReadLine returns Nothing, and assigning that to a text box leaves it empty.
-            txtbxTitle.Text = objReader.ReadLine
-            strMetric = objReader.ReadLine
-            ' Only the exact, case-sensitive text "Metric" checks the box. Any other line,
-            ' including a missing one, is treated as US units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting these texts raises the TextChanged handlers, which reparse the values into
-            ' the input fields. No calculation runs.
-            txtbxSc.Text = objReader.ReadLine
-            txtbxk.Text = objReader.ReadLine
-            strbutton = objReader.ReadLine
-            ' Only "1" to "10" select a button. Any other text leaves the current selection as it
-            ' was, so an earlier selection can survive loading a file that has no DI line.
-            If strbutton = "1" Then
-                rbtn1.Checked = True
-            ElseIf strbutton = "2" Then
-                rbtn2.Checked = True
-            ElseIf strbutton = "3" Then
-                rbtn3.Checked = True
-            ElseIf strbutton = "4" Then
-                rbtn4.Checked = True
-            ElseIf strbutton = "5" Then
-                rbtn5.Checked = True
-            ElseIf strbutton = "6" Then
-                rbtn6.Checked = True
-            ElseIf strbutton = "7" Then
-                rbtn7.Checked = True
-            ElseIf strbutton = "8" Then
-                rbtn8.Checked = True
-            ElseIf strbutton = "9" Then
-                rbtn9.Checked = True
-            ElseIf strbutton = "10" Then
-                rbtn10.Checked = True
-            End If
-            ' The result is restored as saved text and is not recalculated. If the loaded inputs,
-            ' units and displayed thickness disagree, pressing Calculate is the only thing that
-            ' brings them back in line.
-            lblOutputt.Text = objReader.ReadLine
+                ' Reads the lines in the same order the save handler writes them. If the file ends
+                ' early, ReadLine returns Nothing, and assigning that to a text box leaves it empty.
+                txtbxTitle.Text = objReader.ReadLine
+                strMetric = objReader.ReadLine
+                ' Only the exact, case-sensitive text "Metric" checks the box. Any other line,
+                ' including a missing one, is treated as US units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting these texts raises the TextChanged handlers, which reparse the values into
+                ' the input fields. No calculation runs.
+                txtbxSc.Text = objReader.ReadLine
+                txtbxk.Text = objReader.ReadLine
+                strbutton = objReader.ReadLine
+                ' Only "1" to "10" select a button. Any other text leaves the current selection as it
+                ' was, so an earlier selection can survive loading a file that has no DI line.
+                If strbutton = "1" Then
+                    rbtn1.Checked = True
+                ElseIf strbutton = "2" Then
+                    rbtn2.Checked = True
+                ElseIf strbutton = "3" Then
+                    rbtn3.Checked = True
+                ElseIf strbutton = "4" Then
+                    rbtn4.Checked = True
+                ElseIf strbutton = "5" Then
+                    rbtn5.Checked = True
+                ElseIf strbutton = "6" Then
+                    rbtn6.Checked = True
+                ElseIf strbutton = "7" Then
+                    rbtn7.Checked = True
+                ElseIf strbutton = "8" Then
+                    rbtn8.Checked = True
+                ElseIf strbutton = "9" Then
+                    rbtn9.Checked = True
+                ElseIf strbutton = "10" Then
+                    rbtn10.Checked = True
+                End If
+                ' The result is restored as saved text and is not recalculated. If the loaded inputs,
+                ' units and displayed thickness disagree, pressing Calculate is the only thing that
+                ' brings them back in line.
+                lblOutputt.Text = objReader.ReadLine
 
-            ' Closing the reader releases the file so it can be saved over or opened again.
-            objReader.Close()
+            Finally
+                ' Closing the reader releases the file so it can be saved over or opened again.
+                objReader.Close()
+            End Try
         End If
     End Sub
 

@@ -198,33 +198,36 @@ Public Class frmPavementRigid
         rst = dlgOpen.ShowDialog
         If rst = System.Windows.Forms.DialogResult.OK Then
             srFileIn = New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = srFileIn.ReadLine
-            strMetric = srFileIn.ReadLine
-            ' Any unit line other than exactly "Metric" loads as English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else : cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, so the parsed values and flags are refreshed from
-            ' the loaded file.
-            txtbxESALr.Text = srFileIn.ReadLine
-            txtbxZR.Text = srFileIn.ReadLine
-            txtbxSo.Text = srFileIn.ReadLine
-            txtbxpt.Text = srFileIn.ReadLine
-            txtbxdPSI.Text = srFileIn.ReadLine
-            txtbxSc.Text = srFileIn.ReadLine
-            txtbxCd.Text = srFileIn.ReadLine
-            txtbxJ.Text = srFileIn.ReadLine
-            txtbxEc.Text = srFileIn.ReadLine
-            txtbxk.Text = srFileIn.ReadLine
-            txtbxD.Text = srFileIn.ReadLine
+                txtbxTitle.Text = srFileIn.ReadLine
+                strMetric = srFileIn.ReadLine
+                ' Any unit line other than exactly "Metric" loads as English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else : cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, so the parsed values and flags are refreshed from
+                ' the loaded file.
+                txtbxESALr.Text = srFileIn.ReadLine
+                txtbxZR.Text = srFileIn.ReadLine
+                txtbxSo.Text = srFileIn.ReadLine
+                txtbxpt.Text = srFileIn.ReadLine
+                txtbxdPSI.Text = srFileIn.ReadLine
+                txtbxSc.Text = srFileIn.ReadLine
+                txtbxCd.Text = srFileIn.ReadLine
+                txtbxJ.Text = srFileIn.ReadLine
+                txtbxEc.Text = srFileIn.ReadLine
+                txtbxk.Text = srFileIn.ReadLine
+                txtbxD.Text = srFileIn.ReadLine
 
-            ' Outputs are restored as saved text, not recalculated from the loaded inputs.
-            lblOutput.Text = srFileIn.ReadLine
-            lblOutput2.Text = srFileIn.ReadLine
+                ' Outputs are restored as saved text, not recalculated from the loaded inputs.
+                lblOutput.Text = srFileIn.ReadLine
+                lblOutput2.Text = srFileIn.ReadLine
 
-            srFileIn.Close()
+            Finally
+                srFileIn.Close()
+            End Try
 
         End If
     End Sub

@@ -189,29 +189,32 @@ Public Class frmPavementSN
         If dlgResultOpen = Windows.Forms.DialogResult.OK Then
 
             Dim strmrdrOpen As New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = strmrdrOpen.ReadLine
-            strMetric = strmrdrOpen.ReadLine
-            ' Any second line other than exactly "Metric" loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, which reparses each value, so Calculate works right
-            ' after opening.
-            txtbxta.Text = strmrdrOpen.ReadLine
-            txtbxa1.Text = strmrdrOpen.ReadLine
-            txtbxtb.Text = strmrdrOpen.ReadLine
-            txtbxa2.Text = strmrdrOpen.ReadLine
-            txtbxts.Text = strmrdrOpen.ReadLine
-            txtbxa3.Text = strmrdrOpen.ReadLine
-            txtbxtad.Text = strmrdrOpen.ReadLine
-            txtbxa4.Text = strmrdrOpen.ReadLine
-            ' The saved result is shown as it was written and is not recalculated.
-            lblOutput.Text = strmrdrOpen.ReadLine
+                txtbxTitle.Text = strmrdrOpen.ReadLine
+                strMetric = strmrdrOpen.ReadLine
+                ' Any second line other than exactly "Metric" loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, which reparses each value, so Calculate works right
+                ' after opening.
+                txtbxta.Text = strmrdrOpen.ReadLine
+                txtbxa1.Text = strmrdrOpen.ReadLine
+                txtbxtb.Text = strmrdrOpen.ReadLine
+                txtbxa2.Text = strmrdrOpen.ReadLine
+                txtbxts.Text = strmrdrOpen.ReadLine
+                txtbxa3.Text = strmrdrOpen.ReadLine
+                txtbxtad.Text = strmrdrOpen.ReadLine
+                txtbxa4.Text = strmrdrOpen.ReadLine
+                ' The saved result is shown as it was written and is not recalculated.
+                lblOutput.Text = strmrdrOpen.ReadLine
 
-            strmrdrOpen.Close()
+            Finally
+                strmrdrOpen.Close()
+            End Try
 
         End If
 

@@ -75,22 +75,25 @@ Public Class frmSurveyArcL
 
         If dlgResult = DialogResult.OK Then
             dlgReader = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = dlgReader.ReadLine
-            strMetric = dlgReader.ReadLine
-            ' Any line other than "Metric", including a missing one, loads as English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text fires TextChanged, so the parsed values and flags follow the loaded
-            ' file.
-            txtbxR.Text = dlgReader.ReadLine
-            txtbxArcL.Text = dlgReader.ReadLine
-            lblOutput.Text = dlgReader.ReadLine
+            Try
+                txtbxTitle.Text = dlgReader.ReadLine
+                strMetric = dlgReader.ReadLine
+                ' Any line other than "Metric", including a missing one, loads as English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text fires TextChanged, so the parsed values and flags follow the loaded
+                ' file.
+                txtbxR.Text = dlgReader.ReadLine
+                txtbxArcL.Text = dlgReader.ReadLine
+                lblOutput.Text = dlgReader.ReadLine
 
 
-            dlgReader.Close()
+            Finally
+                dlgReader.Close()
+            End Try
         End If
 
     End Sub

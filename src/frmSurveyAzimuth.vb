@@ -98,25 +98,28 @@ Public Class frmSurveyAzimuth
         If r = Windows.Forms.DialogResult.OK Then
 
             objStreamReader = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objStreamReader.ReadLine()
+            Try
+                txtbxTitle.Text = objStreamReader.ReadLine()
 
-            strMetric = objStreamReader.ReadLine
+                strMetric = objStreamReader.ReadLine
 
-            ' Any other line, including a missing one, means English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                ' Any other line, including a missing one, means English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Setting the text fires TextChanged, so the loaded values are parsed and ready for
-            ' Calculate.
-            txtbxDep.Text = objStreamReader.ReadLine()
-            txtbxLat.Text = objStreamReader.ReadLine()
-            ' The saved output is shown as stored, not recalculated.
-            lblOutput.Text = objStreamReader.ReadLine()
+                ' Setting the text fires TextChanged, so the loaded values are parsed and ready for
+                ' Calculate.
+                txtbxDep.Text = objStreamReader.ReadLine()
+                txtbxLat.Text = objStreamReader.ReadLine()
+                ' The saved output is shown as stored, not recalculated.
+                lblOutput.Text = objStreamReader.ReadLine()
 
-            objStreamReader.Close()
+            Finally
+                objStreamReader.Close()
+            End Try
 
         End If
 

@@ -94,23 +94,26 @@ Public Class frmSurveyChordLngth
         If (f = Windows.Forms.DialogResult.OK) Then
             'Gets file
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            'Reads text from objReader
-            txtbxTitle.Text = objReader.ReadLine()
-            strMetric = objReader.ReadLine()
-            ' Any other text, including a missing line, unchecks Metric.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, which re-parses the value for Calculate.
-            txtbxR.Text = objReader.ReadLine()
-            txtbxAngle.Text = objReader.ReadLine()
-            ' The saved output is shown as stored, not recomputed.
-            lblOutput.Text = objReader.ReadLine()
+                'Reads text from objReader
+                txtbxTitle.Text = objReader.ReadLine()
+                strMetric = objReader.ReadLine()
+                ' Any other text, including a missing line, unchecks Metric.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, which re-parses the value for Calculate.
+                txtbxR.Text = objReader.ReadLine()
+                txtbxAngle.Text = objReader.ReadLine()
+                ' The saved output is shown as stored, not recomputed.
+                lblOutput.Text = objReader.ReadLine()
 
-            objReader.Close()
+            Finally
+                objReader.Close()
+            End Try
         End If
 
     End Sub

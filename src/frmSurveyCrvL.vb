@@ -77,20 +77,23 @@ Public Class frmSurveyCrvL
 
         If (diaOpenFileResults = Windows.Forms.DialogResult.OK) Then
             strmReader = New IO.StreamReader(dlgOpen.FileName)
-            Me.txtbxTitle.Text = strmReader.ReadLine
-            ' Any other line, or a missing one, selects English units.
-            strMetric = strmReader.ReadLine
-            If strMetric = "Metric" Then
-                Me.cbxMetric.Checked = True
-            Else
-                Me.cbxMetric.Checked = False
-            End If
-            Me.txtbxR.Text = strmReader.ReadLine
-            Me.txtbxI.Text = strmReader.ReadLine
-            ' The saved result is shown as-is rather than recalculated. Setting the two text boxes
-            ' above fires TextChanged, which refreshes the parse flags.
-            Me.lblOutput.Text = strmReader.ReadLine
-            strmReader.Close()
+            Try
+                Me.txtbxTitle.Text = strmReader.ReadLine
+                ' Any other line, or a missing one, selects English units.
+                strMetric = strmReader.ReadLine
+                If strMetric = "Metric" Then
+                    Me.cbxMetric.Checked = True
+                Else
+                    Me.cbxMetric.Checked = False
+                End If
+                Me.txtbxR.Text = strmReader.ReadLine
+                Me.txtbxI.Text = strmReader.ReadLine
+                ' The saved result is shown as-is rather than recalculated. Setting the two text boxes
+                ' above fires TextChanged, which refreshes the parse flags.
+                Me.lblOutput.Text = strmReader.ReadLine
+            Finally
+                strmReader.Close()
+            End Try
 
         End If
 

@@ -58,20 +58,23 @@ Public Class frmSurveyDegCrv
         diagresults = dlgOpen.ShowDialog
         If diagresults = Windows.Forms.DialogResult.OK Then
             Dim SR As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = SR.ReadLine
-            strMetric = SR.ReadLine
-            ' Any other text, or a missing line, loads as not metric.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text raises TextChanged, so the loaded radius is parsed again and ready
-            ' for Calculate.
-            txtbxR.Text = SR.ReadLine
-            lblOutput.Text = SR.ReadLine
+            Try
+                txtbxTitle.Text = SR.ReadLine
+                strMetric = SR.ReadLine
+                ' Any other text, or a missing line, loads as not metric.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text raises TextChanged, so the loaded radius is parsed again and ready
+                ' for Calculate.
+                txtbxR.Text = SR.ReadLine
+                lblOutput.Text = SR.ReadLine
 
-            SR.Close()
+            Finally
+                SR.Close()
+            End Try
         End If
     End Sub
 

@@ -72,20 +72,23 @@ Public Class frmSurveyDistPItoPC
 
         If k = Windows.Forms.DialogResult.OK Then
             Dim reader As New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = reader.ReadLine
-            strMetric = reader.ReadLine
-            ' Any other line, including a missing one, leaves the box unchecked.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxR.Text = reader.ReadLine
-            txtbxI.Text = reader.ReadLine
-            lblOutput.Text = reader.ReadLine
+                txtbxTitle.Text = reader.ReadLine
+                strMetric = reader.ReadLine
+                ' Any other line, including a missing one, leaves the box unchecked.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxR.Text = reader.ReadLine
+                txtbxI.Text = reader.ReadLine
+                lblOutput.Text = reader.ReadLine
 
-            reader.Close()
+            Finally
+                reader.Close()
+            End Try
         End If
     End Sub
 

@@ -88,22 +88,25 @@ Public Class frmSurveyGrdChngeRt
         If result = DialogResult.OK Then
 
             Dim reader As New IO.StreamReader(Me.dlgOpen.FileName)
-            txtbxTitle.Text = reader.ReadLine
+            Try
+                txtbxTitle.Text = reader.ReadLine
 
-            strMetric = reader.ReadLine
+                strMetric = reader.ReadLine
 
-            ' Any unit line other than "Metric", including a missing one, unchecks the box.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                ' Any unit line other than "Metric", including a missing one, unchecks the box.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            txtbxG1.Text = reader.ReadLine
-            txtbxG2.Text = reader.ReadLine
-            txtbxLC.Text = reader.ReadLine
-            lblOutput.Text = reader.ReadLine
-            reader.Close()
+                txtbxG1.Text = reader.ReadLine
+                txtbxG2.Text = reader.ReadLine
+                txtbxLC.Text = reader.ReadLine
+                lblOutput.Text = reader.ReadLine
+            Finally
+                reader.Close()
+            End Try
         End If
     End Sub
 

@@ -62,20 +62,23 @@ Public Class frmSurveyHI
         Dim msgr As DialogResult = dlgOpen.ShowDialog
         If msgr = DialogResult.OK Then
             Dim strmOpen As New StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = strmOpen.ReadLine
-            strMetric = strmOpen.ReadLine
-            ' Any other line, including a missing one, leaves the box unchecked.
-            If Me.strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text fires TextChanged, so the parsed values refresh. The result line is
-            ' restored as saved, not recalculated.
-            txtbxR.Text = strmOpen.ReadLine
-            txtbxBME.Text = strmOpen.ReadLine
-            lblOutput.Text = strmOpen.ReadLine
-            strmOpen.Close()
+            Try
+                txtbxTitle.Text = strmOpen.ReadLine
+                strMetric = strmOpen.ReadLine
+                ' Any other line, including a missing one, leaves the box unchecked.
+                If Me.strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text fires TextChanged, so the parsed values refresh. The result line is
+                ' restored as saved, not recalculated.
+                txtbxR.Text = strmOpen.ReadLine
+                txtbxBME.Text = strmOpen.ReadLine
+                lblOutput.Text = strmOpen.ReadLine
+            Finally
+                strmOpen.Close()
+            End Try
         End If
     End Sub
     Private Sub ReferenceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceToolStripMenuItem.Click

@@ -81,17 +81,20 @@ Public Class frmSurveyIntAngle
         dlgResult = dlgOpen.ShowDialog()
         If dlgResult = Windows.Forms.DialogResult.OK Then
             objReader = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objReader.ReadLine
-            strMetric = objReader.ReadLine
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxR.Text = objReader.ReadLine
-            txtbxX.Text = objReader.ReadLine
-            lblOutput.Text = objReader.ReadLine
-            objReader.Close()
+            Try
+                txtbxTitle.Text = objReader.ReadLine
+                strMetric = objReader.ReadLine
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxR.Text = objReader.ReadLine
+                txtbxX.Text = objReader.ReadLine
+                lblOutput.Text = objReader.ReadLine
+            Finally
+                objReader.Close()
+            End Try
         End If
     End Sub
 

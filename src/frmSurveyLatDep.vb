@@ -86,27 +86,30 @@ Public Class frmSurveyLatDep
 
         If (resultOpen = Windows.Forms.DialogResult.OK) Then
             Dim creader As System.IO.StreamReader = New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            'title
-            txtbxTitle.Text = creader.ReadLine
+                'title
+                txtbxTitle.Text = creader.ReadLine
 
-            strMetric = creader.ReadLine
-            ' Any other line, including a missing one, leaves the box unchecked.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                strMetric = creader.ReadLine
+                ' Any other line, including a missing one, leaves the box unchecked.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
 
-            'inputs
-            txtbxL.Text = creader.ReadLine
-            txtbxAz.Text = creader.ReadLine
-            ' Outputs are restored as saved text, not recalculated.
-            lblOutput1.Text = creader.ReadLine
-            lblOutput2.Text = creader.ReadLine
+                'inputs
+                txtbxL.Text = creader.ReadLine
+                txtbxAz.Text = creader.ReadLine
+                ' Outputs are restored as saved text, not recalculated.
+                lblOutput1.Text = creader.ReadLine
+                lblOutput2.Text = creader.ReadLine
 
-            creader.Close()
+            Finally
+                creader.Close()
+            End Try
 
         End If
     End Sub

@@ -216,38 +216,41 @@ Public Class frmSurveyPtElv
         Dim OK As DialogResult = dlgOpen.ShowDialog()
         If OK = System.Windows.Forms.DialogResult.OK Then
             Dim sr As New IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = sr.ReadLine()
-            strMetric = sr.ReadLine
-            ' Any line other than exactly "Metric", including a missing one, clears the metric
-            ' box.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, so the loaded inputs are parsed just as if they
-            ' were typed.
-            txtbxHI.Text = sr.ReadLine()
-            txtbxPt1.Text = sr.ReadLine()
-            txtbxR1.Text = sr.ReadLine()
-            txtbxPt2.Text = sr.ReadLine()
-            txtbxR2.Text = sr.ReadLine()
-            txtbxPt3.Text = sr.ReadLine()
-            txtbxR3.Text = sr.ReadLine()
-            txtbxPt4.Text = sr.ReadLine()
-            txtbxR4.Text = sr.ReadLine()
-            txtbxPt5.Text = sr.ReadLine()
-            txtbxR5.Text = sr.ReadLine()
+            Try
+                txtbxTitle.Text = sr.ReadLine()
+                strMetric = sr.ReadLine
+                ' Any line other than exactly "Metric", including a missing one, clears the metric
+                ' box.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, so the loaded inputs are parsed just as if they
+                ' were typed.
+                txtbxHI.Text = sr.ReadLine()
+                txtbxPt1.Text = sr.ReadLine()
+                txtbxR1.Text = sr.ReadLine()
+                txtbxPt2.Text = sr.ReadLine()
+                txtbxR2.Text = sr.ReadLine()
+                txtbxPt3.Text = sr.ReadLine()
+                txtbxR3.Text = sr.ReadLine()
+                txtbxPt4.Text = sr.ReadLine()
+                txtbxR4.Text = sr.ReadLine()
+                txtbxPt5.Text = sr.ReadLine()
+                txtbxR5.Text = sr.ReadLine()
 
-            ' The results are restored as saved text and are not recalculated. A short file leaves
-            ' the later fields empty, because ReadLine returns Nothing at the end of the file.
-            lblOutput1.Text = sr.ReadLine()
-            lblOutput2.Text = sr.ReadLine()
-            lblOutput3.Text = sr.ReadLine()
-            lblOutput4.Text = sr.ReadLine()
-            lblOutput5.Text = sr.ReadLine()
+                ' The results are restored as saved text and are not recalculated. A short file leaves
+                ' the later fields empty, because ReadLine returns Nothing at the end of the file.
+                lblOutput1.Text = sr.ReadLine()
+                lblOutput2.Text = sr.ReadLine()
+                lblOutput3.Text = sr.ReadLine()
+                lblOutput4.Text = sr.ReadLine()
+                lblOutput5.Text = sr.ReadLine()
 
-            sr.Close()
+            Finally
+                sr.Close()
+            End Try
         End If
     End Sub
 

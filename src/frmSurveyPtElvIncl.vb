@@ -193,31 +193,34 @@ Public Class frmSurveyPtElvIncl
         res = dlgOpen.ShowDialog
         If res = DialogResult.OK Then
             Dim sr As New IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = sr.ReadLine
-            strMetric = sr.ReadLine
-            ' Any value other than exactly "Metric" unchecks the box.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text fires TextChanged, so the parse flags update as if the values were
-            ' typed. Past the end of a short file, ReadLine returns Nothing and the box ends up
-            ' empty.
-            txtbxHI.Text = sr.ReadLine
-            txtbxC.Text = sr.ReadLine
-            txtbxK.Text = sr.ReadLine
-            txtbxPt1.Text = sr.ReadLine
-            txtbxPt1R2.Text = sr.ReadLine
-            txtbxPt1R1.Text = sr.ReadLine
-            txtbxAngle1.Text = sr.ReadLine
-            txtbxPt2.Text = sr.ReadLine
-            txtbxPt2R2.Text = sr.ReadLine
-            txtbxPt2R1.Text = sr.ReadLine
-            txtbxAngle2.Text = sr.ReadLine
-            lblOutput1.Text = sr.ReadLine
-            lblOutput2.Text = sr.ReadLine
-            sr.Close()
+            Try
+                txtbxTitle.Text = sr.ReadLine
+                strMetric = sr.ReadLine
+                ' Any value other than exactly "Metric" unchecks the box.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text fires TextChanged, so the parse flags update as if the values were
+                ' typed. Past the end of a short file, ReadLine returns Nothing and the box ends up
+                ' empty.
+                txtbxHI.Text = sr.ReadLine
+                txtbxC.Text = sr.ReadLine
+                txtbxK.Text = sr.ReadLine
+                txtbxPt1.Text = sr.ReadLine
+                txtbxPt1R2.Text = sr.ReadLine
+                txtbxPt1R1.Text = sr.ReadLine
+                txtbxAngle1.Text = sr.ReadLine
+                txtbxPt2.Text = sr.ReadLine
+                txtbxPt2R2.Text = sr.ReadLine
+                txtbxPt2R1.Text = sr.ReadLine
+                txtbxAngle2.Text = sr.ReadLine
+                lblOutput1.Text = sr.ReadLine
+                lblOutput2.Text = sr.ReadLine
+            Finally
+                sr.Close()
+            End Try
         End If
     End Sub
 

@@ -71,26 +71,29 @@ Public Class frmSurveyRadius
 
         If result = Windows.Forms.DialogResult.OK Then
             infile = New StreamReader(dlgOpen.FileName)
+            Try
 
 
-            'Create a set of read statements to retrieve a calculation for viewing
+                'Create a set of read statements to retrieve a calculation for viewing
 
-            txtbxTitle.Text = infile.ReadLine()
-            strMetric = infile.ReadLine()
-            ' Only the exact line "Metric" checks the box. Any other value, or a missing line,
-            ' means English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text fires txtbxD_TextChanged, so the parsed value is refreshed before
-            ' the next Calculate.
-            txtbxD.Text = infile.ReadLine()
-            ' The saved radius is shown as stored. It is not recomputed from D.
-            lblOutput.Text = infile.ReadLine()
+                txtbxTitle.Text = infile.ReadLine()
+                strMetric = infile.ReadLine()
+                ' Only the exact line "Metric" checks the box. Any other value, or a missing line,
+                ' means English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text fires txtbxD_TextChanged, so the parsed value is refreshed before
+                ' the next Calculate.
+                txtbxD.Text = infile.ReadLine()
+                ' The saved radius is shown as stored. It is not recomputed from D.
+                lblOutput.Text = infile.ReadLine()
 
-            infile.Close()
+            Finally
+                infile.Close()
+            End Try
         End If
 
     End Sub

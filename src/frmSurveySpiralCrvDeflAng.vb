@@ -82,21 +82,24 @@ Public Class frmSurveySpiralCrvDeflAng
         dlgResult = dlgOpen.ShowDialog
         If dlgResult = Windows.Forms.DialogResult.OK Then
             objReader = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objReader.ReadLine
-            strMetric = objReader.ReadLine
-            ' Any other text, including a missing line, leaves the form in English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting each box's Text fires its TextChanged handler, so the parsed values and
-            ' flags are refreshed from the file before any Calculate.
-            txtbxAngS.Text = objReader.ReadLine
-            txtbxLS.Text = objReader.ReadLine
-            txtbxL.Text = objReader.ReadLine
-            lblOutput.Text = objReader.ReadLine
-            objReader.Close()
+            Try
+                txtbxTitle.Text = objReader.ReadLine
+                strMetric = objReader.ReadLine
+                ' Any other text, including a missing line, leaves the form in English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting each box's Text fires its TextChanged handler, so the parsed values and
+                ' flags are refreshed from the file before any Calculate.
+                txtbxAngS.Text = objReader.ReadLine
+                txtbxLS.Text = objReader.ReadLine
+                txtbxL.Text = objReader.ReadLine
+                lblOutput.Text = objReader.ReadLine
+            Finally
+                objReader.Close()
+            End Try
         End If
     End Sub
 

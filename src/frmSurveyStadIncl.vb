@@ -95,26 +95,29 @@ Public Class frmSurveyStadIncl
         If myDialogResult1 = DialogResult.OK Then
 
             myStreamReader = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = myStreamReader.ReadLine
-            strMetric = myStreamReader.ReadLine
-            ' Any second line other than "Metric" opens as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+            Try
+                txtbxTitle.Text = myStreamReader.ReadLine
+                strMetric = myStreamReader.ReadLine
+                ' Any second line other than "Metric" opens as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Setting these boxes fires their TextChanged handlers, so loaded inputs are parsed
-            ' and ready for Calculate.
-            txtbxR2.Text = myStreamReader.ReadLine
-            txtbxR1.Text = myStreamReader.ReadLine
-            txtbxC.Text = myStreamReader.ReadLine
-            txtbxK.Text = myStreamReader.ReadLine
-            txtbxAngle.Text = myStreamReader.ReadLine
-            ' The saved results are shown as stored and are not recalculated.
-            lblOutputX.Text = myStreamReader.ReadLine
-            lblOutputY.Text = myStreamReader.ReadLine
-            myStreamReader.Close()
+                ' Setting these boxes fires their TextChanged handlers, so loaded inputs are parsed
+                ' and ready for Calculate.
+                txtbxR2.Text = myStreamReader.ReadLine
+                txtbxR1.Text = myStreamReader.ReadLine
+                txtbxC.Text = myStreamReader.ReadLine
+                txtbxK.Text = myStreamReader.ReadLine
+                txtbxAngle.Text = myStreamReader.ReadLine
+                ' The saved results are shown as stored and are not recalculated.
+                lblOutputX.Text = myStreamReader.ReadLine
+                lblOutputY.Text = myStreamReader.ReadLine
+            Finally
+                myStreamReader.Close()
+            End Try
         End If
 
     End Sub

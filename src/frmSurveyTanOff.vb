@@ -73,22 +73,25 @@ Partial Public Class frmSurveyTanOff
         ResultOpen = dlgOpen.ShowDialog()
         If ResultOpen = Windows.Forms.DialogResult.OK Then
             ofile = New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = ofile.ReadLine
-            strMetric = ofile.ReadLine
-            ' Any text other than exactly "Metric", including a missing line, loads as unchecked.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, so the parsed values and flags are updated too.
-            txtbxR.Text = ofile.ReadLine
-            txtbxI.Text = ofile.ReadLine
-            ' Results are restored from the saved text and are not recalculated.
-            lblOutput1.Text = ofile.ReadLine
-            lblOutput2.Text = ofile.ReadLine
+            Try
+                txtbxTitle.Text = ofile.ReadLine
+                strMetric = ofile.ReadLine
+                ' Any text other than exactly "Metric", including a missing line, loads as unchecked.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, so the parsed values and flags are updated too.
+                txtbxR.Text = ofile.ReadLine
+                txtbxI.Text = ofile.ReadLine
+                ' Results are restored from the saved text and are not recalculated.
+                lblOutput1.Text = ofile.ReadLine
+                lblOutput2.Text = ofile.ReadLine
 
-            ofile.Close()
+            Finally
+                ofile.Close()
+            End Try
         End If
     End Sub
 

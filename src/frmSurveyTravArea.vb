@@ -261,34 +261,37 @@ Public Class frmSurveyTravArea
         dlgResult = Me.dlgOpen.ShowDialog()
         If dlgResult = Windows.Forms.DialogResult.OK Then
             Dim srOpenData As New System.IO.StreamReader(Me.dlgOpen.FileName)
-            txtbxTitle.Text = srOpenData.ReadLine
-            strMetric = srOpenData.ReadLine
-            ' Any line other than exactly "Metric" selects English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+            Try
+                txtbxTitle.Text = srOpenData.ReadLine
+                strMetric = srOpenData.ReadLine
+                ' Any line other than exactly "Metric" selects English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Assigning Text fires TextChanged, so the parsed values and flags are restored along
-            ' with the text.
-            txtbxY1.Text = srOpenData.ReadLine
-            txtbxX1.Text = srOpenData.ReadLine
-            txtbxY2.Text = srOpenData.ReadLine
-            txtbxX2.Text = srOpenData.ReadLine
-            txtbxY3.Text = srOpenData.ReadLine
-            txtbxX3.Text = srOpenData.ReadLine
-            txtbxY4.Text = srOpenData.ReadLine
-            txtbxX4.Text = srOpenData.ReadLine
-            txtbxY5.Text = srOpenData.ReadLine
-            txtbxX5.Text = srOpenData.ReadLine
+                ' Assigning Text fires TextChanged, so the parsed values and flags are restored along
+                ' with the text.
+                txtbxY1.Text = srOpenData.ReadLine
+                txtbxX1.Text = srOpenData.ReadLine
+                txtbxY2.Text = srOpenData.ReadLine
+                txtbxX2.Text = srOpenData.ReadLine
+                txtbxY3.Text = srOpenData.ReadLine
+                txtbxX3.Text = srOpenData.ReadLine
+                txtbxY4.Text = srOpenData.ReadLine
+                txtbxX4.Text = srOpenData.ReadLine
+                txtbxY5.Text = srOpenData.ReadLine
+                txtbxX5.Text = srOpenData.ReadLine
 
-            ' Results are loaded as saved, not recomputed; they match the inputs only if Calculate
-            ' was run before saving.
-            lblOutput1.Text = srOpenData.ReadLine
-            lblOutput2.Text = srOpenData.ReadLine
-            lblOutput3.Text = srOpenData.ReadLine
-            srOpenData.Close()
+                ' Results are loaded as saved, not recomputed; they match the inputs only if Calculate
+                ' was run before saving.
+                lblOutput1.Text = srOpenData.ReadLine
+                lblOutput2.Text = srOpenData.ReadLine
+                lblOutput3.Text = srOpenData.ReadLine
+            Finally
+                srOpenData.Close()
+            End Try
         End If
     End Sub
 

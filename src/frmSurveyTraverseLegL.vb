@@ -72,21 +72,24 @@ Public Class frmSurveyTraverseLegL
 
         If read = DialogResult.OK Then
             sr = New System.IO.StreamReader(dlgOpen.filename)
-            txtbxTitle.Text = sr.ReadLine
-            strMetric = sr.ReadLine
-            ' Any line other than "Metric", including a missing one, loads as English.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, so loaded values are parsed and ready for
-            ' Calculate.
-            txtbxDep.Text = sr.ReadLine
-            txtbxLat.Text = sr.ReadLine
-            ' The saved result text is shown as is, not recalculated.
-            lblOutput.Text = sr.ReadLine
-            sr.Close()
+            Try
+                txtbxTitle.Text = sr.ReadLine
+                strMetric = sr.ReadLine
+                ' Any line other than "Metric", including a missing one, loads as English.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, so loaded values are parsed and ready for
+                ' Calculate.
+                txtbxDep.Text = sr.ReadLine
+                txtbxLat.Text = sr.ReadLine
+                ' The saved result text is shown as is, not recalculated.
+                lblOutput.Text = sr.ReadLine
+            Finally
+                sr.Close()
+            End Try
         End If
 
     End Sub

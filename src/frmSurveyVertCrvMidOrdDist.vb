@@ -96,22 +96,25 @@ Public Class frmSurveyVertCrvMidOrdDist
         Dim reader As StreamReader
         If intResult = DialogResult.OK Then
             reader = New StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = reader.ReadLine
-            strMetric = reader.ReadLine
-            ' Any other second line, including a missing one, leaves the metric box unchecked.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting these texts raises each TextChanged handler, which parses the values again
-            ' and sets the input flags.
-            txtbxG1.Text = reader.ReadLine
-            txtbxG2.Text = reader.ReadLine
-            txtbxLC.Text = reader.ReadLine
-            ' The output is taken from the file as saved, not recalculated.
-            lblOutput.Text = reader.ReadLine
-            reader.Close()
+            Try
+                txtbxTitle.Text = reader.ReadLine
+                strMetric = reader.ReadLine
+                ' Any other second line, including a missing one, leaves the metric box unchecked.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting these texts raises each TextChanged handler, which parses the values again
+                ' and sets the input flags.
+                txtbxG1.Text = reader.ReadLine
+                txtbxG2.Text = reader.ReadLine
+                txtbxLC.Text = reader.ReadLine
+                ' The output is taken from the file as saved, not recalculated.
+                lblOutput.Text = reader.ReadLine
+            Finally
+                reader.Close()
+            End Try
         End If
 
     End Sub

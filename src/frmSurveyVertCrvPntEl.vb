@@ -124,27 +124,30 @@ Public Class frmSurveyVertCrvPntEl
         If dlgOpen.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             objReader = New StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = objReader.ReadLine
+            Try
+                txtbxTitle.Text = objReader.ReadLine
 
-            strMetric = objReader.ReadLine
-            ' Any other text, including a missing line, selects English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                strMetric = objReader.ReadLine
+                ' Any other text, including a missing line, selects English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Setting each box fires its TextChanged handler, so the parse flags are rebuilt from
-            ' the file.
-            txtbxR.Text = objReader.ReadLine
-            txtbxX.Text = objReader.ReadLine
-            txtbxG1.Text = objReader.ReadLine
-            txtbxBVC.Text = objReader.ReadLine
+                ' Setting each box fires its TextChanged handler, so the parse flags are rebuilt from
+                ' the file.
+                txtbxR.Text = objReader.ReadLine
+                txtbxX.Text = objReader.ReadLine
+                txtbxG1.Text = objReader.ReadLine
+                txtbxBVC.Text = objReader.ReadLine
 
-            ' The saved result is restored as stored text, not recomputed from the inputs.
-            lblOutput.Text = objReader.ReadLine
+                ' The saved result is restored as stored text, not recomputed from the inputs.
+                lblOutput.Text = objReader.ReadLine
 
-            objReader.Close()
+            Finally
+                objReader.Close()
+            End Try
 
         End If
 

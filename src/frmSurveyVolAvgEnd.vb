@@ -93,20 +93,23 @@ Public Class frmSurveyVolAvgEnd
         If intReturn = Windows.Forms.DialogResult.OK Then
             strFname = dlgOpen.FileName
             sr = New System.IO.StreamReader(strFname)
-            txtbxTitle.Text = sr.ReadLine
-            strMetric = sr.ReadLine
-            ' Any second line other than "Metric" loads as imperial.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxA1.Text = sr.ReadLine
-            txtbxA2.Text = sr.ReadLine
-            txtbxL.Text = sr.ReadLine
-            ' The volume is restored as saved, not recalculated.
-            lblOutput.Text = sr.ReadLine
-            sr.Close()
+            Try
+                txtbxTitle.Text = sr.ReadLine
+                strMetric = sr.ReadLine
+                ' Any second line other than "Metric" loads as imperial.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxA1.Text = sr.ReadLine
+                txtbxA2.Text = sr.ReadLine
+                txtbxL.Text = sr.ReadLine
+                ' The volume is restored as saved, not recalculated.
+                lblOutput.Text = sr.ReadLine
+            Finally
+                sr.Close()
+            End Try
         End If
     End Sub
 

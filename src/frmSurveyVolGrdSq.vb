@@ -192,31 +192,34 @@ Public Class frmSurveyVolGrdSq
         If intReturn = Windows.Forms.DialogResult.OK Then
             strFname = dlgOpen.FileName
             sr = New System.IO.StreamReader(strFname)
-            txtbxTitle.Text = sr.ReadLine
-            strMetric = sr.ReadLine
-            ' Any second line other than "Metric" loads as imperial.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            txtbxPt1El1.Text = sr.ReadLine
-            txtbxPt1El2.Text = sr.ReadLine
-            txtbxPt2El1.Text = sr.ReadLine
-            txtbxPt2El2.Text = sr.ReadLine
-            txtbxL12.Text = sr.ReadLine
-            txtbxPt3El1.Text = sr.ReadLine
-            txtbxPt3El2.Text = sr.ReadLine
-            txtbxPt4El1.Text = sr.ReadLine
-            txtbxPt4El2.Text = sr.ReadLine
-            txtbxL34.Text = sr.ReadLine
-            txtbxL.Text = sr.ReadLine
-            ' Outputs are restored as the saved text and are not recalculated from the loaded
-            ' inputs.
-            lblOutput1.Text = sr.ReadLine
-            lblOutput2.Text = sr.ReadLine
-            lblOutput3.Text = sr.ReadLine
-            sr.Close()
+            Try
+                txtbxTitle.Text = sr.ReadLine
+                strMetric = sr.ReadLine
+                ' Any second line other than "Metric" loads as imperial.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                txtbxPt1El1.Text = sr.ReadLine
+                txtbxPt1El2.Text = sr.ReadLine
+                txtbxPt2El1.Text = sr.ReadLine
+                txtbxPt2El2.Text = sr.ReadLine
+                txtbxL12.Text = sr.ReadLine
+                txtbxPt3El1.Text = sr.ReadLine
+                txtbxPt3El2.Text = sr.ReadLine
+                txtbxPt4El1.Text = sr.ReadLine
+                txtbxPt4El2.Text = sr.ReadLine
+                txtbxL34.Text = sr.ReadLine
+                txtbxL.Text = sr.ReadLine
+                ' Outputs are restored as the saved text and are not recalculated from the loaded
+                ' inputs.
+                lblOutput1.Text = sr.ReadLine
+                lblOutput2.Text = sr.ReadLine
+                lblOutput3.Text = sr.ReadLine
+            Finally
+                sr.Close()
+            End Try
         End If
     End Sub
 

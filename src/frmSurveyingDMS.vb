@@ -93,25 +93,28 @@ Public Class frmSurveyingDMS
         Dim dlgResult As DialogResult = dlgOpen.ShowDialog()
         If dlgResult = System.Windows.Forms.DialogResult.OK Then
             Dim inputStream As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = inputStream.ReadLine
-            strMetric = inputStream.ReadLine
-            ' Any line other than exactly "Metric" is read as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+            Try
+                txtbxTitle.Text = inputStream.ReadLine
+                strMetric = inputStream.ReadLine
+                ' Any line other than exactly "Metric" is read as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            ' Setting the text fires TextChanged, which parses the loaded values so Calculate can
-            ' use them.
-            txtbxR2.Text = inputStream.ReadLine
-            txtbxR1.Text = inputStream.ReadLine
-            txtbxC.Text = inputStream.ReadLine
-            txtbxK.Text = inputStream.ReadLine
-            ' The saved result is shown as stored, not recalculated.
-            lblOutput.Text = inputStream.ReadLine
+                ' Setting the text fires TextChanged, which parses the loaded values so Calculate can
+                ' use them.
+                txtbxR2.Text = inputStream.ReadLine
+                txtbxR1.Text = inputStream.ReadLine
+                txtbxC.Text = inputStream.ReadLine
+                txtbxK.Text = inputStream.ReadLine
+                ' The saved result is shown as stored, not recalculated.
+                lblOutput.Text = inputStream.ReadLine
 
-            inputStream.Close()
+            Finally
+                inputStream.Close()
+            End Try
         End If
     End Sub
 

@@ -71,21 +71,24 @@ Public Class frmTrafficCrstVrtCrvPass
 
         If ofdResult = Windows.Forms.DialogResult.OK Then 'If user clicks OK
             Dim objReader As New System.IO.StreamReader(dlgOpen.FileName) 'Reads the file
+            Try
 
-            'Imports previous data
-            txtbxTitle.Text = objReader.ReadLine
-            ' The lines are read in the order Save writes them: title, unit word, G1, G2, S, case
-            ' label, result. Any second line other than "Metric" unchecks the box.
-            strMetric = objReader.ReadLine
-            If strMetric = "Metric" Then cbxMetric.Checked = True Else cbxMetric.Checked = False
-            ' Setting these texts raises TextChanged, so the parsed inputs match the reopened
-            ' file.
-            txtbxG1.Text = objReader.ReadLine
-            txtbxG2.Text = objReader.ReadLine
-            txtbxS.Text = objReader.ReadLine
-            lblOutputLC.Text = objReader.ReadLine
-            lblOutput.Text = objReader.ReadLine
-            objReader.Close()
+                'Imports previous data
+                txtbxTitle.Text = objReader.ReadLine
+                ' The lines are read in the order Save writes them: title, unit word, G1, G2, S, case
+                ' label, result. Any second line other than "Metric" unchecks the box.
+                strMetric = objReader.ReadLine
+                If strMetric = "Metric" Then cbxMetric.Checked = True Else cbxMetric.Checked = False
+                ' Setting these texts raises TextChanged, so the parsed inputs match the reopened
+                ' file.
+                txtbxG1.Text = objReader.ReadLine
+                txtbxG2.Text = objReader.ReadLine
+                txtbxS.Text = objReader.ReadLine
+                lblOutputLC.Text = objReader.ReadLine
+                lblOutput.Text = objReader.ReadLine
+            Finally
+                objReader.Close()
+            End Try
         End If
     End Sub 'Open Menu Item
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click

@@ -108,20 +108,20 @@ Public Class frmTrafficCrstVrtCrvStop
             Dim reader As IO.StreamReader
             reader = New System.IO.StreamReader(dlgOpen.FileName)
             Try
-            txtbxTitle.Text = reader.ReadLine()
-            strMetric = reader.ReadLine()
-            ' Any unit line other than exactly "Metric" unchecks the box.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else : cbxMetric.Checked = False
-            End If
-            ' Setting these texts fires the TextChanged handlers, so loaded values become
-            ' calculation inputs again.
-            txtbxG1.Text = reader.ReadLine()
-            txtbxG2.Text = reader.ReadLine()
-            txtbxS.Text = reader.ReadLine()
-            lblOutputLC.Text = reader.ReadLine()
-            lblOutput.Text = reader.ReadLine()
+                txtbxTitle.Text = reader.ReadLine()
+                strMetric = reader.ReadLine()
+                ' Any unit line other than exactly "Metric" unchecks the box.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else : cbxMetric.Checked = False
+                End If
+                ' Setting these texts fires the TextChanged handlers, so loaded values become
+                ' calculation inputs again.
+                txtbxG1.Text = reader.ReadLine()
+                txtbxG2.Text = reader.ReadLine()
+                txtbxS.Text = reader.ReadLine()
+                lblOutputLC.Text = reader.ReadLine()
+                lblOutput.Text = reader.ReadLine()
 
             Finally
                 reader.Close()

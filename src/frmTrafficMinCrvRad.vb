@@ -85,24 +85,27 @@ Public Class frmTrafficMinCrvRad
 
         If dlgResult = Windows.Forms.DialogResult.OK Then
             Dim sr As New System.IO.StreamReader(dlgOpen.FileName)
-            'Start reading the file
-            txtbxTitle.Text = sr.ReadLine
-            strMetric = sr.ReadLine
-            ' Any second line other than exactly "Metric" is read as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting the text raises TextChanged, which reparses the value, so Calculate works on
-            ' the loaded inputs.
-            txtbxMPH.Text = sr.ReadLine
-            txtbxANG.Text = sr.ReadLine
-            ' The saved result is shown as text and is not recalculated.
-            lblOutput.Text = sr.ReadLine
+            Try
+                'Start reading the file
+                txtbxTitle.Text = sr.ReadLine
+                strMetric = sr.ReadLine
+                ' Any second line other than exactly "Metric" is read as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting the text raises TextChanged, which reparses the value, so Calculate works on
+                ' the loaded inputs.
+                txtbxMPH.Text = sr.ReadLine
+                txtbxANG.Text = sr.ReadLine
+                ' The saved result is shown as text and is not recalculated.
+                lblOutput.Text = sr.ReadLine
 
-            'Close up the Stream so no more reading can go on.
-            sr.Close()
+            Finally
+                'Close up the Stream so no more reading can go on.
+                sr.Close()
+            End Try
         End If
     End Sub
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click

@@ -45,26 +45,29 @@ Public Class frmTrafficSkiddingDist
 
         If result = Windows.Forms.DialogResult.OK Then
             Dim StreamRdr As New System.IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            ' Lines are read in the same order Save writes them. Setting each text box fires its
-            ' TextChanged handler, so the parsed values update too.
-            txtbxTitle.Text = StreamRdr.ReadLine
+                ' Lines are read in the same order Save writes them. Setting each text box fires its
+                ' TextChanged handler, so the parsed values update too.
+                txtbxTitle.Text = StreamRdr.ReadLine
 
-            strMetric = StreamRdr.ReadLine
-            ' Any line other than "Metric" loads as English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
+                strMetric = StreamRdr.ReadLine
+                ' Any line other than "Metric" loads as English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
 
-            txtbxMPH.Text = StreamRdr.ReadLine
-            txtbxf.Text = StreamRdr.ReadLine
-            txtbxG.Text = StreamRdr.ReadLine
-            ' The saved result is shown as stored, not recalculated.
-            lblOutput.Text = StreamRdr.ReadLine
+                txtbxMPH.Text = StreamRdr.ReadLine
+                txtbxf.Text = StreamRdr.ReadLine
+                txtbxG.Text = StreamRdr.ReadLine
+                ' The saved result is shown as stored, not recalculated.
+                lblOutput.Text = StreamRdr.ReadLine
 
-            StreamRdr.Close()
+            Finally
+                StreamRdr.Close()
+            End Try
         End If
     End Sub
 

@@ -110,29 +110,32 @@ Public Class frmTrafficStoppingSightDist
 
         If [resume] = DialogResult.OK Then
             Dim inputfile As New System.IO.StreamReader(dlgOpen.FileName)
-            txtbxTitle.Text = inputfile.ReadLine
+            Try
+                txtbxTitle.Text = inputfile.ReadLine
 
-            strMetric = inputfile.ReadLine  'Read the english-metric choice from text file
-            ' Any other text, including a missing line, selects English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting each box fires its TextChanged handler, so the inputs are parsed again. The
-            ' saved result is shown as read and is not recalculated.
-            txtbxMPH.Text = inputfile.ReadLine
-
-
-            txtbxtp.Text = inputfile.ReadLine
-
-            txtbxf.Text = inputfile.ReadLine
-
-            txtbxG.Text = inputfile.ReadLine
+                strMetric = inputfile.ReadLine  'Read the english-metric choice from text file
+                ' Any other text, including a missing line, selects English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting each box fires its TextChanged handler, so the inputs are parsed again. The
+                ' saved result is shown as read and is not recalculated.
+                txtbxMPH.Text = inputfile.ReadLine
 
 
-            lblOutput.Text = inputfile.ReadLine
-            inputfile.Close()
+                txtbxtp.Text = inputfile.ReadLine
+
+                txtbxf.Text = inputfile.ReadLine
+
+                txtbxG.Text = inputfile.ReadLine
+
+
+                lblOutput.Text = inputfile.ReadLine
+            Finally
+                inputfile.Close()
+            End Try
         End If
     End Sub
 

@@ -136,25 +136,28 @@ Public Class frmTrafficVrtCrvSagStop
             ' The reader expects the seven lines in the order Save writes them: title, unit tag,
             ' G1, G2, S, LC label, length.
             inFile = New IO.StreamReader(dlgOpen.FileName)                  'Creates instance of StreamReader and opens a file
-            txtbxTitle.Text = inFile.ReadLine                               'Reads next line in the file which is the Title
-            ' Only the exact text "Metric" checks the box; any other line, including a missing
-            ' one, means imperial.
-            strMetric = inFile.ReadLine                                     'Reads next line in the file which is the Imperial/Metric value for use in check-box
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text raises TextChanged, so the loaded values are parsed into the flags and
-            ' doubles just as if typed.
-            txtbxG1.Text = inFile.ReadLine                                  'Reads next line in the file which is the Grade G1
-            txtbxG2.Text = inFile.ReadLine                                  'Reads next line in the file which is the Grade G2
-            txtbxS.Text = inFile.ReadLine                                   'Reads next line in the file which is the Sight Distance
-            ' The saved result labels are shown as stored, not recalculated from the loaded
-            ' inputs.
-            lblOutputLC.Text = inFile.ReadLine                              'Reads next line in the file which is the label of LC
-            lblOutput.Text = inFile.ReadLine                                'Reads next line in the file which is the Length-Value
-            inFile.Close()                                                  'Closes the StreamReader
+            Try
+                txtbxTitle.Text = inFile.ReadLine                               'Reads next line in the file which is the Title
+                ' Only the exact text "Metric" checks the box; any other line, including a missing
+                ' one, means imperial.
+                strMetric = inFile.ReadLine                                     'Reads next line in the file which is the Imperial/Metric value for use in check-box
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text raises TextChanged, so the loaded values are parsed into the flags and
+                ' doubles just as if typed.
+                txtbxG1.Text = inFile.ReadLine                                  'Reads next line in the file which is the Grade G1
+                txtbxG2.Text = inFile.ReadLine                                  'Reads next line in the file which is the Grade G2
+                txtbxS.Text = inFile.ReadLine                                   'Reads next line in the file which is the Sight Distance
+                ' The saved result labels are shown as stored, not recalculated from the loaded
+                ' inputs.
+                lblOutputLC.Text = inFile.ReadLine                              'Reads next line in the file which is the label of LC
+                lblOutput.Text = inFile.ReadLine                                'Reads next line in the file which is the Length-Value
+            Finally
+                inFile.Close()                                                  'Closes the StreamReader
+            End Try
         End If
     End Sub
 

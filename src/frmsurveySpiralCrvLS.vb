@@ -77,23 +77,26 @@ Public Class frmSurveySpiralCrvLS
 
         If result = Windows.Forms.DialogResult.OK Then
             InStream = New IO.StreamReader(dlgOpen.FileName)
+            Try
 
-            txtbxTitle.Text = InStream.ReadLine
-            strMetric = InStream.ReadLine
-            ' Any other value, including a missing line, means English units.
-            If strMetric = "Metric" Then
-                cbxMetric.Checked = True
-            Else
-                cbxMetric.Checked = False
-            End If
-            ' Setting Text fires TextChanged, so the parsed values and flags are refreshed from
-            ' the file.
-            txtbxAngS.Text = InStream.ReadLine
-            txtbxD.Text = InStream.ReadLine
-            ' The saved result text is restored as it was, not recalculated.
-            lblOutput.Text = InStream.ReadLine
+                txtbxTitle.Text = InStream.ReadLine
+                strMetric = InStream.ReadLine
+                ' Any other value, including a missing line, means English units.
+                If strMetric = "Metric" Then
+                    cbxMetric.Checked = True
+                Else
+                    cbxMetric.Checked = False
+                End If
+                ' Setting Text fires TextChanged, so the parsed values and flags are refreshed from
+                ' the file.
+                txtbxAngS.Text = InStream.ReadLine
+                txtbxD.Text = InStream.ReadLine
+                ' The saved result text is restored as it was, not recalculated.
+                lblOutput.Text = InStream.ReadLine
 
-            InStream.Close()
+            Finally
+                InStream.Close()
+            End Try
         End If
 
 
