@@ -11,14 +11,15 @@ Public Class frmSurveyArcL
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If either box does not hold a number, nothing happens and the last result stays on
-        ' screen.
+        ' If either box does not hold a number, the result is cleared.
         If blnInputR = True And blnInputArcL = True Then
             ' I = 360·LC / (2πR), in degrees. LC and R must be in the same unit, so the metric
             ' flag does not change the result. Example: R = 100, LC = 50 gives 18000 / 628.32 ≈
             ' 28.65.
             dblOutput = (360 * dblInputArcL) / (2 * 3.141592654 * dblInputR)
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

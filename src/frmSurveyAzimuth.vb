@@ -15,8 +15,8 @@ Public Class frmSurveyAzimuth
 
         ' Math.Atan returns radians, so 57.295779513 (180/pi) turns them into degrees. Example:
         ' Dep 100, Lat 100 gives Atan(1) = 0.7854 rad, shown as 45.00. Results stay between -90
-        ' and 90, and Lat = 0 gives ±90.00. If either field does not parse, nothing happens and
-        ' the previous output stays.
+        ' and 90, and Lat = 0 gives ±90.00. If either field does not parse, the output is
+        ' cleared.
         If blnInputDep = True And blnInputLat = True Then
 
             'Calculates the function
@@ -25,6 +25,8 @@ Public Class frmSurveyAzimuth
             'Format output with 2 decimal places
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If
 
 

@@ -18,8 +18,7 @@ Public Class frmSurveyChordLngth
 #Region "Calculate Button"
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' Both entries must have parsed; otherwise the output label keeps whatever it showed
-        ' before.
+        ' Both entries must have parsed; otherwise the output label is cleared.
         If blnInputR And blnInputAngle = True Then
 
             ' Degrees become radians via pi/180; e.g. R = 100 and I = 60 give 2 * 100 * sin(30
@@ -28,7 +27,7 @@ Public Class frmSurveyChordLngth
 
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
         Else
-
+            lblOutput.Text = ""
         End If
 
     End Sub

@@ -10,14 +10,15 @@ Public Class frmSurveyCrvL
 
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' Both inputs must parse. If either fails, nothing happens and the previous output stays
-        ' shown.
+        ' Both inputs must parse. If either fails, the output is cleared.
         If (blnInputR And blnInputI) Then
             ' Length = R × I × 2π / 360, the arc length for an angle in degrees. For example, R =
             ' 100 and I = 90 gives 157.08. The result is in the radius's units, and the Metric box
             ' does not change the math.
             dblOutput = dblInputR * dblInputI * (2 * 3.141592654 / 360)
             lblOutput.Text = FormatNumber(dblOutput.ToString(), 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -12,10 +12,12 @@ Public Class frmSurveyDegCrv
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         If blnInputR = True Then
             ' Degree of curve D = 5729.6 / R. For example, R = 1000 gives 5.7296, shown as 5.73.
-            ' Runs only when the radius text last parsed as a number; otherwise the previous
-            ' output stays.
+            ' Runs only when the radius text last parsed as a number; otherwise the output is
+            ' cleared.
             dblOutput = 5729.6 / dblInputR
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -19,6 +19,8 @@ Public Class frmSurveyDistPItoPC
             ' 60 gives 500 * tan(30°) ≈ 288.68.
             dblOutput = dblInputR * Math.Tan(dblInputI * 0.01745329252 / 2)
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -14,13 +14,15 @@ Public Class frmSurveyGrdChngeRt
 
     Private Sub btnCalculate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCalculate.Click
         ' The result is only refreshed when all three inputs are flagged; otherwise lblOutput
-        ' keeps its previous text.
+        ' is cleared.
         If (blnInputG1 = True) And (blnInputG2 = True) And (blnInputLC = True) Then
             ' Double division does not throw, so an LC of 0 gives Infinity, or NaN when both
             ' grades are equal. Example: G1 = -2, G2 = 3, LC = 4 sta gives (3 - (-2)) / 4 = 1.25
             ' %/sta.
             dblOutput = (dblInputG2 - dblInputG1) / dblInputLC
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
 
 

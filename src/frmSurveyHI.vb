@@ -15,12 +15,14 @@ Public Class frmSurveyHI
 
     '//EVENTS
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If either box fails to parse, lblOutput keeps its previous text.
+        ' If either box fails to parse, lblOutput is cleared.
         If blnInputR = True And blnInputBME = True Then
             ' The sum needs no unit conversion. cbxMetric is only written to the file. Example:
             ' BME 100.00 + R 5.25 gives 105.25.
             dblOutput = dblInputBME + dblInputR
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
     Private Sub txtbxR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxR.TextChanged

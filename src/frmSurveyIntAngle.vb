@@ -13,7 +13,7 @@ Public Class frmSurveyIntAngle
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' Both inputs must have parsed. Otherwise the previous result stays shown.
+        ' Both inputs must have parsed. Otherwise the result is cleared.
         If blnInputR And blnInputX = True Then
             ' 57.295779513 is 180/pi and turns radians into degrees. For example, x = 50 and R =
             ' 100 give Asin(0.5) = 0.5236 rad, which is 30.00 deg. When x/R lies outside -1..1,
@@ -21,6 +21,8 @@ Public Class frmSurveyIntAngle
             dblOutput = Math.Asin(dblInputX / dblInputR) * 57.295779513
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If '(check if variables are valid)..
 
     End Sub

@@ -13,8 +13,8 @@ Public Class frmSurveyLatDep
     Private strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' Calculation runs only when both boxes parse as numbers; otherwise the outputs keep their
-        ' previous text.
+        ' Calculation runs only when both boxes parse as numbers; otherwise the outputs are
+        ' cleared.
         If (blnInputL And blnInputAz) Then
             ' The factor converts degrees to radians (pi/180) before Cos and Sin. For example, L =
             ' 100 and Az = 60 give Lat = 50.00 and Dep = 86.60.
@@ -22,6 +22,9 @@ Public Class frmSurveyLatDep
             lblOutput1.Text = FormatNumber(dblOutputLat.ToString, 2)
             dblOutputDep = dblInputL * Math.Sin(dblInputAz * 0.01745329252)
             lblOutput2.Text = FormatNumber(dblOutputDep.ToString, 2)
+        Else
+            lblOutput1.Text = ""
+            lblOutput2.Text = ""
         End If
     End Sub
 

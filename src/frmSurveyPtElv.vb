@@ -2,7 +2,7 @@ Public Class frmSurveyPtElv
 
     ''' <summary>
     ''' A row is written only when HI, its point number and its rod reading all parsed. Any other
-    ''' row is skipped, and its label keeps whatever text it already had.
+    ''' row is skipped, and its label is cleared.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         If blnInputHI = True And blnInputPt1 = True And blnInputR1 = True Then
@@ -10,26 +10,36 @@ Public Class frmSurveyPtElv
             ' FormatNumber rounds to two decimals for display only.
             dblOutput1 = dblInputHI - dblInputR1
             lblOutput1.Text = "Pt. " & IntInputPt1.ToString & ", El. " & FormatNumber(dblOutput1.ToString, 2)
+        Else
+            lblOutput1.Text = ""
         End If
 
         If blnInputHI = True And blnInputPt2 = True And blnInputR2 = True Then
             dblOutput2 = dblInputHI - dblInputR2
             lblOutput2.Text = "Pt. " & IntInputPt2.ToString & ", El. " & FormatNumber(dblOutput2.ToString, 2)
+        Else
+            lblOutput2.Text = ""
         End If
 
         If blnInputHI = True And blnInputPt3 = True And blnInputR3 = True Then
             dblOutput3 = dblInputHI - dblInputR3
             lblOutput3.Text = "Pt. " & IntInputPt3.ToString & ", El. " & FormatNumber(dblOutput3.ToString, 2)
+        Else
+            lblOutput3.Text = ""
         End If
 
         If blnInputHI = True And blnInputPt4 = True And blnInputR4 = True Then
             dblOutput4 = dblInputHI - dblInputR4
             lblOutput4.Text = "Pt. " & IntInputPt4.ToString & ", El. " & FormatNumber(dblOutput4.ToString, 2)
+        Else
+            lblOutput4.Text = ""
         End If
 
         If blnInputHI = True And blnInputPt5 = True And blnInputR5 = True Then
             dblOutput5 = dblInputHI - dblInputR5
             lblOutput5.Text = "Pt. " & IntInputPt5.ToString & ", El. " & FormatNumber(dblOutput5.ToString, 2)
+        Else
+            lblOutput5.Text = ""
         End If
 
     End Sub

@@ -57,7 +57,7 @@ Public Class frmSurveyPtElvIncl
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' Point 1 is computed only when its own inputs and the shared HI, K and C all parse;
-        ' otherwise its label keeps whatever it showed before. Point 2 is checked separately, so
+        ' otherwise its label is cleared. Point 2 is checked separately, so
         ' either point can be computed without the other.
         If blnInputHI And blnInputPt1 And blnInputPt1R1 And blnInputPt1R2 And blnInputAngle1 And blnInputK And blnInputC Then
             ' 0.01745329252 converts degrees to radians. No unit factor is applied, so HI, C and
@@ -67,11 +67,15 @@ Public Class frmSurveyPtElvIncl
             dblOutput1 = dblInputHI + (0.5 * dblInputK * (dblInputPt1R2 - dblInputPt1R1) * Math.Sin(2 * dblInputAngle1 * 0.01745329252) + dblInputC * Math.Sin(dblInputAngle1 * 0.01745329252))
             ' Shown rounded to two decimals.
             lblOutput1.Text = "Pt. " + intInputPt1.ToString + ", El. " + FormatNumber(dblOutput1.ToString, 2)
+        Else
+            lblOutput1.Text = ""
         End If
 
         If blnInputHI And blnInputK And blnInputC And blnInputPt2 And blnInputPt2R2 And blnInputPt2R1 And blnInputAngle2 Then
             dblOutput2 = dblInputHI + (0.5 * dblInputK * (dblInputPt2R2 - dblInputPt2R1) * Math.Sin(2 * dblInputAngle2 * 0.01745329252) + dblInputC * Math.Sin(dblInputAngle2 * 0.01745329252))
             lblOutput2.Text = "Pt. " + intInputPt2.ToString + ", El. " + FormatNumber(dblOutput2.ToString, 2)
+        Else
+            lblOutput2.Text = ""
         End If
     End Sub
 

@@ -18,6 +18,8 @@ Public Class frmSurveyRadius
             dblOutput = 5729.6 / dblInputD
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If
 
 

@@ -14,7 +14,7 @@ Public Class frmSurveySpirCrvReqL
     ''' <summary>
     ''' Inputs are converted to English units, run through the English formula, and the result is
     ''' converted back. Example: 50 mph and R = 1000 ft give 1.6 × 125000 / 1000 = 200 ft. If either
-    ''' box fails to parse, the previous result stays shown.
+    ''' box fails to parse, the result is cleared.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         If blnInputR And blnInputMPH Then
@@ -28,6 +28,8 @@ Public Class frmSurveySpirCrvReqL
             dblOutput = 1.6 * (dblMPH ^ 3) / dblR 'English Formula
             If cbxMetric.Checked Then dblOutput = dblOutput * 0.3048 'ft to m
             lblOutput.Text = FormatNumber(dblOutput.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

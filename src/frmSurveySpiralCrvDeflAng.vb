@@ -14,14 +14,16 @@ Public Class frmSurveySpiralCrvDeflAng
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' The result is only recalculated when all three boxes parse, otherwise the label keeps
-        ' its previous value. Units only need to match, since L/LS is a ratio and the Metric box
+        ' The result is only recalculated when all three boxes parse, otherwise the label is
+        ' cleared. Units only need to match, since L/LS is a ratio and the Metric box
         ' is not used. Example: SI = 12, L = 100, LS = 200 gives (12/3)(0.5)^2 = 1.00 deg.
         If blnInputAngS = True And blnInputL = True And blnInputLS = True And dblInputLS <> 0 Then
             'Calculate output
             'Deflection angle (A) = Angle of spiral/3((L/LS)^2)
             dblOutput = (dblInputAngS / 3) * ((dblInputL / dblInputLS) ^ 2)
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)        'format output
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

@@ -20,6 +20,9 @@ Partial Public Class frmSurveyTanOff
             ' For R = 100 and A = 30, this gives 100 × 0.5 = 50.00.
             dblOutput2 = dblInputR * System.Math.Sin(dblInputI * 0.01745329252)
             lblOutput1.Text = FormatNumber(dblOutput2.ToString, 2)
+        Else
+            lblOutput2.Text = ""
+            lblOutput1.Text = ""
         End If
     End Sub
 

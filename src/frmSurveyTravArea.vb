@@ -41,8 +41,8 @@ Public Class frmSurveyTravArea
     ''' <summary>
     ''' Picks the largest complete point set, checking five, then four, then three. Partial extra
     ''' points are ignored: with points 1 to 4 complete and only Y5 filled, the four-point formula
-    ''' runs. If any of points 1 to 3 is missing or unparseable, no branch runs and the outputs keep
-    ''' their previous values.
+    ''' runs. If any of points 1 to 3 is missing or unparseable, no branch runs and the outputs are
+    ''' cleared.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         Dim blnAllParametersPresent As Boolean
@@ -122,6 +122,10 @@ Public Class frmSurveyTravArea
             End If
 
             lblOutput3.Text = FormatNumber(dblOutputA.ToString, 3)
+        Else
+            lblOutput1.Text = ""
+            lblOutput2.Text = ""
+            lblOutput3.Text = ""
         End If
 
 

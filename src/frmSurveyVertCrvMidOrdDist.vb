@@ -21,13 +21,15 @@ Public Class frmSurveyVertCrvMidOrdDist
     Private strMetric As String         'read data from txt file
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' The result is only updated when all three inputs are flagged; otherwise the label keeps
-        ' its previous text.
+        ' The result is only updated when all three inputs are flagged; otherwise the label is
+        ' cleared.
         If (blnInputLC = True And blnInputG2 = True And blnInputG1 = True) Then
             ' The absolute value makes the order of the grades irrelevant. For example, G1 = 3, G2
             ' = -2 and LC = 400 give 5 * 400 / 8 = 250.
             dblOutput = (Math.Abs(dblInputG1 - dblInputG2) * (dblInputLC)) / 8
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

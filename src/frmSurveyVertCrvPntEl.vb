@@ -22,8 +22,8 @@ Public Class frmSurveyVertCrvPntEl
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
 
-        ' All four flags must be set; otherwise nothing is computed and the previous result stays
-        ' on screen.
+        ' All four flags must be set; otherwise nothing is computed and the result is
+        ' cleared.
         If blnInputR = True And blnInputX = True And blnInputG1 = True And blnInputElBVC = True Then
 
             ' Grade in percent times distance in stations gives feet, or meters with 100 m
@@ -32,6 +32,8 @@ Public Class frmSurveyVertCrvPntEl
 
             ' Shown rounded to two decimals; this rounded text is what gets saved.
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

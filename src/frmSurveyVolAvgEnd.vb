@@ -20,7 +20,7 @@ Public Class frmSurveyVolAvgEnd
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' All three inputs must parse; otherwise nothing happens and the output keeps its value.
+        ' All three inputs must parse; otherwise the output is cleared.
         If blnInputA1 = True And blnInputA2 = True And blnInputL = True Then
             ' V = L(A1 + A2)/2. Example: A1 = 100, A2 = 170, L = 54 gives 7290 cubic feet.
             dblOutputVol = dblInputL * (dblInputA1 + dblInputA2) / 2
@@ -30,6 +30,8 @@ Public Class frmSurveyVolAvgEnd
                 dblOutputVol = dblOutputVol / 27
             End If
             lblOutput.Text = FormatNumber(dblOutputVol.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

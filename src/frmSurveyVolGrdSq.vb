@@ -46,8 +46,8 @@ Public Class frmSurveyVolGrdSq
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' All eleven inputs must parse; the title is not needed. If any fails, nothing happens and
-        ' the outputs keep their earlier values. The flags start False, so every box must be typed
+        ' All eleven inputs must parse; the title is not needed. If any fails, the outputs are
+        ' cleared. The flags start False, so every box must be typed
         ' in or loaded first.
         If blnInputPt1El1 = True And blnInputPt1El2 = True And blnInputPt2El1 = True And blnInputPt2El2 = True And blnInputPt3El1 = True And blnInputPt3El2 = True And blnInputPt4El1 = True And blnInputPt4El2 = True And blnInputL = True And blnInputL12 = True And blnInputL34 = True Then
             ' Section area is L12 times the mean height change at points 1 and 2, new minus old.
@@ -67,6 +67,10 @@ Public Class frmSurveyVolGrdSq
                 dblOutputVol = dblOutputVol * 27
             End If
             lblOutput3.Text = FormatNumber(dblOutputVol.ToString, 3)
+        Else
+            lblOutput1.Text = ""
+            lblOutput2.Text = ""
+            lblOutput3.Text = ""
         End If
     End Sub
 

@@ -21,8 +21,8 @@ Public Class frmSurveyingDMS
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' Calculate does nothing unless all four inputs parsed, so an earlier result stays on
-        ' screen after an input turns invalid.
+        ' Calculate clears the result unless all four inputs parsed, so no earlier result stays
+        ' on screen after an input turns invalid.
         If blnInputR2 = True And blnInputR1 = True And blnInputC = True And blnInputK = True Then
 
             ' For example, K = 100, R2 = 1.85, R1 = 1.23 and C = 0 give 100 × 0.62 + 0 = 62.00.
@@ -32,6 +32,8 @@ Public Class frmSurveyingDMS
             ' as "1,234.57".
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

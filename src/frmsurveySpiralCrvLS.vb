@@ -13,7 +13,7 @@ Public Class frmSurveySpiralCrvLS
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' Both flags are set by the TextChanged handlers. If either box does not parse, the
-        ' previous result stays on screen.
+        ' result is cleared.
         If blnInputAngS = True And blnInputD = True Then
 
             ' Length of spiral = 100 × SI / radius, where the radius is D / 2. For example, SI = 5
@@ -22,6 +22,8 @@ Public Class frmSurveySpiralCrvLS
             dblOutput = 100 * dblInputAngS / (dblInputD / 2)
 
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 
