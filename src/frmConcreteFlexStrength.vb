@@ -8,7 +8,7 @@ Public Class frmConcreteFlexStrength
     Dim strMetric As String
 
     ''' <summary>
-    ''' When the fc text does not parse, the previous result stays in lblOutput.
+    ''' When the fc text does not parse, lblOutput is cleared.
     ''' </summary>
     Private Sub btnCalculate_Click(sender As System.Object, e As System.EventArgs) Handles btnCalculate.Click
 
@@ -25,6 +25,8 @@ Public Class frmConcreteFlexStrength
             'display results
             'use FormatNumber statement to set number of decimal places to 2
             lblOutput.Text = FormatNumber(dblOutputSc.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

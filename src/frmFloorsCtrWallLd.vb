@@ -15,7 +15,7 @@ Public Class frmFloorsCtrWallLd
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' The flags start False and are set only by the TextChanged handlers. If any box is blank
-        ' or unparsable, the click does nothing and the previous output stays.
+        ' or unparsable, nothing is calculated and the output is cleared.
         If blnInputfc And blnInputk And blnInputte Then
             Dim dblfc As Double = dblInputfc
             Dim dblk As Double = dblInputk
@@ -40,6 +40,8 @@ Public Class frmFloorsCtrWallLd
             End If
 
             lblOutput.Text = FormatNumber(dblOutputP.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

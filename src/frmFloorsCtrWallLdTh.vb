@@ -13,7 +13,7 @@ Public Class frmFloorsCtrWallLdTh
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' Runs only when all three inputs parse; otherwise lblOutput keeps its previous text.
+        ' Runs only when all three inputs parse; otherwise lblOutput is cleared.
         If blnInputfc And blnInputk And blnInputP Then
             ' Work on copies so the metric conversion below never changes the stored inputs and
             ' repeated clicks do not compound it.
@@ -34,6 +34,8 @@ Public Class frmFloorsCtrWallLdTh
                 dblOutputte *= 25.4 'convert inches to mm
             End If
             lblOutput.Text = FormatNumber(dblOutputte.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

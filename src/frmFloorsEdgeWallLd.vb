@@ -14,7 +14,7 @@ Public Class frmFloorsEdgeWallLd
     Dim strMetric As String
 
     ''' <summary>
-    ''' When any input fails to parse, nothing happens and the previous output stays on screen.
+    ''' When any input fails to parse, nothing is calculated and the output is cleared.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         'Check input andd proceed if valid input
@@ -43,6 +43,8 @@ Public Class frmFloorsEdgeWallLd
             End If
             'Output value in numerical format
             lblOutput.Text = FormatNumber(dblOutputP.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -12,8 +12,7 @@ Public Class frmFloorsEdgeWallLdTh
     Private strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If any input fails to parse, nothing is calculated and the previous output stays on
-        ' screen.
+        ' If any input fails to parse, nothing is calculated and the output is cleared.
         If blnInputfc And blnInputk And blnInputP Then
             Dim dblfc As Double = dblInputfc
             Dim dblk As Double = dblInputk
@@ -33,6 +32,8 @@ Public Class frmFloorsEdgeWallLdTh
                 dblOutputte = dblOutputte * 25.4
             End If
             lblOutput.Text = FormatNumber(dblOutputte.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

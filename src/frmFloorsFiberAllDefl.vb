@@ -38,6 +38,8 @@ Public Class frmFloorsFiberAllDefl
                 dblOutput = dblOutput * 25.4
             End If
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

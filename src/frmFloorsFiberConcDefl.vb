@@ -31,7 +31,7 @@ Public Class frmFloorsFiberConcDefl
 
     ''' <summary>
     ''' Validates T and k, converts units, then picks one of five deflections from the block for the
-    ''' T band and the row for the k band. The label is left untouched when either input does not
+    ''' T band and the row for the k band. The label is cleared when either input does not
     ''' parse.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
@@ -39,11 +39,11 @@ Public Class frmFloorsFiberConcDefl
         'Reads the inputs again so the metric conversion is applied only once
         blnInputT = Double.TryParse(strInputT, dblInputT)
         ' Before anything has been typed the stored strings are Nothing, and TryParse returns
-        ' False for them. Calculate therefore does nothing until both boxes have had text entered.
+        ' False for them. Calculate therefore only clears the label until both boxes have had text
+        ' entered.
         blnInputk = Double.TryParse(strInputk, dblInputk)
 
-        ' If either input fails to parse, no message is shown and the previous result stays in the
-        ' label.
+        ' If either input fails to parse, no message is shown and the label is cleared.
         If blnInputT = True And blnInputk = True Then
             'sets metric units to english
             If cbxMetric.Checked = True Then
@@ -667,6 +667,8 @@ Public Class frmFloorsFiberConcDefl
             ' carries this rounding.
             lblOutput.Text = FormatNumber(dblOutput.ToString, 3)
 
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -37,8 +37,7 @@ Public Class frmFloorsFiberConcTh                                       'Declare
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click     'Perform calculations when Calculate Button is clicked
 
         ' The two flags are set only by the TextChanged handlers. If either text does not parse,
-        ' including an empty box, the click does nothing and lblOutputt keeps whatever it showed
-        ' before.
+        ' including an empty box, nothing is calculated and lblOutputt is cleared.
         If blnInputSc = True And blnInputk = True Then              'All required inputs must be numeric before running calculations
             ' The metric step below multiplies dblInputSc and dblInputk in place, so both are
             ' parsed again from the saved text on every click. Without this, a second click on the
@@ -1930,6 +1929,8 @@ Public Class frmFloorsFiberConcTh                                       'Declare
             ' The result is shown with three decimals, so 6.5 in appears as 6.500 and 190.5 mm as
             ' 190.500. Save writes this label text, not dblOutputt.
             lblOutputt.Text = FormatNumber(dblOutputt.ToString, 3)  'Format output
+        Else
+            lblOutputt.Text = ""
         End If
 
     End Sub

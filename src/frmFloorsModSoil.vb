@@ -23,7 +23,7 @@ Public Class frmFloorsModSoil
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
         ' Any empty or unparsable input leaves its flag False, so nothing is calculated and
-        ' lblOutput keeps its previous value.
+        ' lblOutput is cleared.
         If blnInputh And blnInpuths And blnInputEf = True Then
 
             Dim dblEf As Double = dblInputEf
@@ -46,6 +46,8 @@ Public Class frmFloorsModSoil
             If cbxMetric.Checked = True Then dblOutputho = dblOutputho * 25.4
             lblOutput.Text = FormatNumber(dblOutputho.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

@@ -108,8 +108,8 @@ Public Class frmFloorsReinfTh
 
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' When the entry does not parse as a number, nothing is calculated and the last result
-        ' stays shown.
+        ' When the entry does not parse as a number, nothing is calculated and the result is
+        ' cleared.
         If blnInputh = True Then
             ' With neither option checked no branch below writes, so the label is left empty.
             lblOutput.Text = ""
@@ -140,6 +140,8 @@ Public Class frmFloorsReinfTh
                 lblOutput.Text = "h value out of range"
             End If
 
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

@@ -10,8 +10,7 @@ Public Class frmFloorsSlabLength
         Dim dblhr As Double
         Dim dblfs As Double
 
-        ' If any input fails to parse, nothing is calculated and lblOutput keeps its previous
-        ' text.
+        ' If any input fails to parse, nothing is calculated and lblOutput is cleared.
         If blnInputhr = True And blnInputfs = True And blnInputS = True Then
             dblhr = dblInputhr
             dblfs = dblInputfs
@@ -35,6 +34,8 @@ Public Class frmFloorsSlabLength
             End If
             'Insert commas into the number
             lblOutput.Text = FormatNumber(dblOutputL.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

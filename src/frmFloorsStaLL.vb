@@ -15,8 +15,8 @@ Public Class frmFloorsStaLL
     Dim strMetric As String
 
     ''' <summary>
-    ''' Nothing happens, and the old output stays, until all four inputs parse. E = 0 gives infinity
-    ''' and a negative kh/E gives NaN.
+    ''' Nothing is calculated, and the output is cleared, until all four inputs parse. E = 0 gives
+    ''' infinity and a negative kh/E gives NaN.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' This procedure calculates maximum allowable static heavy wheel load
@@ -58,6 +58,8 @@ Public Class frmFloorsStaLL
 
             Me.lblOutput.Text = FormatNumber(dblOutputw.ToString, 3)
 
+        Else
+            Me.lblOutput.Text = ""
         End If
     End Sub
 

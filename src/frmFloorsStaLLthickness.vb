@@ -9,7 +9,7 @@ Public Class frmFloorsStaLLthickness
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' If any input fails to parse, nothing is computed and lblOutput keeps its previous text.
+        ' If any input fails to parse, nothing is computed and lblOutput is cleared.
         If blnInputw = True And blnInputk = True And blnInputs = True And blnInputE = True Then
             Dim dblw As Double = dblInputw, dblk As Double = dblInputk, dbls As Double = dblInputs, dblE As Double = dblInputE
             ' Metric inputs are converted to English units so one formula serves both; the result
@@ -28,6 +28,8 @@ Public Class frmFloorsStaLLthickness
                 dblOutputh = dblOutputh * 25.4 'mm per in
             End If
             lblOutput.Text = FormatNumber(dblOutputh.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

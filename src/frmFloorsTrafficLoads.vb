@@ -53,8 +53,7 @@ Public Class frmFloorsTrafficLoads
         ' Both boxes are parsed again on every click, even though the TextChanged handlers already
         ' parse them. The metric step below multiplies dblInputSc and dblInputk in place, so
         ' reusing the stored values would scale an earlier conversion a second time. If either
-        ' parse fails, the whole calculation is skipped and lblOutputt keeps whatever text it
-        ' already had.
+        ' parse fails, the whole calculation is skipped and lblOutputt is cleared.
         blnInputk = Double.TryParse(txtbxk.Text, dblInputk)
 
         'Checks for invalid inputs into input boxes
@@ -2086,6 +2085,8 @@ Public Class frmFloorsTrafficLoads
             ' message, or empty.
             lblOutputt.Text = FormatNumber(dblOutputt.ToString, 2)
 
+        Else
+            lblOutputt.Text = ""
         End If
 
     End Sub

@@ -16,7 +16,7 @@ Public Class frmPavementAs
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If any field fails to parse, nothing happens and the previous result stays shown.
+        ' If any field fails to parse, nothing is calculated and the result is cleared.
         If blnInputF = True And blnInputL = True And blnInputw = True And blnInputFs = True Then
             Dim dblL As Double = dblInputL
             Dim dblFs As Double = dblInputFs
@@ -40,6 +40,8 @@ Public Class frmPavementAs
                 dblOutputAs = dblOutputAs * 6.45
             End If
             lblOutput.Text = FormatNumber(dblOutputAs.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

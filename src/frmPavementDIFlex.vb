@@ -11,7 +11,7 @@ Public Class frmPavementDIFlex
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
         ' blnInputCBR is set only by txtbxCBR_TextChanged. When the text does not parse, the click
-        ' does nothing and the previous result stays shown.
+        ' calculates nothing and the result is cleared.
         If blnInputCBR Then
             ' The fits below cover only 2 to 50, and this check keeps dblInputCBR inside that
             ' span.
@@ -198,6 +198,8 @@ Public Class frmPavementDIFlex
             ' label text itself is what Save writes out.
             lblOutputt.Text = FormatNumber(dblOutputt.ToString, 2)
 
+        Else
+            lblOutputt.Text = ""
         End If
 
     End Sub

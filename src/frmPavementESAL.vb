@@ -49,6 +49,9 @@ Public Class frmPavementESAL
             dblOutputESAL = dblInputn * dblOutputLEF
             lblOutputLEF.Text = FormatNumber(dblOutputLEF.ToString, 4)
             lblOutputESAL.Text = FormatNumber(dblOutputESAL.ToString, 2)
+        Else
+            lblOutputLEF.Text = ""
+            lblOutputESAL.Text = ""
         End If
     End Sub
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click

@@ -25,7 +25,7 @@ Public Class frmPavementESALgrth
     Private dblOutputESALx As Double
 
     ''' <summary>
-    ''' Calculates only when all three inputs parsed; otherwise the last result stays shown.
+    ''' Calculates only when all three inputs parsed; otherwise the result is cleared.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
@@ -44,6 +44,8 @@ Public Class frmPavementESALgrth
 
             lblOutput.Text = FormatNumber(dblOutputESALx.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

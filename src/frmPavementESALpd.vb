@@ -48,6 +48,8 @@ Public Class frmPavementESALpd
             dblOutputESALx = dblInputESALn * (dblInputx / dblInputn) 'Calculates the number of ESALs for x years
             'The format function is used to only display 2 digits after the decimal place
             lblOutput.Text = FormatNumber(dblOutputESALx.ToString, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
     Private Sub txtbxx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxx.TextChanged

@@ -30,7 +30,7 @@ Public Class frmPavementFlex
     Private strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If any input failed to parse, nothing happens and the previous result stays on screen.
+        ' If any input failed to parse, nothing is calculated and the results are cleared.
         If blnInputESALr = True And blnInputZR = True And blnInputSo = True And blnInputSN = True And blnInputdPSI = True And blnInputMR = True Then
             ' The metric conversion works on a local copy, so dblInputMR keeps the typed value and
             ' repeated clicks never convert twice.
@@ -51,6 +51,9 @@ Public Class frmPavementFlex
             Else
                 lblOutput2.Text = "Invalid Design"
             End If
+        Else
+            lblOutput.Text = ""
+            lblOutput2.Text = ""
         End If
     End Sub
 

@@ -15,12 +15,14 @@ Public Class frmPavementFlexStabSoil
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
         ' The flags are set only by the TextChanged handlers. When either text does not parse, the
-        ' click does nothing and the previous result stays shown.
+        ' click calculates nothing and the result is cleared.
         If blnInputt And blnInputEF Then
             ' ts = t / EF, in the unit t was given in (in, or mm when metric). Example: 6 in of
             ' base replaced by a material with EF = 1.5 needs 4 in.
             dblOutputts = dblInputt / dblInputEF
             lblOutputts.Text = FormatNumber(dblOutputts.ToString, 2)
+        Else
+            lblOutputts.Text = ""
         End If
 
     End Sub

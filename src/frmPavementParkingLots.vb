@@ -59,9 +59,8 @@ Public Class frmPavementParkingLots
         blnInputSc = Double.TryParse(txtbxSc.Text, dblInputSc)
         blnInputk = Double.TryParse(txtbxk.Text, dblInputk)
 
-        ' Both inputs must parse as numbers. If either fails, the handler ends here without
-        ' writing to lblOutputt, so any earlier result or message stays on screen with no error
-        ' shown. An empty text box fails to parse.
+        ' Both inputs must parse as numbers. If either fails, nothing is calculated and
+        ' lblOutputt is cleared, with no error shown. An empty text box fails to parse.
         If blnInputSc = True And blnInputk = True Then
 
             ' The conversion has to run before the range checks and band lookups below. All of
@@ -1974,6 +1973,8 @@ Public Class frmPavementParkingLots
                 ' number.
                 lblOutputt.Text = FormatNumber(dblOutputt.ToString, 2)
             End If
+        Else
+            lblOutputt.Text = ""
         End If
     End Sub
 

@@ -52,8 +52,8 @@ Public Class frmPavementRigid
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' Runs only when every input box last parsed as a number. Otherwise nothing happens and
-        ' the previous outputs stay on screen.
+        ' Runs only when every input box last parsed as a number. Otherwise nothing is calculated
+        ' and the outputs are cleared.
         If blnInputESALr = True And blnInputZR = True And blnInputSo = True And blnInputpt = True And blnInputdPSI = True And blnInputSc = True And blnInputCd = True And blnInputJ = True And blnInputEc = True And blnInputk = True And blnInputD = True Then
             Dim dblSc As Double = dblInputSc
             Dim dblEc As Double = dblInputEc
@@ -85,6 +85,9 @@ Public Class frmPavementRigid
                 lblOutput2.Text = "Design Valid"
             Else : lblOutput2.Text = "Design Invalid"
             End If
+        Else
+            lblOutput.Text = ""
+            lblOutput2.Text = ""
         End If
     End Sub
 

@@ -43,7 +43,7 @@ Public Class frmPavementSN
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' All eight flags must be True, or nothing happens and the label keeps its old result. The
+        ' All eight flags must be True, or nothing is calculated and the label is cleared. The
         ' flags of the first three layers start False, so those six boxes must be set first.
         If blnInputta = True And blnInputtb = True And blnInputtsb = True And blnInputtad = True And _
             blnInputa1 = True And blnInputa2 = True And blnInputa3 = True And blnInputa4 = True Then
@@ -68,6 +68,8 @@ Public Class frmPavementSN
             ' Rounded to two decimals for display, so 3.476 shows as 3.48.
             lblOutput.Text = FormatNumber(dblOutputSN.ToString, 2)
 
+        Else
+            lblOutput.Text = ""
         End If
 
     End Sub

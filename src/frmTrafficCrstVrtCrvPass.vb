@@ -14,8 +14,7 @@ Public Class frmTrafficCrstVrtCrvPass
     Dim strMetric As String
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' Nothing is calculated or changed unless all three inputs parsed; the labels keep their
-        ' last text.
+        ' Nothing is calculated unless all three inputs parsed; otherwise the labels are cleared.
         If blnInputG1 And blnInputG2 And blnInputS Then
             lblOutputLC.Text = ""
             lblOutput.Text = ""
@@ -35,6 +34,9 @@ Public Class frmTrafficCrstVrtCrvPass
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
             Exit Sub
+        Else
+            lblOutputLC.Text = ""
+            lblOutput.Text = ""
         End If
     End Sub
     Private Sub txtbxG1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG1.TextChanged

@@ -48,6 +48,9 @@ Public Class frmTrafficCrstVrtCrvStop
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
+        Else
+            lblOutputLC.Text = ""
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -4,7 +4,7 @@ Public Class frmTrafficMinCrvRad
 
     'This is for when the output is calculated ---------------------------
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If either box did not parse, nothing is computed and the previous result stays shown.
+        ' If either box did not parse, nothing is computed and the result is cleared.
         If blnInputMPH = True And blnInputANG Then
             If cbxMetric.Checked Then
                 'Convert to MPH from km per hr. Then convert back at the end.
@@ -30,6 +30,8 @@ Public Class frmTrafficMinCrvRad
                 dblInputMPH /= 0.6213712   'Convert the speed back to km per hr
             End If
             lblOutput.Text = FormatNumber(dblOutputR.ToString(), 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
     'End of the sub for the results calculation -------------------------

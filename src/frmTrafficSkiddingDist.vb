@@ -4,7 +4,7 @@ Public Class frmTrafficSkiddingDist
     Private dblInputMPH, dblInputf, dblInputG, dblOutputS As Double
     Private strMetric As String
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' Nothing is computed and the last output stays shown until all three inputs parse.
+        ' Nothing is computed and the output is cleared until all three inputs parse.
         If blnInputMPH = True And _
                 blnInputf = True And _
                 blnInputG = True And _
@@ -22,6 +22,8 @@ Public Class frmTrafficSkiddingDist
                 dblOutputS *= 0.3048
             End If
             lblOutput.Text = FormatNumber(dblOutputS.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
     Private Sub txtbxf_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxf.TextChanged

@@ -23,7 +23,7 @@ Public Class frmTrafficStoppingSightDist
     Dim strMetric As String     'Used for model save and open
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If any input fails to parse, nothing is computed and lblOutput keeps its previous text.
+        ' If any input fails to parse, nothing is computed and lblOutput is cleared.
         If blnInputMPH And blnInputtp And blnInputf And blnInputG And dblInputf + dblInputG > 0 Then
             Dim dblSpeed As Double = dblInputMPH
             If cbxMetric.Checked = True Then
@@ -39,6 +39,8 @@ Public Class frmTrafficStoppingSightDist
                 dblOutputS = dblOutputS * 0.3048
             End If
             lblOutput.Text = FormatNumber(dblOutputS.ToString, 3)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

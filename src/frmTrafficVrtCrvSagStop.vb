@@ -16,8 +16,8 @@ Public Class frmTrafficVrtCrvSagStop
 #End Region
 
     ''' <summary>
-    ''' Nothing is shown unless all three inputs parsed; otherwise the outputs keep whatever they
-    ''' showed before. The 400 + 3.5S formulas are in feet, with grades in percent, so G2 - G1 is
+    ''' Nothing is shown unless all three inputs parsed; otherwise the outputs are
+    ''' cleared. The 400 + 3.5S formulas are in feet, with grades in percent, so G2 - G1 is
     ''' the algebraic grade difference. For example, G1 = -2, G2 = 3 and S = 400 give LC1 = 5 *
     ''' 160000 / 1800 = 444.44 and LC2 = 800 - 1800 / 5 = 440. Only 444.44 &gt; 400 holds, so "LC
     ''' &gt; S" and 444.44 are shown.
@@ -59,6 +59,9 @@ Public Class frmTrafficVrtCrvSagStop
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
+        Else
+            lblOutputLC.Text = ""
+            lblOutput.Text = ""
         End If
     End Sub
 

@@ -119,7 +119,7 @@ Public Class frmUnitConversion
     End Sub
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' If the box does not hold a number or a unit list has no selection, the last result stays.
+        ' If the box does not hold a number or a unit list has no selection, the result is cleared.
         If blnInput = True And lstbxFrom.SelectedIndex >= 0 And lstbxTo.SelectedIndex >= 0 Then
             Dim intFrom As Integer = intRows(lstbxFrom.SelectedIndex)
             Dim intTo As Integer = intRows(lstbxTo.SelectedIndex)
@@ -127,6 +127,8 @@ Public Class frmUnitConversion
             Dim dblSI As Double = (dblInput + tblUnits(intFrom, 3)) * tblUnits(intFrom, 2)
             dblOutput = dblSI / tblUnits(intTo, 2) - tblUnits(intTo, 3)
             lblOutput.Text = FormatNumber(dblOutput, 2)
+        Else
+            lblOutput.Text = ""
         End If
     End Sub
 

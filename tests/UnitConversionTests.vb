@@ -13,12 +13,12 @@ Public Class UnitConversionTests
     End Function
 
     <Fact>
-    Public Sub MilesToFeetAndBadInputKeepsOutput()
+    Public Sub MilesToFeetAndBadInputClearsOutput()
         Dim form As New AlvoNo.frmUnitConversion()
         form.Show()
         ' 1609.344 m / 0.3048 m = 5280 ft
         Assert.Equal("5,280.00", Convert(form, "Length", "mi", "ft", "1"))
-        Assert.Equal("5,280.00", Convert(form, "Length", "mi", "ft", "abc"))
+        Assert.Equal("", Convert(form, "Length", "mi", "ft", "abc"))
         form.Close()
     End Sub
 
