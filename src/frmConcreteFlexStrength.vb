@@ -118,7 +118,7 @@ Public Class frmConcreteFlexStrength
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' This also clears blnInputfc through TextChanged, so Calculate does nothing until fc is
+        ' This also clears blnInputfc through TextChanged, so Calculate shows no result until fc is
         ' re-entered.
         txtbxfc.Text = ""
         lblOutput.Text = ""

@@ -101,7 +101,7 @@ Public Class frmFloorsFiberAllDefl
     Private Sub txtbxTP_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxTP.TextChanged
         'Allows for input of a decimal as a string
         strInputTP = txtbxTP.Text
-        ' If the text does not parse, TryParse sets dblInputTP to 0 and Calculate does nothing.
+        ' If the text does not parse, TryParse sets dblInputTP to 0 and Calculate shows no result.
         blnInputTP = (Double.TryParse(strInputTP, dblInputTP))
     End Sub
 
@@ -125,7 +125,7 @@ Public Class frmFloorsFiberAllDefl
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         ' Clear Button:  clears all fields on the form
         txtbxTitle.Text = ""
-        ' This fires TextChanged, so Calculate does nothing until a new TP is entered.
+        ' This fires TextChanged, so Calculate shows no result until a new TP is entered.
         txtbxTP.Text = ""
         lblOutput.Text = ""
     End Sub

@@ -138,7 +138,7 @@ Public Class frmFloorsStaLLthickness
     End Sub
 
     ''' <summary>
-    ''' Emptying the boxes makes each TryParse fail, so Calculate does nothing until new values are
+    ''' Emptying the boxes makes each TryParse fail, so Calculate shows no result until new values are
     ''' entered.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

@@ -145,7 +145,7 @@ Public Class frmPavementAs
 
     Private Sub btnClear_Click(sender As System.Object, e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Each emptied box fails its parse, so Calculate does nothing until all four are refilled.
+        ' Each emptied box fails its parse, so Calculate shows no result until all four are refilled.
         txtbxF.Text = ""
         txtbxL.Text = ""
         txtbxw.Text = ""

@@ -340,7 +340,7 @@ Public Class frmPavementDIFlex
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
         ' Clearing the text raises txtbxCBR_TextChanged, so blnInputCBR becomes False and
-        ' Calculate does nothing until a new CBR is typed.
+        ' Calculate shows no result until a new CBR is typed.
         txtbxCBR.Text = ""
         ' All buttons are unchecked one by one so that no DI is selected afterwards. cbxMetric and
         ' IntInputDI are left as they were.

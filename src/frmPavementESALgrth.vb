@@ -190,7 +190,7 @@ Public Class frmPavementESALgrth
         'Clear text boxes.
 
         txtbxTitle.Text = ""
-        ' Clearing resets the flags, so Calculate does nothing until all inputs are entered again.
+        ' Clearing resets the flags, so Calculate shows no result until all inputs are entered again.
         txtbxESALy1.Text = ""
         txtbxx.Text = ""
         txtbxi.Text = ""

@@ -177,7 +177,7 @@ Public Class frmPavementFlex
     End Sub
 
     ''' <summary>
-    ''' Clearing the boxes sets every parse flag to False, so Calculate does nothing until all six
+    ''' Clearing the boxes sets every parse flag to False, so Calculate shows no result until all six
     ''' inputs are entered again. The metric checkbox is left as it was.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

@@ -117,7 +117,7 @@ Public Class frmPavementFlexStabSoil
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Clearing the text raises the TextChanged handlers, so Calculate does nothing until both
+        ' Clearing the text raises the TextChanged handlers, so Calculate shows no result until both
         ' inputs are typed again. cbxMetric is left as it was.
         txtbxt.Text = ""
         txtbxEF.Text = ""

@@ -2167,7 +2167,7 @@ Public Class frmPavementParkingLots
 
     ''' <summary>
     ''' Resets the title, inputs, DI selection and result. The metric checkbox is left as it is, and
-    ''' so are IntInputDI and dblOutputt. Because the inputs become empty, Calculate does nothing
+    ''' so are IntInputDI and dblOutputt. Because the inputs become empty, Calculate shows no result
     ''' until new values are typed.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

@@ -115,7 +115,7 @@ Public Class frmSurveyArcL
     End Sub
 
     ''' <summary>
-    ''' Emptying the boxes makes both parses fail, so Calculate does nothing until new values are
+    ''' Emptying the boxes makes both parses fail, so Calculate shows no result until new values are
     ''' entered.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click

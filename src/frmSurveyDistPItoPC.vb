@@ -110,7 +110,7 @@ Public Class frmSurveyDistPItoPC
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Empty text fails to parse, so Calculate does nothing until both fields hold numbers
+        ' Empty text fails to parse, so Calculate shows no result until both fields hold numbers
         ' again.
         txtbxR.Text = ""
         txtbxI.Text = ""

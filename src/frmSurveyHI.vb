@@ -96,7 +96,7 @@ Public Class frmSurveyHI
     End Sub
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Clearing fires TextChanged, which resets the flags, so Calculate does nothing until new
+        ' Clearing fires TextChanged, which resets the flags, so Calculate shows no result until new
         ' numbers are entered.
         txtbxR.Text = ""
         txtbxBME.Text = ""

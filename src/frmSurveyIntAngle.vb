@@ -115,7 +115,7 @@ Public Class frmSurveyIntAngle
     End Sub
 
     ''' <summary>
-    ''' Empty boxes fail to parse, so Calculate does nothing until new input is entered.
+    ''' Empty boxes fail to parse, so Calculate shows no result until new input is entered.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""

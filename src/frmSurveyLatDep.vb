@@ -136,7 +136,7 @@ Public Class frmSurveyLatDep
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Clearing the inputs makes their parse fail, so Calculate does nothing until new values
+        ' Clearing the inputs makes their parse fail, so Calculate shows no result until new values
         ' are typed.
         txtbxL.Text = ""
         txtbxAz.Text = ""

@@ -113,7 +113,7 @@ Public Class frmSurveySpirCrvReqL
     End Sub
 
     ''' <summary>
-    ''' Empty inputs fail to parse, so Calculate does nothing until new values are entered.
+    ''' Empty inputs fail to parse, so Calculate shows no result until new values are entered.
     ''' </summary>
     Private Sub btnClear_Click(sender As System.Object, e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""

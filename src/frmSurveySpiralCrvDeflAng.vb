@@ -121,7 +121,7 @@ Public Class frmSurveySpiralCrvDeflAng
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Emptying the boxes makes their TryParse fail, so Calculate does nothing until the values
+        ' Emptying the boxes makes their TryParse fail, so Calculate shows no result until the values
         ' are entered again.
         txtbxAngS.Text = ""
         txtbxLS.Text = ""

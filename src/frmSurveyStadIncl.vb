@@ -11,8 +11,8 @@ Public Class frmSurveyStadIncl
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
 
-        ' Results change only when all five inputs parse. Otherwise the labels are cleared,
-        ' including values loaded from a file.
+        ' Results change only when all five inputs parse. Otherwise the labels are cleared, also
+        ' when they hold values loaded from a file.
         If blnInputR2 And blnInputR1 And blnInputC And blnInputK And blnInputAngle = True Then
             ' 0.01745329252 is pi/180 and turns the degree entry into radians. With K=100,
             ' R2-R1=1.50, IA=10 and C=0, cos²(10°)=0.96985 gives X=145.48 and 0.5·100·1.5·sin(20°)

@@ -114,7 +114,7 @@ Partial Public Class frmSurveyTanOff
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' The empty text fails to parse, so Calculate does nothing until new values are entered.
+        ' The empty text fails to parse, so Calculate shows no result until new values are entered.
         txtbxR.Text = ""
         txtbxI.Text = ""
         lblOutput1.Text = ""

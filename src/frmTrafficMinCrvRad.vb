@@ -140,7 +140,7 @@ Public Class frmTrafficMinCrvRad
 
     'Start of the sub for the clear button-----------------------
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
-        ' Emptying the boxes makes the parse flags false, so Calculate does nothing until new
+        ' Emptying the boxes makes the parse flags false, so Calculate shows no result until new
         ' values are typed. The metric box keeps its state.
         txtbxTitle.Text = ""
         txtbxMPH.Text = ""

@@ -122,7 +122,7 @@ Public Class frmSurveySpiralCrvLS
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtbxTitle.Text = ""
-        ' Clearing fires TextChanged, which resets the flags so Calculate does nothing.
+        ' Clearing fires TextChanged, which resets the flags so Calculate shows no result.
         txtbxAngS.Text = ""
         txtbxD.Text = ""
 
