@@ -1,5 +1,5 @@
 ''' <summary>
-''' The concrete floor calculators: Calculate on each form, the rules it rests on, and the mends of issue 7.
+''' The concrete floor calculators: Calculate on each form, the rules it rests on, and the mended faults.
 ''' Expected values are worked by hand from each form's own labels, formula or table.
 ''' </summary>
 Public Class FloorsTests
@@ -251,7 +251,7 @@ Public Class FloorsTests
         End Using
     End Sub
 
-    ' ----- Issue 7 mends of frmFloorsFiberConcDefl -----
+    ' ----- Mends of frmFloorsFiberConcDefl -----
 
     ''' <summary>The range messages stay on screen instead of being overwritten by the old result.</summary>
     <Fact>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The pavement calculators: Calculate on each form, the rules it rests on, and the mends of issue 7.
+''' The pavement calculators: Calculate on each form, the rules it rests on, and the mended faults.
 ''' Expected values are worked by hand from each form's own labels, formula or table.
 ''' </summary>
 Public Class PavementTests
