@@ -81,19 +81,19 @@ Public Class frmSurveySpirCrvReqL
         Dim OpenDialog As System.Windows.Forms.DialogResult 'Open Dialog result (same as in save)
         OpenDialog = Me.dlgOpen.ShowDialog()
         If OpenDialog = Windows.Forms.DialogResult.OK Then
-            Dim Writer As New System.IO.StreamReader(dlgOpen.FileName)
+            Dim Reader As New System.IO.StreamReader(dlgOpen.FileName)
             Try
-                txtbxTitle.Text = Writer.ReadLine 'Open Title
-                strMetric = Writer.ReadLine 'Open Metric Checkbox
+                txtbxTitle.Text = Reader.ReadLine 'Open Title
+                strMetric = Reader.ReadLine 'Open Metric Checkbox
                 ' Any text other than "Metric", including a missing line, selects English units.
                 If strMetric = "Metric" Then cbxMetric.Checked = True Else cbxMetric.Checked = False
                 ' Setting the text fires TextChanged, so loaded values are parsed as if typed. The
                 ' spiral length is shown as saved, not recalculated.
-                txtbxMPH.Text = Writer.ReadLine 'Open Design Speed
-                txtbxR.Text = Writer.ReadLine 'Open Radius
-                lblOutput.Text = Writer.ReadLine 'Open Spiral Length
+                txtbxMPH.Text = Reader.ReadLine 'Open Design Speed
+                txtbxR.Text = Reader.ReadLine 'Open Radius
+                lblOutput.Text = Reader.ReadLine 'Open Spiral Length
             Finally
-                Writer.Close() 'Close File
+                Reader.Close() 'Close File
             End Try
         End If
     End Sub
