@@ -108,11 +108,10 @@ Public Class frmFloorsReinfTh
 
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
-        ' When the entry does not parse as a number, nothing is calculated and the result is
-        ' cleared.
+        ' The result is cleared first, so an entry that does not parse as a number, or neither
+        ' option checked, leaves it empty.
+        lblOutput.Text = ""
         If blnInputh = True Then
-            ' With neither option checked no branch below writes, so the label is left empty.
-            lblOutput.Text = ""
             Dim dblh As Double = dblInputh
             If cbxMetric.Checked = True Then
                 ' Millimetres are converted by 1/25.4, so the range checks and formulas below
@@ -140,8 +139,6 @@ Public Class frmFloorsReinfTh
                 lblOutput.Text = "h value out of range"
             End If
 
-        Else
-            lblOutput.Text = ""
         End If
 
     End Sub

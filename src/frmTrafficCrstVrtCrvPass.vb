@@ -15,9 +15,9 @@ Public Class frmTrafficCrstVrtCrvPass
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' Nothing is calculated unless all three inputs parsed; otherwise the labels are cleared.
+        lblOutputLC.Text = ""
+        lblOutput.Text = ""
         If blnInputG1 And blnInputG2 And blnInputS Then
-            lblOutputLC.Text = ""
-            lblOutput.Text = ""
             ' For example, G1 = 3, G2 = -3 and S = 1000 give LC1 = 6 × 1,000,000 / 3093 ≈ 1939.86,
             ' which exceeds S and is shown, while LC2 = 2000 - 515.5 = 1484.5 is above S and is
             ' not.
@@ -34,9 +34,6 @@ Public Class frmTrafficCrstVrtCrvPass
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
             Exit Sub
-        Else
-            lblOutputLC.Text = ""
-            lblOutput.Text = ""
         End If
     End Sub
     Private Sub txtbxG1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbxG1.TextChanged

@@ -27,10 +27,10 @@ Public Class frmTrafficCrstVrtCrvStop
     ''' LC2 = 800 - 265.8 = 534.2, also above S, so only LC1 is shown.
     ''' </summary>
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        lblOutputLC.Text = ""
+        lblOutput.Text = ""
         'Double check that input exists--------------------------
         If blnInputG1 And blnInputG2 And blnInputS Then
-            lblOutputLC.Text = ""
-            lblOutput.Text = ""
             'Calculate-------------------------------
             dblOutputLC1 = (dblInputG1 - dblInputG2) * dblInputS ^ 2 / 1329
             ' When G1 equals G2 this divides by zero, which for Double gives infinity rather than
@@ -48,9 +48,6 @@ Public Class frmTrafficCrstVrtCrvStop
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
-        Else
-            lblOutputLC.Text = ""
-            lblOutput.Text = ""
         End If
     End Sub
 

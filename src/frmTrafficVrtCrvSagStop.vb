@@ -30,9 +30,9 @@ Public Class frmTrafficVrtCrvSagStop
         'Calls:         Nothing
         'Description:   This procedure gets the information needed and calculates the Sag vertical curve length.
         '*****************************************************************************************
+        lblOutputLC.Text = ""
+        lblOutput.Text = ""
         If blnInputG1 = True And blnInputG2 = True And blnInputS = True Then
-            lblOutputLC.Text = ""
-            lblOutput.Text = ""
             Dim dblS As Double = dblInputS            'Sight distance in feet used in the formulas
             If cbxMetric.Checked = True Then
                 ' Metres to feet (3.280839895 ft per m), so the same feet-based constants serve
@@ -59,9 +59,6 @@ Public Class frmTrafficVrtCrvSagStop
                 lblOutputLC.Text = "LC < S"
                 lblOutput.Text = FormatNumber(dblOutputLC2.ToString, 2)
             End If
-        Else
-            lblOutputLC.Text = ""
-            lblOutput.Text = ""
         End If
     End Sub
 
