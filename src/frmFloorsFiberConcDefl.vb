@@ -79,10 +79,10 @@ Public Class frmFloorsFiberConcDefl
                 Exit Sub
 
             ElseIf dblInputT >= 5 And dblInputT < 5.5 Then 'Start of big If
-                ' The earlier tests have already failed by the time each ElseIf is reached, so
-                ' each row covers k above the previous bound up to and including its own "<="
-                ' bound. For example, k = 150 pci takes the row after the "<= 200" test.
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                ' Like T, k selects its row by the band's lower edge: each row covers k from its
+                ' own ">=" bound up to, but not including, the next. For example, k = 150 pci
+                ' takes the 100 pci row.
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     ' Values are deflections in inches. In this row they grow almost in proportion
                     ' to load: 0.0018 in per kip gives 0.045 at 25 kips and 0.18 at 100 kips.
                     If IntInputL = 25 Then dblOutput = 0.045
@@ -91,43 +91,44 @@ Public Class frmFloorsFiberConcDefl
                     If IntInputL = 100 Then dblOutput = 0.18
                     If IntInputL = 120 Then dblOutput = 0.21
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.0325
                     If IntInputL = 50 Then dblOutput = 0.0625
                     If IntInputL = 75 Then dblOutput = 0.0925
                     If IntInputL = 100 Then dblOutput = 0.125
                     If IntInputL = 120 Then dblOutput = 0.145
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.021
                     If IntInputL = 50 Then dblOutput = 0.0425
                     If IntInputL = 75 Then dblOutput = 0.0625
                     If IntInputL = 100 Then dblOutput = 0.085
                     If IntInputL = 120 Then dblOutput = 0.1
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.015
                     If IntInputL = 50 Then dblOutput = 0.03
                     If IntInputL = 75 Then dblOutput = 0.0425
                     If IntInputL = 100 Then dblOutput = 0.0575
                     If IntInputL = 120 Then dblOutput = 0.07
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.0125
                     If IntInputL = 50 Then dblOutput = 0.0225
                     If IntInputL = 75 Then dblOutput = 0.035
                     If IntInputL = 100 Then dblOutput = 0.045
                     If IntInputL = 120 Then dblOutput = 0.055
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.01
                     If IntInputL = 50 Then dblOutput = 0.02
                     If IntInputL = 75 Then dblOutput = 0.03
                     If IntInputL = 100 Then dblOutput = 0.04
                     If IntInputL = 120 Then dblOutput = 0.045
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
-                    ' This row covers k above 400 up to 500 pci, the top of the accepted range.
+                ElseIf dblInputk >= 500 Then
+                    ' The range check rejects k above 500, so this row is reached only at exactly
+                    ' k = 500 pci.
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.0175
                     If IntInputL = 75 Then dblOutput = 0.025
@@ -136,49 +137,49 @@ Public Class frmFloorsFiberConcDefl
                     'End of k>500
                 End If
             ElseIf dblInputT >= 5.5 And dblInputT < 6 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.04
                     If IntInputL = 50 Then dblOutput = 0.0775
                     If IntInputL = 75 Then dblOutput = 0.1175
                     If IntInputL = 100 Then dblOutput = 0.156
                     If IntInputL = 120 Then dblOutput = 0.185
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.0275
                     If IntInputL = 50 Then dblOutput = 0.054
                     If IntInputL = 75 Then dblOutput = 0.08
                     If IntInputL = 100 Then dblOutput = 0.1075
                     If IntInputL = 120 Then dblOutput = 0.1275
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.0175
                     If IntInputL = 50 Then dblOutput = 0.0375
                     If IntInputL = 75 Then dblOutput = 0.055
                     If IntInputL = 100 Then dblOutput = 0.0725
                     If IntInputL = 120 Then dblOutput = 0.0875
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.0125
                     If IntInputL = 50 Then dblOutput = 0.025
                     If IntInputL = 75 Then dblOutput = 0.0375
                     If IntInputL = 100 Then dblOutput = 0.05
                     If IntInputL = 120 Then dblOutput = 0.06
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.01
                     If IntInputL = 50 Then dblOutput = 0.018
                     If IntInputL = 75 Then dblOutput = 0.03
                     If IntInputL = 100 Then dblOutput = 0.04
                     If IntInputL = 120 Then dblOutput = 0.0475
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.008
                     If IntInputL = 50 Then dblOutput = 0.0175
                     If IntInputL = 75 Then dblOutput = 0.025
                     If IntInputL = 100 Then dblOutput = 0.035
                     If IntInputL = 120 Then dblOutput = 0.04
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.015
                     If IntInputL = 75 Then dblOutput = 0.0225
@@ -188,49 +189,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 6 And dblInputT < 6.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.035
                     If IntInputL = 50 Then dblOutput = 0.0675
                     If IntInputL = 75 Then dblOutput = 0.1025
                     If IntInputL = 100 Then dblOutput = 0.1375
                     If IntInputL = 120 Then dblOutput = 0.16
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.0225
                     If IntInputL = 50 Then dblOutput = 0.0475
                     If IntInputL = 75 Then dblOutput = 0.07
                     If IntInputL = 100 Then dblOutput = 0.095
                     If IntInputL = 120 Then dblOutput = 0.1125
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.0175
                     If IntInputL = 50 Then dblOutput = 0.0325
                     If IntInputL = 75 Then dblOutput = 0.0475
                     If IntInputL = 100 Then dblOutput = 0.065
                     If IntInputL = 120 Then dblOutput = 0.0775
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.01
                     If IntInputL = 50 Then dblOutput = 0.0225
                     If IntInputL = 75 Then dblOutput = 0.0325
                     If IntInputL = 100 Then dblOutput = 0.045
                     If IntInputL = 120 Then dblOutput = 0.0525
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.009
                     If IntInputL = 50 Then dblOutput = 0.0175
                     If IntInputL = 75 Then dblOutput = 0.026
                     If IntInputL = 100 Then dblOutput = 0.035
                     If IntInputL = 120 Then dblOutput = 0.0425
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.0075
                     If IntInputL = 50 Then dblOutput = 0.014
                     If IntInputL = 75 Then dblOutput = 0.022
                     If IntInputL = 100 Then dblOutput = 0.029
                     If IntInputL = 120 Then dblOutput = 0.036
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.012
                     If IntInputL = 75 Then dblOutput = 0.019
@@ -240,49 +241,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 6.5 And dblInputT < 7 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.031
                     If IntInputL = 50 Then dblOutput = 0.061
                     If IntInputL = 75 Then dblOutput = 0.091
                     If IntInputL = 100 Then dblOutput = 0.122
                     If IntInputL = 120 Then dblOutput = 0.145
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.021
                     If IntInputL = 50 Then dblOutput = 0.042
                     If IntInputL = 75 Then dblOutput = 0.0625
                     If IntInputL = 100 Then dblOutput = 0.085
                     If IntInputL = 120 Then dblOutput = 0.1
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.015
                     If IntInputL = 50 Then dblOutput = 0.029
                     If IntInputL = 75 Then dblOutput = 0.0425
                     If IntInputL = 100 Then dblOutput = 0.0575
                     If IntInputL = 120 Then dblOutput = 0.068
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.009
                     If IntInputL = 50 Then dblOutput = 0.019
                     If IntInputL = 75 Then dblOutput = 0.03
                     If IntInputL = 100 Then dblOutput = 0.04
                     If IntInputL = 120 Then dblOutput = 0.0475
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.008
                     If IntInputL = 50 Then dblOutput = 0.016
                     If IntInputL = 75 Then dblOutput = 0.024
                     If IntInputL = 100 Then dblOutput = 0.032
                     If IntInputL = 120 Then dblOutput = 0.038
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.013
                     If IntInputL = 75 Then dblOutput = 0.019
                     If IntInputL = 100 Then dblOutput = 0.027
                     If IntInputL = 120 Then dblOutput = 0.032
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.012
                     If IntInputL = 75 Then dblOutput = 0.018
@@ -292,49 +293,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 7 And dblInputT < 7.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.029
                     If IntInputL = 50 Then dblOutput = 0.056
                     If IntInputL = 75 Then dblOutput = 0.084
                     If IntInputL = 100 Then dblOutput = 0.112
                     If IntInputL = 120 Then dblOutput = 0.132
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.018
                     If IntInputL = 50 Then dblOutput = 0.037
                     If IntInputL = 75 Then dblOutput = 0.055
                     If IntInputL = 100 Then dblOutput = 0.074
                     If IntInputL = 120 Then dblOutput = 0.088
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.0125
                     If IntInputL = 50 Then dblOutput = 0.027
                     If IntInputL = 75 Then dblOutput = 0.04
                     If IntInputL = 100 Then dblOutput = 0.052
                     If IntInputL = 120 Then dblOutput = 0.062
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.009
                     If IntInputL = 50 Then dblOutput = 0.018
                     If IntInputL = 75 Then dblOutput = 0.028
                     If IntInputL = 100 Then dblOutput = 0.036
                     If IntInputL = 120 Then dblOutput = 0.042
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.014
                     If IntInputL = 75 Then dblOutput = 0.021
                     If IntInputL = 100 Then dblOutput = 0.027
                     If IntInputL = 120 Then dblOutput = 0.033
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.013
                     If IntInputL = 75 Then dblOutput = 0.018
                     If IntInputL = 100 Then dblOutput = 0.023
                     If IntInputL = 120 Then dblOutput = 0.029
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
@@ -344,49 +345,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 7.5 And dblInputT < 8 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.025
                     If IntInputL = 50 Then dblOutput = 0.05
                     If IntInputL = 75 Then dblOutput = 0.075
                     If IntInputL = 100 Then dblOutput = 0.1
                     If IntInputL = 120 Then dblOutput = 0.117
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.018
                     If IntInputL = 50 Then dblOutput = 0.034
                     If IntInputL = 75 Then dblOutput = 0.053
                     If IntInputL = 100 Then dblOutput = 0.07
                     If IntInputL = 120 Then dblOutput = 0.082
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.012
                     If IntInputL = 50 Then dblOutput = 0.023
                     If IntInputL = 75 Then dblOutput = 0.035
                     If IntInputL = 100 Then dblOutput = 0.048
                     If IntInputL = 120 Then dblOutput = 0.056
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.008
                     If IntInputL = 50 Then dblOutput = 0.016
                     If IntInputL = 75 Then dblOutput = 0.024
                     If IntInputL = 100 Then dblOutput = 0.034
                     If IntInputL = 120 Then dblOutput = 0.04
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.014
                     If IntInputL = 75 Then dblOutput = 0.021
                     If IntInputL = 100 Then dblOutput = 0.028
                     If IntInputL = 120 Then dblOutput = 0.033
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.011
                     If IntInputL = 75 Then dblOutput = 0.017
                     If IntInputL = 100 Then dblOutput = 0.023
                     If IntInputL = 120 Then dblOutput = 0.029
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
@@ -396,49 +397,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 8 And dblInputT < 8.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.022
                     If IntInputL = 50 Then dblOutput = 0.045
                     If IntInputL = 75 Then dblOutput = 0.067
                     If IntInputL = 100 Then dblOutput = 0.09
                     If IntInputL = 120 Then dblOutput = 0.106
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.017
                     If IntInputL = 50 Then dblOutput = 0.032
                     If IntInputL = 75 Then dblOutput = 0.048
                     If IntInputL = 100 Then dblOutput = 0.064
                     If IntInputL = 120 Then dblOutput = 0.076
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.01
                     If IntInputL = 50 Then dblOutput = 0.021
                     If IntInputL = 75 Then dblOutput = 0.031
                     If IntInputL = 100 Then dblOutput = 0.042
                     If IntInputL = 120 Then dblOutput = 0.05
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.015
                     If IntInputL = 75 Then dblOutput = 0.023
                     If IntInputL = 100 Then dblOutput = 0.03
                     If IntInputL = 120 Then dblOutput = 0.035
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.011
                     If IntInputL = 75 Then dblOutput = 0.018
                     If IntInputL = 100 Then dblOutput = 0.024
                     If IntInputL = 120 Then dblOutput = 0.029
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.004
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
                     If IntInputL = 100 Then dblOutput = 0.02
                     If IntInputL = 120 Then dblOutput = 0.025
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.003
                     If IntInputL = 50 Then dblOutput = 0.008
                     If IntInputL = 75 Then dblOutput = 0.014
@@ -448,49 +449,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 8.5 And dblInputT < 9 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.021
                     If IntInputL = 50 Then dblOutput = 0.041
                     If IntInputL = 75 Then dblOutput = 0.061
                     If IntInputL = 100 Then dblOutput = 0.081
                     If IntInputL = 120 Then dblOutput = 0.097
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.014
                     If IntInputL = 50 Then dblOutput = 0.028
                     If IntInputL = 75 Then dblOutput = 0.043
                     If IntInputL = 100 Then dblOutput = 0.058
                     If IntInputL = 120 Then dblOutput = 0.069
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.01
                     If IntInputL = 50 Then dblOutput = 0.018
                     If IntInputL = 75 Then dblOutput = 0.03
                     If IntInputL = 100 Then dblOutput = 0.038
                     If IntInputL = 120 Then dblOutput = 0.048
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.015
                     If IntInputL = 75 Then dblOutput = 0.022
                     If IntInputL = 100 Then dblOutput = 0.028
                     If IntInputL = 120 Then dblOutput = 0.034
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.012
                     If IntInputL = 75 Then dblOutput = 0.018
                     If IntInputL = 100 Then dblOutput = 0.024
                     If IntInputL = 120 Then dblOutput = 0.028
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
                     If IntInputL = 100 Then dblOutput = 0.02
                     If IntInputL = 120 Then dblOutput = 0.023
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.004
                     If IntInputL = 50 Then dblOutput = 0.007
                     If IntInputL = 75 Then dblOutput = 0.013
@@ -500,49 +501,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 9 And dblInputT < 9.5 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.019
                     If IntInputL = 50 Then dblOutput = 0.038
                     If IntInputL = 75 Then dblOutput = 0.058
                     If IntInputL = 100 Then dblOutput = 0.078
                     If IntInputL = 120 Then dblOutput = 0.088
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.0125
                     If IntInputL = 50 Then dblOutput = 0.027
                     If IntInputL = 75 Then dblOutput = 0.04
                     If IntInputL = 100 Then dblOutput = 0.0525
                     If IntInputL = 120 Then dblOutput = 0.0625
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.009
                     If IntInputL = 50 Then dblOutput = 0.018
                     If IntInputL = 75 Then dblOutput = 0.028
                     If IntInputL = 100 Then dblOutput = 0.038
                     If IntInputL = 120 Then dblOutput = 0.045
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.0075
                     If IntInputL = 50 Then dblOutput = 0.015
                     If IntInputL = 75 Then dblOutput = 0.0225
                     If IntInputL = 100 Then dblOutput = 0.028
                     If IntInputL = 120 Then dblOutput = 0.034
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.006
                     If IntInputL = 50 Then dblOutput = 0.011
                     If IntInputL = 75 Then dblOutput = 0.0175
                     If IntInputL = 100 Then dblOutput = 0.024
                     If IntInputL = 120 Then dblOutput = 0.028
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.004
                     If IntInputL = 50 Then dblOutput = 0.009
                     If IntInputL = 75 Then dblOutput = 0.015
                     If IntInputL = 100 Then dblOutput = 0.019
                     If IntInputL = 120 Then dblOutput = 0.023
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.003
                     If IntInputL = 50 Then dblOutput = 0.0075
                     If IntInputL = 75 Then dblOutput = 0.011
@@ -552,49 +553,49 @@ Public Class frmFloorsFiberConcDefl
                 End If
 
             ElseIf dblInputT >= 9.5 And dblInputT < 10 Then
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.018
                     If IntInputL = 50 Then dblOutput = 0.034
                     If IntInputL = 75 Then dblOutput = 0.051
                     If IntInputL = 100 Then dblOutput = 0.068
                     If IntInputL = 120 Then dblOutput = 0.082
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.0125
                     If IntInputL = 50 Then dblOutput = 0.025
                     If IntInputL = 75 Then dblOutput = 0.0375
                     If IntInputL = 100 Then dblOutput = 0.049
                     If IntInputL = 120 Then dblOutput = 0.059
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.009
                     If IntInputL = 50 Then dblOutput = 0.0175
                     If IntInputL = 75 Then dblOutput = 0.026
                     If IntInputL = 100 Then dblOutput = 0.035
                     If IntInputL = 120 Then dblOutput = 0.042
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.012
                     If IntInputL = 75 Then dblOutput = 0.0175
                     If IntInputL = 100 Then dblOutput = 0.024
                     If IntInputL = 120 Then dblOutput = 0.028
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.004
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.016
                     If IntInputL = 100 Then dblOutput = 0.02
                     If IntInputL = 120 Then dblOutput = 0.025
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.003
                     If IntInputL = 50 Then dblOutput = 0.008
                     If IntInputL = 75 Then dblOutput = 0.013
                     If IntInputL = 100 Then dblOutput = 0.017
                     If IntInputL = 120 Then dblOutput = 0.021
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.0025
                     If IntInputL = 50 Then dblOutput = 0.007
                     If IntInputL = 75 Then dblOutput = 0.011
@@ -606,49 +607,49 @@ Public Class frmFloorsFiberConcDefl
             ElseIf dblInputT >= 10 And dblInputT < 10.5 Then
                 ' Thickness above 10 in is rejected earlier, so this block is reached only at
                 ' exactly T = 10 in.
-                If dblInputk <= 25 And dblInputk < 50 Then 'Start of small if
+                If dblInputk >= 25 And dblInputk < 50 Then 'Start of small if
                     If IntInputL = 25 Then dblOutput = 0.017
                     If IntInputL = 50 Then dblOutput = 0.033
                     If IntInputL = 75 Then dblOutput = 0.048
                     If IntInputL = 100 Then dblOutput = 0.065
                     If IntInputL = 120 Then dblOutput = 0.078
                     'End of k<25
-                ElseIf dblInputk <= 50 And dblInputk < 100 Then
+                ElseIf dblInputk >= 50 And dblInputk < 100 Then
                     If IntInputL = 25 Then dblOutput = 0.012
                     If IntInputL = 50 Then dblOutput = 0.023
                     If IntInputL = 75 Then dblOutput = 0.034
                     If IntInputL = 100 Then dblOutput = 0.045
                     If IntInputL = 120 Then dblOutput = 0.055
                     'End of k<50
-                ElseIf dblInputk <= 100 And dblInputk < 200 Then
+                ElseIf dblInputk >= 100 And dblInputk < 200 Then
                     If IntInputL = 25 Then dblOutput = 0.007
                     If IntInputL = 50 Then dblOutput = 0.015
                     If IntInputL = 75 Then dblOutput = 0.022
                     If IntInputL = 100 Then dblOutput = 0.029
                     If IntInputL = 120 Then dblOutput = 0.036
                     'End of k<100
-                ElseIf dblInputk <= 200 And dblInputk < 300 Then
+                ElseIf dblInputk >= 200 And dblInputk < 300 Then
                     If IntInputL = 25 Then dblOutput = 0.005
                     If IntInputL = 50 Then dblOutput = 0.01
                     If IntInputL = 75 Then dblOutput = 0.015
                     If IntInputL = 100 Then dblOutput = 0.02
                     If IntInputL = 120 Then dblOutput = 0.025
                     'End of k<200
-                ElseIf dblInputk <= 300 And dblInputk < 400 Then
+                ElseIf dblInputk >= 300 And dblInputk < 400 Then
                     If IntInputL = 25 Then dblOutput = 0.003
                     If IntInputL = 50 Then dblOutput = 0.0075
                     If IntInputL = 75 Then dblOutput = 0.012
                     If IntInputL = 100 Then dblOutput = 0.016
                     If IntInputL = 120 Then dblOutput = 0.019
                     'End of k<300
-                ElseIf dblInputk <= 400 And dblInputk < 500 Then
+                ElseIf dblInputk >= 400 And dblInputk < 500 Then
                     If IntInputL = 25 Then dblOutput = 0.002
                     If IntInputL = 50 Then dblOutput = 0.005
                     If IntInputL = 75 Then dblOutput = 0.008
                     If IntInputL = 100 Then dblOutput = 0.012
                     If IntInputL = 120 Then dblOutput = 0.016
                     'End of k<400
-                ElseIf dblInputk <= 500 Then
+                ElseIf dblInputk >= 500 Then
                     If IntInputL = 25 Then dblOutput = 0.0015
                     If IntInputL = 50 Then dblOutput = 0.004
                     If IntInputL = 75 Then dblOutput = 0.007

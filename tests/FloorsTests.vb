@@ -266,18 +266,22 @@ Public Class FloorsTests
         End Using
     End Sub
 
-    ''' <summary>k from 401 to 500 takes the last row: T 8 to 8.5 in, 100 kips gives 0.017 in.</summary>
+    ''' <summary>k takes the row at or below it, as T takes its band: T 8 to 8.5 in, 100 kips.</summary>
     <Fact>
-    Public Sub FiberConcDeflCalculateLastKRow()
+    Public Sub FiberConcDeflCalculateUsesRowAtOrBelowK()
         Using f As New frmFloorsFiberConcDefl()
             f.Show()
             f.rbtn100.Checked = True
+            Calc(f, "txtbxT", "8", "txtbxk", "150")
+            Assert.Equal("0.042", f.lblOutput.Text)
             Calc(f, "txtbxT", "8", "txtbxk", "450")
+            Assert.Equal("0.020", f.lblOutput.Text)
+            Calc(f, "txtbxT", "8", "txtbxk", "500")
             Assert.Equal("0.017", f.lblOutput.Text)
-            ' 210 mm = 8.27 in, 121.5 MPa/m = 450.0 pci: 0.017 in * 25.4 = 0.432 mm.
+            ' 210 mm = 8.27 in, 121.5 MPa/m = 450.0 pci: 0.020 in * 25.4 = 0.508 mm.
             f.cbxMetric.Checked = True
             Calc(f, "txtbxT", "210", "txtbxk", "121.5")
-            Assert.Equal("0.432", f.lblOutput.Text)
+            Assert.Equal("0.508", f.lblOutput.Text)
         End Using
     End Sub
 
