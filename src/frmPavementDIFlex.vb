@@ -59,7 +59,7 @@ Public Class frmPavementDIFlex
                 If dblInputCBR > 6 And dblInputCBR <= 8 Then dblOutputt = 14.6 - dblInputCBR * 0.9
                 If dblInputCBR > 8 And dblInputCBR <= 10 Then dblOutputt = 11.8 - dblInputCBR * 0.55
                 If dblInputCBR > 10 And dblInputCBR <= 15 Then dblOutputt = 10.3 - dblInputCBR * 0.4
-                If dblInputCBR > 15 And dblInputCBR <= 20 Then dblOutputt = 10.6 - dblInputCBR * 0.42
+                If dblInputCBR > 15 And dblInputCBR <= 20 Then dblOutputt = 7.6 - dblInputCBR * 0.22
                 If dblInputCBR > 20 And dblInputCBR <= 32 Then dblOutputt = 5.2 - dblInputCBR * 0.1
                 If dblInputCBR > 32 And dblInputCBR <= 50 Then dblOutputt = 2
 
@@ -84,7 +84,7 @@ Public Class frmPavementDIFlex
                 If dblInputCBR > 3 And dblInputCBR <= 5 Then dblOutputt = 27 - dblInputCBR * 2.5
                 If dblInputCBR > 5 And dblInputCBR <= 6 Then dblOutputt = 24.5 - dblInputCBR * 2
                 If dblInputCBR > 6 And dblInputCBR <= 8 Then dblOutputt = 20 - dblInputCBR * 1.25
-                If dblInputCBR > 8 And dblInputCBR <= 10 Then dblOutputt = 22 - dblInputCBR * 1.5
+                If dblInputCBR > 8 And dblInputCBR <= 10 Then dblOutputt = 16 - dblInputCBR * 0.75
                 If dblInputCBR > 10 And dblInputCBR <= 15 Then dblOutputt = 13.9 - dblInputCBR * 0.54
                 If dblInputCBR > 15 And dblInputCBR <= 20 Then dblOutputt = 10.3 - dblInputCBR * 0.3
                 If dblInputCBR > 20 And dblInputCBR <= 30 Then dblOutputt = 7.5 - dblInputCBR * 0.16
@@ -100,7 +100,7 @@ Public Class frmPavementDIFlex
                 If dblInputCBR > 6 And dblInputCBR <= 8 Then dblOutputt = 23.5 - dblInputCBR * 1.5
                 If dblInputCBR > 8 And dblInputCBR <= 10 Then dblOutputt = 18.3 - dblInputCBR * 0.85
                 If dblInputCBR > 10 And dblInputCBR <= 15 Then dblOutputt = 16.4 - dblInputCBR * 0.66
-                If dblInputCBR > 15 And dblInputCBR <= 20 Then dblOutputt = 15.6 - dblInputCBR * 0.54
+                If dblInputCBR > 15 And dblInputCBR <= 20 Then dblOutputt = 11.6 - dblInputCBR * 0.34
                 If dblInputCBR > 20 And dblInputCBR <= 30 Then dblOutputt = 8.2 - dblInputCBR * 0.17
                 ' At CBR 42 this gives 5.85 - 42 * 0.09167, about 2.0 in, which matches the flat 2
                 ' in used above 42.
@@ -146,7 +146,7 @@ Public Class frmPavementDIFlex
                 If dblInputCBR > 10 And dblInputCBR <= 15 Then dblOutputt = 23 - dblInputCBR * 0.9
                 If dblInputCBR > 15 And dblInputCBR <= 20 Then dblOutputt = 17 - dblInputCBR * 0.5
                 If dblInputCBR > 20 And dblInputCBR <= 30 Then dblOutputt = 12.2 - dblInputCBR * 0.26
-                If dblInputCBR > 30 And dblInputCBR <= 48 Then dblOutputt = 8 - dblInputCBR * 0.12
+                If dblInputCBR > 30 And dblInputCBR <= 48 Then dblOutputt = 8.4 - dblInputCBR * 0.1333
                 If dblInputCBR > 48 And dblInputCBR <= 50 Then dblOutputt = 2
 
 

@@ -115,9 +115,9 @@ Public Class PavementTests
 
     ' ----- Thickness from curves and tables -----
 
-    ''' <summary>DI 3 from CBR 2.5 to 3 runs from 22 to 19.5 in, joining the rows on either side.</summary>
+    ''' <summary>Each segment joins the rows on either side: DI 3 from CBR 2.5 to 3 runs from 22 to 19.5 in.</summary>
     <Fact>
-    Public Sub DIFlexCalculateJoinsRowsAtCBR25To3()
+    Public Sub DIFlexCalculateJoinsRows()
         Using f As New frmPavementDIFlex()
             f.Show()
             f.rbtn3.Checked = True
@@ -127,6 +127,15 @@ Public Class PavementTests
             f.cbxMetric.Checked = True
             f.btnCalculate.PerformClick()
             Assert.Equal("527.05", f.lblOutputt.Text)
+            ' Halfway between the ends they join: DI 1 4.3 to 3.2 in, DI 3 10 to 8.5, DI 4 6.5 to 4.8, DI 7 4.4 to 2.
+            f.cbxMetric.Checked = False
+            For Each c In {Tuple.Create(f.rbtn1, "17.5", "3.75"), Tuple.Create(f.rbtn3, "9", "9.25"),
+                           Tuple.Create(f.rbtn4, "17.5", "5.65"), Tuple.Create(f.rbtn7, "39", "3.20")}
+                c.Item1.Checked = True
+                Fill(f, "txtbxCBR", c.Item2)
+                f.btnCalculate.PerformClick()
+                Assert.Equal(c.Item3, f.lblOutputt.Text)
+            Next
         End Using
     End Sub
 
