@@ -33,13 +33,13 @@ Public Class frmPavementESALgrth
 
         If blnInputESALy1 And blnInputi And blnInputx Then
 
-            ' The rate enters the formula as typed, so 0.05 means 5%: 1000 ESALs, i = 0.05, x = 2
-            ' gives 1000 × 2.05 = 2,050.00. A zero rate means no growth, so the total is the
+            ' The rate is typed in percent, as its label asks, so 5 means 0.05: 1000 ESALs, i = 5,
+            ' x = 2 gives 1000 × 2.05 = 2,050.00. A zero rate means no growth, so the total is the
             ' first-year ESALs times the years.
             If dblInputi = 0 Then
                 dblOutputESALx = dblInputESALy1 * dblInputx
             Else
-                dblOutputESALx = dblInputESALy1 * (((1 + dblInputi) ^ dblInputx - 1) / dblInputi)
+                dblOutputESALx = dblInputESALy1 * (((1 + dblInputi / 100) ^ dblInputx - 1) / (dblInputi / 100))
             End If
 
             lblOutput.Text = FormatNumber(dblOutputESALx.ToString, 2)

@@ -268,7 +268,7 @@ Partial Class frmSurveyVertCrvMidOrdDist
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(221, 13)
         Me.Label7.TabIndex = 378
-        Me.Label7.Text = "Middle Ord. Dist. (M) = (Abs(G1 - G2)(LC))/8 ="
+        Me.Label7.Text = "Middle Ord. Dist. (M) = (Abs(G1 - G2)(LC))/800 ="
         '
         'btnCalculate
         '

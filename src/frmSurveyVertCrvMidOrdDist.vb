@@ -25,8 +25,8 @@ Public Class frmSurveyVertCrvMidOrdDist
         ' cleared.
         If (blnInputLC = True And blnInputG2 = True And blnInputG1 = True) Then
             ' The absolute value makes the order of the grades irrelevant. For example, G1 = 3, G2
-            ' = -2 and LC = 400 give 5 * 400 / 8 = 250.
-            dblOutput = (Math.Abs(dblInputG1 - dblInputG2) * (dblInputLC)) / 8
+            ' = -2 and LC = 400 give 5 * 400 / 800 = 2.5, as the grades are in percent.
+            dblOutput = (Math.Abs(dblInputG1 - dblInputG2) * (dblInputLC)) / 800
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)
         Else
             lblOutput.Text = ""

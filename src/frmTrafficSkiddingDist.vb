@@ -8,16 +8,16 @@ Public Class frmTrafficSkiddingDist
         If blnInputMPH = True And _
                 blnInputf = True And _
                 blnInputG = True And _
-                dblInputf + dblInputG > 0 Then
+                dblInputf + dblInputG / 100 > 0 Then
             Dim dblSpeed As Double = dblInputMPH
             ' The formula works only in mph and feet, so metric speed is converted from km/h to
             ' mph first and the result from feet to metres after.
             If cbxMetric.Checked = True Then
                 dblSpeed *= 0.6213712
             End If
-            ' Skidding distance in feet from speed in mph: S = V^2 / (30(f + G)). For example, 60
-            ' mph with f = 0.4 and G = 0 gives 3600 / 12 = 300 ft.
-            dblOutputS = (dblSpeed ^ 2) / (30 * (dblInputf + dblInputG))
+            ' Skidding distance in feet from speed in mph: S = V^2 / (30(f + G)), with G typed in
+            ' percent. For example, 60 mph with f = 0.4 and G = 0 gives 3600 / 12 = 300 ft.
+            dblOutputS = (dblSpeed ^ 2) / (30 * (dblInputf + dblInputG / 100))
             If cbxMetric.Checked = True Then
                 dblOutputS *= 0.3048
             End If

@@ -24,7 +24,7 @@ Public Class frmTrafficStoppingSightDist
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' If any input fails to parse, nothing is computed and lblOutput is cleared.
-        If blnInputMPH And blnInputtp And blnInputf And blnInputG And dblInputf + dblInputG > 0 Then
+        If blnInputMPH And blnInputtp And blnInputf And blnInputG And dblInputf + dblInputG / 100 > 0 Then
             Dim dblSpeed As Double = dblInputMPH
             If cbxMetric.Checked = True Then
                 ' The formula works only in English units, so kph is converted to mph here (100
@@ -32,9 +32,9 @@ Public Class frmTrafficStoppingSightDist
                 dblSpeed = dblSpeed * 0.6213712
             End If
             ' Speed is in mph, so for 60 mph, tp 2.5, f 0.35 and G 0, S = 220.5 + 3600/10.5 =
-            ' 563.357 ft. G is added to f as typed, and f+G must be above 0, as the check above
-            ' makes sure.
-            dblOutputS = 1.47 * dblInputtp * dblSpeed + dblSpeed ^ 2 / (30 * (dblInputf + dblInputG))
+            ' 563.357 ft. G is typed in percent and added to f as a fraction, and f+G must be above
+            ' 0, as the check above makes sure.
+            dblOutputS = 1.47 * dblInputtp * dblSpeed + dblSpeed ^ 2 / (30 * (dblInputf + dblInputG / 100))
             If cbxMetric.Checked = True Then
                 dblOutputS = dblOutputS * 0.3048
             End If

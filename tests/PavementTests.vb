@@ -79,7 +79,7 @@ Public Class PavementTests
     Public Sub ESALgrthCalculate()
         Using f As New frmPavementESALgrth()
             f.Show()
-            Fill(f, "txtbxESALy1", "100000", "txtbxi", "0.04", "txtbxx", "3")
+            Fill(f, "txtbxESALy1", "100000", "txtbxi", "4", "txtbxx", "3")
             f.btnCalculate.PerformClick()
             Assert.Equal("312,160.00", f.lblOutput.Text)
             ' No growth: three years of 100,000.

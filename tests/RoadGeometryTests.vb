@@ -157,14 +157,14 @@ Public Class RoadGeometryTests
 
     <Fact>
     Public Sub VerticalCurveMiddleOrdinate()
-        ' M = Abs(3 - (-2))(400)/8 = 250
+        ' Grades in percent: M = Abs(3 - (-2))(400)/800 = 2.5
         Using f As New frmSurveyVertCrvMidOrdDist()
             f.Show()
             f.txtbxG1.Text = "3"
             f.txtbxG2.Text = "-2"
             f.txtbxLC.Text = "400"
             f.btnCalculate.PerformClick()
-            Assert.Equal("250.00", f.lblOutput.Text)
+            Assert.Equal("2.50", f.lblOutput.Text)
         End Using
     End Sub
 

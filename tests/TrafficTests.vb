@@ -68,8 +68,8 @@ Public Class TrafficTests
     Public Sub SkiddingDistance()
         Using f As New AlvoNo.frmTrafficSkiddingDist()
             f.Show()
-            ' 60^2 / (30 * (0.35 + 0.05)) = 300
-            Calc(f.btnCalculate, f.txtbxMPH, "60", f.txtbxf, "0.35", f.txtbxG, "0.05")
+            ' G 5 % is 0.05: 60^2 / (30 * (0.35 + 0.05)) = 300
+            Calc(f.btnCalculate, f.txtbxMPH, "60", f.txtbxf, "0.35", f.txtbxG, "5")
             Assert.Equal("300.000", f.lblOutput.Text)
             ' 62.13712^2 / 12 * 0.3048 = 98.070 m
             f.cbxMetric.Checked = True
@@ -82,8 +82,8 @@ Public Class TrafficTests
     Public Sub StoppingSightDistance()
         Using f As New AlvoNo.frmTrafficStoppingSightDist()
             f.Show()
-            ' 1.47 * 2.5 * 60 + 60^2 / (30 * (0.35 + 0.05)) = 220.5 + 300
-            Calc(f.btnCalculate, f.txtbxMPH, "60", f.txtbxtp, "2.5", f.txtbxf, "0.35", f.txtbxG, "0.05")
+            ' G 5 % is 0.05: 1.47 * 2.5 * 60 + 60^2 / (30 * (0.35 + 0.05)) = 220.5 + 300
+            Calc(f.btnCalculate, f.txtbxMPH, "60", f.txtbxtp, "2.5", f.txtbxf, "0.35", f.txtbxG, "5")
             Assert.Equal("520.500", f.lblOutput.Text)
             ' (1.47 * 2.5 * 62.13712 + 62.13712^2 / 12) * 0.3048 = 167.672 m
             f.cbxMetric.Checked = True
