@@ -21,8 +21,12 @@ Public Class frmTrafficCrstVrtCrvPass
             ' For example, G1 = 3, G2 = -3 and S = 1000 give LC1 = 6 × 1,000,000 / 3093 ≈ 1939.86,
             ' which exceeds S and is shown, while LC2 = 2000 - 515.5 = 1484.5 is above S and is
             ' not.
-            dblOutputLC1 = (dblInputG1 - dblInputG2) * (dblInputS ^ 2) / 3093
-            dblOutputLC2 = 2 * dblInputS - (3093 / (dblInputG1 - dblInputG2))
+            ' 3093 is in feet; in metric it is taken in metres (3093 × 0.3048), so S and LC stay
+            ' in the units typed.
+            Dim dblConst As Double = 3093
+            If cbxMetric.Checked = True Then dblConst = 3093 * 0.3048
+            dblOutputLC1 = (dblInputG1 - dblInputG2) * (dblInputS ^ 2) / dblConst
+            dblOutputLC2 = 2 * dblInputS - (dblConst / (dblInputG1 - dblInputG2))
             If dblOutputLC1 > dblInputS Then
                 lblOutputLC.Text = "LC > S"
                 lblOutput.Text = FormatNumber(dblOutputLC1.ToString, 2)

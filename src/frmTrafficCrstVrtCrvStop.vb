@@ -32,11 +32,14 @@ Public Class frmTrafficCrstVrtCrvStop
         'Double check that input exists--------------------------
         If blnInputG1 And blnInputG2 And blnInputS Then
             'Calculate-------------------------------
-            dblOutputLC1 = (dblInputG1 - dblInputG2) * dblInputS ^ 2 / 1329
+            ' 1329 is in feet; in metric it is taken in metres (1329 × 0.3048), so S and LC stay
+            ' in the units typed.
+            Dim dblConst As Double = 1329
+            If cbxMetric.Checked = True Then dblConst = 1329 * 0.3048
+            dblOutputLC1 = (dblInputG1 - dblInputG2) * dblInputS ^ 2 / dblConst
             ' When G1 equals G2 this divides by zero, which for Double gives infinity rather than
-            ' an exception, so the LC < S check below leaves that case out. cbxMetric does not
-            ' enter either formula.
-            dblOutputLC2 = 2 * dblInputS - 1329 / (dblInputG1 - dblInputG2)
+            ' an exception, so the LC < S check below leaves that case out.
+            dblOutputLC2 = 2 * dblInputS - dblConst / (dblInputG1 - dblInputG2)
             'Labeling and Rounding-------------------------------
             If dblOutputLC1 > dblInputS Then
                 lblOutputLC.Text = "LC > S"

@@ -23,6 +23,10 @@ Public Class TrafficTests
             Calc(f.btnCalculate, f.txtbxG1, "1", f.txtbxG2, "-1", f.txtbxS, "1000")
             Assert.Equal("LC < S", f.lblOutputLC.Text)
             Assert.Equal("453.50", f.lblOutput.Text)
+            ' Metric: 304.8 m is 1000 ft, so LC is 1939.86 ft = 591.27 m.
+            f.cbxMetric.Checked = True
+            Calc(f.btnCalculate, f.txtbxG1, "3", f.txtbxG2, "-3", f.txtbxS, "304.8")
+            Assert.Equal("591.27", f.lblOutput.Text)
         End Using
     End Sub
 
@@ -41,6 +45,10 @@ Public Class TrafficTests
             ' Equal grades need no curve: nothing is shown.
             Calc(f.btnCalculate, f.txtbxG1, "-1")
             Assert.Equal({"", ""}, {f.lblOutputLC.Text, f.lblOutput.Text})
+            ' Metric: 121.92 m is 400 ft, so LC is 601.96 ft = 183.48 m.
+            f.cbxMetric.Checked = True
+            Calc(f.btnCalculate, f.txtbxG1, "3", f.txtbxG2, "-2", f.txtbxS, "121.92")
+            Assert.Equal("183.48", f.lblOutput.Text)
         End Using
     End Sub
 
