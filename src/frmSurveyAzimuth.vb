@@ -13,14 +13,15 @@ Public Class frmSurveyAzimuth
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' Math.Atan returns radians, so 57.295779513 (180/pi) turns them into degrees. Example:
-        ' Dep 100, Lat 100 gives Atan(1) = 0.7854 rad, shown as 45.00. Results stay between -90
-        ' and 90, and Lat = 0 gives ±90.00. If either field does not parse, the output is
-        ' cleared.
+        ' Math.Atan2 returns radians, so 57.295779513 (180/pi) turns them into degrees. Example:
+        ' Dep 100, Lat 100 gives 0.7854 rad, shown as 45.00. The signs of Dep and Lat keep the
+        ' quadrant, and 360 is added to a negative angle, so Dep -100, Lat -100 gives 225.00. If
+        ' either field does not parse, the output is cleared.
         If blnInputDep = True And blnInputLat = True Then
 
             'Calculates the function
-            dblOutput = Math.Atan(dblInputDep / dblInputLat) * 57.295779513
+            dblOutput = Math.Atan2(dblInputDep, dblInputLat) * 57.295779513
+            If dblOutput < 0 Then dblOutput += 360
 
             'Format output with 2 decimal places
             lblOutput.Text = FormatNumber(dblOutput.ToString, 2)

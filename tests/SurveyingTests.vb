@@ -122,6 +122,11 @@ Public Class SurveyingTests
             f.btnCalculate.PerformClick()
             ' Atan(0.75) = 36.870°
             Assert.Equal("36.87", f.lblOutput.Text)
+            ' The opposite leg points the other way: 180° + 36.87°.
+            f.txtbxDep.Text = "-3"
+            f.txtbxLat.Text = "-4"
+            f.btnCalculate.PerformClick()
+            Assert.Equal("216.87", f.lblOutput.Text)
         End Using
     End Sub
 
